@@ -1,0 +1,137 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormLinksCadastro
+    Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Label1 As System.Windows.Forms.Label
+        Dim Label2 As System.Windows.Forms.Label
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormLinksCadastro))
+        Me.btnCancelar = New System.Windows.Forms.Button()
+        Me.btnOK = New System.Windows.Forms.Button()
+        Me.TextBoxLink = New System.Windows.Forms.TextBox()
+        Me.Codigo_VacinaTextBox = New System.Windows.Forms.TextBox()
+        Me.TextBoxTitulo = New System.Windows.Forms.TextBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Label1 = New System.Windows.Forms.Label()
+        Label2 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Label1.AutoSize = True
+        Label1.Location = New System.Drawing.Point(3, 49)
+        Label1.Name = "Label1"
+        Label1.Size = New System.Drawing.Size(30, 13)
+        Label1.TabIndex = 19
+        Label1.Text = "Link:"
+        '
+        'Label2
+        '
+        Label2.AutoSize = True
+        Label2.Location = New System.Drawing.Point(3, 19)
+        Label2.Name = "Label2"
+        Label2.Size = New System.Drawing.Size(38, 13)
+        Label2.TabIndex = 24
+        Label2.Text = "Título:"
+        '
+        'btnCancelar
+        '
+        Me.btnCancelar.Image = My.Resources.Resources.Cancelar
+        Me.btnCancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnCancelar.Location = New System.Drawing.Point(570, 81)
+        Me.btnCancelar.Name = "btnCancelar"
+        Me.btnCancelar.Size = New System.Drawing.Size(86, 31)
+        Me.btnCancelar.TabIndex = 22
+        Me.btnCancelar.Text = "Cancelar"
+        Me.btnCancelar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnCancelar.UseVisualStyleBackColor = True
+        '
+        'btnOK
+        '
+        Me.btnOK.Image = My.Resources.Resources.OK
+        Me.btnOK.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnOK.Location = New System.Drawing.Point(431, 81)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(65, 31)
+        Me.btnOK.TabIndex = 21
+        Me.btnOK.Text = "Ok"
+        Me.btnOK.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnOK.UseVisualStyleBackColor = True
+        '
+        'TextBoxLink
+        '
+        Me.TextBoxLink.Location = New System.Drawing.Point(65, 46)
+        Me.TextBoxLink.MaxLength = 150
+        Me.TextBoxLink.Name = "TextBoxLink"
+        Me.TextBoxLink.Size = New System.Drawing.Size(591, 20)
+        Me.TextBoxLink.TabIndex = 20
+        '
+        'Codigo_VacinaTextBox
+        '
+        Me.Codigo_VacinaTextBox.Location = New System.Drawing.Point(88, 46)
+        Me.Codigo_VacinaTextBox.Name = "Codigo_VacinaTextBox"
+        Me.Codigo_VacinaTextBox.Size = New System.Drawing.Size(43, 20)
+        Me.Codigo_VacinaTextBox.TabIndex = 18
+        '
+        'TextBoxTitulo
+        '
+        Me.TextBoxTitulo.Location = New System.Drawing.Point(65, 16)
+        Me.TextBoxTitulo.MaxLength = 50
+        Me.TextBoxTitulo.Name = "TextBoxTitulo"
+        Me.TextBoxTitulo.Size = New System.Drawing.Size(591, 20)
+        Me.TextBoxTitulo.TabIndex = 25
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(88, 16)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(43, 20)
+        Me.TextBox2.TabIndex = 23
+        '
+        'FormLinksCadastro
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(676, 124)
+        Me.Controls.Add(Label2)
+        Me.Controls.Add(Me.TextBoxTitulo)
+        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.btnCancelar)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Label1)
+        Me.Controls.Add(Me.TextBoxLink)
+        Me.Controls.Add(Me.Codigo_VacinaTextBox)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "FormLinksCadastro"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Links para internet ou arquivos"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnCancelar As System.Windows.Forms.Button
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents TextBoxLink As System.Windows.Forms.TextBox
+    Friend WithEvents Codigo_VacinaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTitulo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabClinica As System.Windows.Forms.TabPage
+    Friend WithEvents btnSair As System.Windows.Forms.Button
+    Friend WithEvents TabManutencao As System.Windows.Forms.TabPage
+    Friend WithEvents btnUsuario As System.Windows.Forms.Button
+    Friend WithEvents PgArquivo As System.Windows.Forms.TabControl
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TabBanhoTosa As System.Windows.Forms.TabPage
+    Friend WithEvents TabPetShop As System.Windows.Forms.TabPage
+    Friend WithEvents TabAgendas As System.Windows.Forms.TabPage
+    Friend WithEvents Agenda As System.Windows.Forms.Button
+    Friend WithEvents btnVendas As System.Windows.Forms.Button
+    Friend WithEvents btnEstoque As System.Windows.Forms.Button
+    Friend WithEvents btnLinks As System.Windows.Forms.Button
+    Friend WithEvents btnTelefones As System.Windows.Forms.Button
+    Friend WithEvents btnCompromissos As System.Windows.Forms.Button
+    Friend WithEvents btnDieta As System.Windows.Forms.Button
+    Friend WithEvents btnEstudos As System.Windows.Forms.Button
+    Friend WithEvents btnReceituario As System.Windows.Forms.Button
+    Friend WithEvents btnDoses As System.Windows.Forms.Button
+    Friend WithEvents btnMedicamentos As System.Windows.Forms.Button
+    Friend WithEvents BtnManual1 As System.Windows.Forms.Button
+    Friend WithEvents btnManual3 As System.Windows.Forms.Button
+    Friend WithEvents btnManual4 As System.Windows.Forms.Button
+    Friend WithEvents btnManual5 As System.Windows.Forms.Button
+    Friend WithEvents btnFornecedores As System.Windows.Forms.Button
+    Friend WithEvents btnAgendaGeral As System.Windows.Forms.Button
+    Friend WithEvents btnSistema As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TabPageContab As System.Windows.Forms.TabPage
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btnContabilidade As System.Windows.Forms.Button
+    Friend WithEvents btnBTPrecos As System.Windows.Forms.Button
+    Friend WithEvents btnBTComissao As System.Windows.Forms.Button
+    Friend WithEvents btnBTProcedimentos As System.Windows.Forms.Button
+    Friend WithEvents btnTosadores As System.Windows.Forms.Button
+    Friend WithEvents btnTabHonor As System.Windows.Forms.Button
+    Friend WithEvents btnContasPagar As System.Windows.Forms.Button
+    Friend WithEvents btnExameLab As System.Windows.Forms.Button
+    Friend WithEvents btnVacinas As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ArquivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClínicaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListagemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RelatóriosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MedicamentosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DosesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExLabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ReceituárioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EstudosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DietaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VacinasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabelaHonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BanhoETosaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AgendaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TosadoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreçosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PetShopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VendasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EstoqueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FornecedoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AgendasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompromissosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TelefonesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContabilidadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LivroCaixaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContasAPagarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComissãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProcedimentosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HoraMarcadaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AgConsVacRetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAgCons As System.Windows.Forms.Button
+    Friend WithEvents btnRelatorios As System.Windows.Forms.Button
+    Friend WithEvents btnVendedores As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents btnAgendaVacinas As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnManual2 As System.Windows.Forms.Button
+    Friend WithEvents TabPageClientes As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonSair As System.Windows.Forms.Button
+    Friend WithEvents BtnManual As System.Windows.Forms.Button
+    Friend WithEvents btnAnimais As System.Windows.Forms.Button
+    Friend WithEvents BtnClinClientes As System.Windows.Forms.Button
+    Friend WithEvents btnCalcFinanc As System.Windows.Forms.Button
+    Friend WithEvents btnFluxoCaixa As System.Windows.Forms.Button
+    Friend WithEvents btnRelatVendas As System.Windows.Forms.Button
+    Friend WithEvents BtnEspFarm As System.Windows.Forms.Button
+    Friend WithEvents btnCovenios As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnCastracoes As System.Windows.Forms.Button
+    Friend WithEvents btnHonorarios As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+End Class
