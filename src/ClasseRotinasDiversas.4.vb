@@ -343,7 +343,7 @@ Partial Public Class ClasseRotinasDiversas
             .AvisoCabecalho = vdados(16)
             .Vet3 = vdados(17)
             .CRMV3 = vdados(18)
-            .Direitos = vdados(15)
+            .Direitos = vdados(19)
             .DataLicenca = vdados(20)
             .SenhaAdmin = vdados(21)
             .Proprietario = vdados(22)
@@ -376,7 +376,7 @@ Partial Public Class ClasseRotinasDiversas
         Next
     End Sub
 
-    Public Function LocalizarDiretorioArquivo(ByRef Titulo As String, ByRef xPadrao) As String
+    Public Function LocalizarDiretorioArquivo(ByRef Titulo As String, ByRef xPadrao As String) As String
         Dim Temp As String = ""
         Try
             Do
@@ -404,6 +404,45 @@ Partial Public Class ClasseRotinasDiversas
         Personalizar()
         Return vdados
     End Function
+
+    ''' <summary>
+    ''' Fills vdados from the subscriber's assinantes row, in the order that CarregaConfig reads it.
+    ''' Entry 15 is the demo flag ("S"/"N"); a missing value becomes "".
+    ''' </summary>
+    Public Sub Personalizar()
+        Dim Colunas() As String = {"id_assinante", "vet1", "endereco", "bairro", "cidade", "estado", "cep", "fone",
+                                   "clinica", "crmv1", "cpf", "cnpj", "id_cidade", "vet2", "crmv2", "", "aviso", "vet3",
+                                   "crmv3", "direitos", "data_assinatura", "senha", "proprietario", "gmail_email", "gmail_senha"}
+        Dim BD As New ClasseBancoDados
+        Dim Achou As Boolean = False
+        Try
+            BD.Abrir()
+            BD.ComandoSQL = "SELECT * FROM assinantes WHERE id_assinante = @id_assinante"
+            BD.CriaComandoSQL()
+            BD.AdicionaParametros("@id_assinante", Id_do_Assinante)
+            BD.rdrRegistro = BD.Comandos.ExecuteReader
+            Achou = BD.rdrRegistro.Read()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Personalizar")
+        End Try
+        For i As Integer = 0 To 24
+            vdados(i) = ""
+            If Achou And Colunas(i) <> "" Then vdados(i) = BD.rdrRegistro(Colunas(i)).ToString
+        Next
+        vdados(15) = IIf(EDemo(), "S", "N")
+        BD.Fechar()
+    End Sub
+
+    ''' <summary>
+    ''' The demonstration runs as subscriber 2, shared by every demo session.
+    ''' </summary>
+    Public Function EDemo() As Boolean
+        Return Id_do_Assinante = 2
+    End Function
+
+    Public Sub Demonstrativo()
+        Personalizar()
+    End Sub
 
     Public Function SenhaAdministrador() As String
         Return vdados(21)

@@ -35,7 +35,7 @@ Partial Public Class ClasseRotinasDiversas
         "Entrada varchar(10)," &
         "Saida varchar(10)," &
         "Valor varchar(10)," &
-        "Pago varchar(1));"
+        "Pago varchar(1)) ENGINE=InnoDB DEFAULT CHARSET=utf8;"
 
         banco.Abrir()
         banco.ComandoSQL = SQL
@@ -46,7 +46,7 @@ Partial Public Class ClasseRotinasDiversas
             MsgBox("Falha ao criar tabela hotel")
         End If
 
-        SQL = "Alter Table hotel Add Column Codigo_Hotel AutoIncrement"
+        SQL = "ALTER TABLE hotel ADD COLUMN Codigo_Hotel int NOT NULL AUTO_INCREMENT, ADD UNIQUE KEY (Codigo_Hotel)"
 
         banco.ComandoSQL = SQL
         banco.CriaComandoSQL()
@@ -57,7 +57,7 @@ Partial Public Class ClasseRotinasDiversas
 
         ' The primary key can only be added after the Codigo_Hotel column exists, so this
         ' statement must stay after the column is added.
-        SQL = "Alter Table hotel Add Constraint Codigo_Hotel Primary Key(Codigo_Hotel)"
+        SQL = "ALTER TABLE hotel ADD CONSTRAINT Codigo_Hotel PRIMARY KEY (Codigo_Hotel)"
 
         banco.ComandoSQL = SQL
         banco.CriaComandoSQL()

@@ -79,6 +79,7 @@ Public Class Login_Cloud_Form
             ' assinantes em um mesmo cliente Sql
             Id_do_Assinante = CInt(xNumReg)
             AssinanteOk = True
+            Rotinas.Personalizar()
             Bd1.Abrir()
 
 
