@@ -9,7 +9,9 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Module Ambiente
     Public Const Servidor As String = "Server=127.0.0.1;Port=3306;Uid=solvanix;Pwd=solvanix;CharSet=utf8;SslMode=None"
-    Public ReadOnly Conexao As String = Servidor & ";Database=solvanix_test"
+    ''' <summary>The test database: solvanix_test, or the one that SOLVANIX_TEST_DB names.</summary>
+    Public ReadOnly Banco As String = If(Environment.GetEnvironmentVariable("SOLVANIX_TEST_DB"), "solvanix_test")
+    Public ReadOnly Conexao As String = Servidor & ";Database=" & Banco
 
     ''' <summary>Texts of the message boxes answered during the last Executar.</summary>
     Public Mensagens As New List(Of String)
@@ -20,7 +22,7 @@ Public Module Ambiente
     Public Sub NovoBanco()
         Using c As New MySqlConnection(Servidor)
             c.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS solvanix_test; CREATE DATABASE solvanix_test CHARACTER SET utf8", c).ExecuteNonQuery()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Banco & "; CREATE DATABASE " & Banco & " CHARACTER SET utf8", c).ExecuteNonQuery()
         End Using
         strConexao = Conexao
         strCEPConexao = Conexao
