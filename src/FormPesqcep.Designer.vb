@@ -46,19 +46,19 @@ Partial Class FormPesqcep
         '
         'RadioButtonEndereco
         '
-        Me.RadioButtonEndereco.AutoSize = True
         Me.RadioButtonEndereco.Checked = True
         Me.RadioButtonEndereco.Location = New System.Drawing.Point(350, 13)
         Me.RadioButtonEndereco.Name = "RadioButtonEndereco"
+        Me.RadioButtonEndereco.Size = New System.Drawing.Size(78, 18)
         Me.RadioButtonEndereco.TabIndex = 1
         Me.RadioButtonEndereco.TabStop = True
         Me.RadioButtonEndereco.Text = "Endereço"
         '
         'RadioButtonCep
         '
-        Me.RadioButtonCep.AutoSize = True
-        Me.RadioButtonCep.Location = New System.Drawing.Point(430, 13)
+        Me.RadioButtonCep.Location = New System.Drawing.Point(432, 13)
         Me.RadioButtonCep.Name = "RadioButtonCep"
+        Me.RadioButtonCep.Size = New System.Drawing.Size(52, 18)
         Me.RadioButtonCep.TabIndex = 2
         Me.RadioButtonCep.Text = "CEP"
         '

@@ -30,11 +30,8 @@ Public Class FormPesqcep
 
     Private Sub btnPesquisar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPesquisar.Click
         DataGridViewCeps.DataSource = Pesquisar(TextBoxPesquisa.Text.Trim, RadioButtonCep.Checked)
-        If DataGridViewCeps.RowCount = 0 Then
-            MsgBox("Nenhum endereço encontrado.", MsgBoxStyle.Information, "Pesquisa de cep e endereços")
-        Else
-            DataGridViewCeps.Columns("codigo_cep").Visible = False
-        End If
+        If DataGridViewCeps.Columns.Contains("codigo_cep") Then DataGridViewCeps.Columns("codigo_cep").Visible = False
+        If DataGridViewCeps.RowCount = 0 Then MsgBox("Nenhum endereço encontrado.", MsgBoxStyle.Information, "Pesquisa de cep e endereços")
     End Sub
 
     Private Sub btnEscolher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscolher.Click, DataGridViewCeps.CellDoubleClick
