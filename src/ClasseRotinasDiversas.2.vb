@@ -446,15 +446,25 @@ Partial Public Class ClasseRotinasDiversas
           "PRIMARY KEY (Codigo_Vendedor,id_assinante)," &
           "UNIQUE KEY Codigo_Vendedor (Codigo_Vendedor)" &
           ") ENGINE=InnoDB DEFAULT CHARSET=utf8;"
+        SQL(34) = "CREATE TABLE castracoes (" &
+          "Codigo_Castracao int(10) NOT NULL AUTO_INCREMENT," &
+          "id_assinante int(4) NOT NULL," &
+          "DataCastracao varchar(10) DEFAULT NULL," &
+          "DataPrevista varchar(10) DEFAULT NULL," &
+          "DataCadastro varchar(10) DEFAULT NULL," &
+          "Obs varchar(255) DEFAULT NULL," &
+          "PRIMARY KEY (Codigo_Castracao,id_assinante)," &
+          "UNIQUE KEY Codigo_Castracao (Codigo_Castracao)" &
+          ") ENGINE=InnoDB DEFAULT CHARSET=utf8;"
         ' Each statement runs in its own Try, so one failing table, for example one that already
         ' exists (no statement uses IF NOT EXISTS), is reported and the loop goes on to the next.
         ' The bound must match the last assigned index in SQL when a table is added.
-        For i As Integer = 0 To 33
+        For i As Integer = 0 To 34
             Try
                 xBanco.ComandoSQL = SQL(i)
                 xBanco.CriaComandoSQL()
                 ' Failures reported either by a False return or by an exception get a box naming
-                ' only the index i. A full run asks for 34 confirmations.
+                ' only the index i. A full run asks for 35 confirmations.
                 If xBanco.ExecutaSQL() = False Then
                     MsgBox("Falha ao criar tabela " & i.ToString)
                 Else

@@ -300,7 +300,7 @@ Partial Public Class ClasseRotinasDiversas
         Dim sCorDeFundo As String = ""
 
         For x = 0 To NomeCampo.Length - 1
-            Tabela_String = Tabela_String & "<td bgcolor = 'gray'> <font color = 'white'> " & TransformaHtml(NomeCampo(x)) & " </font></td>" & vbNewLine
+            Tabela_String = Tabela_String & "<td bgcolor = 'gray'> <font color = 'white'> " & TransformaHtml((NomeCampo(x))) & " </font></td>" & vbNewLine
         Next
 
         Tabela_String = Tabela_String & "</tr>"
@@ -352,26 +352,26 @@ Partial Public Class ClasseRotinasDiversas
                     Case "Data_Prox_Vac_1"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
-                            If sValor < Today.ToShortDateString Then
+                            If IsDate(sValor) AndAlso CDate(sValor) < Today Then
                                 sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
                             If sValor = Today.ToShortDateString Then
                                 sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
-                            If sValor = Today.ToShortDateString Then
+                            If IsDate(sValor) AndAlso CDate(sValor) > Today Then
                                 sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
                         End If
                     Case "Data_Prox_Vac_2"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
-                            If sValor < Today.ToShortDateString Then
+                            If IsDate(sValor) AndAlso CDate(sValor) < Today Then
                                 sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
                             If sValor = Today.ToShortDateString Then
                                 sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
-                            If sValor = Today.ToShortDateString Then
+                            If IsDate(sValor) AndAlso CDate(sValor) > Today Then
                                 sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
                             End If
                         End If
@@ -408,7 +408,7 @@ Partial Public Class ClasseRotinasDiversas
                             sCorDeFundo = "<td bgcolor = 'green'><input type='text' name='xxx' size = 1 maxlength = 1  value = '{" & sValor & "}'></td>"
                         End If
                     Case Else
-                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '{rdrRegistro(I).ToString}'></td>"
+                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '{" & sValor & "}'></td>"
                 End Select
 
                 Tabela_String = Tabela_String & sCorDeFundo

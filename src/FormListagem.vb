@@ -85,7 +85,9 @@ Public Class FormListagem
     End Function
 
     Public Sub Adicionar()
-        AbrirCadastro("0", "ADICIONAR").ShowDialog()
+        Using Cadastro = AbrirCadastro("0", "ADICIONAR")
+            Cadastro.ShowDialog()
+        End Using
         Carregar()
     End Sub
 
@@ -94,7 +96,9 @@ Public Class FormListagem
             MsgBox("Selecione um registro", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
-        AbrirCadastro(Valor(0), "EDITAR").ShowDialog()
+        Using Cadastro = AbrirCadastro(Valor(0), "EDITAR")
+            Cadastro.ShowDialog()
+        End Using
         Carregar()
     End Sub
 
