@@ -23,7 +23,7 @@ Partial Class FormListagem
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnAdicionar = New System.Windows.Forms.Button()
         Me.btnEditar = New System.Windows.Forms.Button()
         Me.btnEscolher = New System.Windows.Forms.Button()
@@ -42,11 +42,11 @@ Partial Class FormListagem
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
-        Me.DataGridView1.Location = New System.Drawing.Point(11, 98)
+        Me.DataGridView1.Location = New System.Drawing.Point(11, 104)
         Me.DataGridView1.MultiSelect = False
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Size = New System.Drawing.Size(758, 411)
+        Me.DataGridView1.Size = New System.Drawing.Size(758, 405)
         Me.DataGridView1.TabIndex = 2
         '
         'Panel1
@@ -61,7 +61,7 @@ Partial Class FormListagem
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(781, 61)
+        Me.Panel1.Size = New System.Drawing.Size(781, 67)
         Me.Panel1.TabIndex = 3
         '
         'btnAdicionar
@@ -128,7 +128,7 @@ Partial Class FormListagem
         'LabelPesquisa
         '
         Me.LabelPesquisa.AutoSize = True
-        Me.LabelPesquisa.Location = New System.Drawing.Point(11, 72)
+        Me.LabelPesquisa.Location = New System.Drawing.Point(11, 78)
         Me.LabelPesquisa.Name = "LabelPesquisa"
         Me.LabelPesquisa.Size = New System.Drawing.Size(52, 13)
         Me.LabelPesquisa.TabIndex = 0
@@ -136,7 +136,7 @@ Partial Class FormListagem
         '
         'TextBoxPesquisa
         '
-        Me.TextBoxPesquisa.Location = New System.Drawing.Point(72, 69)
+        Me.TextBoxPesquisa.Location = New System.Drawing.Point(72, 75)
         Me.TextBoxPesquisa.Name = "TextBoxPesquisa"
         Me.TextBoxPesquisa.Size = New System.Drawing.Size(300, 20)
         Me.TextBoxPesquisa.TabIndex = 1
@@ -159,7 +159,7 @@ Partial Class FormListagem
 
     End Sub
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents btnAdicionar As System.Windows.Forms.Button
     Friend WithEvents btnEditar As System.Windows.Forms.Button
     Friend WithEvents btnEscolher As System.Windows.Forms.Button
