@@ -26,6 +26,8 @@ Public Class FormBtSelecionar
     Private Sub FormBanhoTosaSeleciona_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ClRot As New ClasseRotinasDiversas
         ClRot.CarregaCombo(TosadorComboBox, "SELECT tosador,Codigo_tosador FROM tosadores WHERE id_assinante = " & Id_do_Assinante & " ORDER BY Tosador")
+        ' TosadorCod(i) is the Codigo_Tosador of the combo's item i.
+        TosadorCod = (From r As DataRow In CType(TosadorComboBox.DataSource, DataTable).Rows Select CStr(r("Value"))).ToArray()
         If TosadorComboBox.Text.Length = 0 Then
             TosadorCheckBox.Checked = False
         End If

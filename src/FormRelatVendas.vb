@@ -43,7 +43,7 @@ Public Class FormRelatVendas
             sqlstring = "SELECT DATE_FORMAT(relat_vendas.Data, '%d/%m/%Y') AS 'Data',relat_vendas.Unidades,petshop.Produto AS 'Produto' "
             sqlstring = sqlstring & "FROM relat_vendas "
             sqlstring = sqlstring & "INNER JOIN petshop ON (relat_vendas.Codigo_Item = petshop.Codigo_Item) "
-            sqlstring = sqlstring & "WHERE relat_vendas.id_assinante =" & Id_do_Assinante & " "
+            sqlstring = sqlstring & "WHERE relat_vendas.id_assinante =" & Id_do_Assinante & " AND IFNULL(relat_vendas.Codigo_Proprietario, 0) = 0 "
             sqlstring = sqlstring & "AND YEAR(relat_vendas.Data) = " & intAno.ToString & " AND MONTH(relat_vendas.Data) = " & intMes.ToString & " "
             sqlstring = sqlstring & "ORDER BY relat_vendas.Data,petshop.Produto"
 
@@ -56,8 +56,9 @@ Public Class FormRelatVendas
 
         Else
             ' Valor is the product's current Preco_Venda times the units summed for the month, so
-            ' 3 units at 10.00 give 30.00 whatever price applied on the sale date.
-            sqlstring = "SELECT petshop.Produto, SUM(relat_vendas.Unidades) AS 'Total', (petshop.Preco_Venda *  SUM(relat_vendas.Unidades)) AS 'Valor' FROM relat_vendas INNER JOIN petshop ON relat_vendas.Codigo_Item = petshop.Codigo_Item WHERE relat_vendas.id_assinante = " & Id_do_Assinante & " AND YEAR(relat_vendas.Data) = " & intAno.ToString & " AND MONTH(relat_vendas.Data) = " & intMes.ToString
+            ' 3 units at 10,00 give 30,00 whatever price applied on the sale date. Prices are kept
+            ' with a decimal comma, which MySQL reads only as a point.
+            sqlstring = "SELECT petshop.Produto, SUM(relat_vendas.Unidades) AS 'Total', (REPLACE(petshop.Preco_Venda, ',', '.') *  SUM(relat_vendas.Unidades)) AS 'Valor' FROM relat_vendas INNER JOIN petshop ON relat_vendas.Codigo_Item = petshop.Codigo_Item WHERE relat_vendas.id_assinante = " & Id_do_Assinante & " AND YEAR(relat_vendas.Data) = " & intAno.ToString & " AND MONTH(relat_vendas.Data) = " & intMes.ToString
             ' One row per Codigo_Item, highest value first.
             sqlstring = sqlstring & " GROUP BY relat_vendas.Codigo_Item ORDER BY Valor desc"
 
@@ -66,6 +67,7 @@ Public Class FormRelatVendas
                 .Columns(0).Width = 300
                 .Columns(1).Width = 80
                 .Columns(2).Width = 90
+                .Columns(2).DefaultCellStyle.Format = "N2"
             End With
 
         End If
@@ -102,6 +104,11 @@ Public Class FormRelatVendas
 
     Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
         Me.Close()
+    End Sub
+
+    Private Sub btnManual_Click(sender As Object, e As EventArgs) Handles btnManual.Click
+        Dim ClassRotinas As ClasseRotinasDiversas = New ClasseRotinasDiversas
+        ClassRotinas.ExecutarArquivo("http://vetmanual.example/tutorial/index.html")
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
