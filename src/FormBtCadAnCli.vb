@@ -38,7 +38,10 @@ Public Class FormBtCadAnCli
         If acao = "ADICIONARNOVOPROPRIETARIO" Then
             Adicionar(False) ' ADICIONAR NOVO PROPRIETARIO E ADICIONAR ANIMAL
 
-        ElseIf acao = "ADICIONARMAIS" Or (acao = "EDITAR" And strCodigoAnimal = "0") Then
+        ElseIf acao = "ADICIONAR" Or acao = "ADICIONARMAIS" Or (acao = "EDITAR" And strCodigoAnimal = "0") Then
+            ' A new animal of the given owner: Gravar inserts it.
+            acao = "ADICIONAR"
+            strCodigoAnimal = ""
             funcoes.LimparCampos(Me)
             PreencherDadosDoProprietario()
             Mensagem("Adição de registro.")
@@ -160,7 +163,7 @@ Public Class FormBtCadAnCli
         'SELECIONA ******************************************************************
         If Not strCodigoAnimal = "" Then
 
-            strsql = "SELECT a.Codigo_Animal, a.DataDaProximaVacina1, a.DataDaProximaVacina2, a.DataDaUltimaVacina1, a.DataDaUltimaVacina2, a.DataRetorno, r.Especie, a.FotoAnimal, a.HospedagemEntrada, a.HospedagemSaida, a.Identificacao, a.NascAno, a.NascDia, a.NascMes, a.NomeAnimal, a.Obito, a.Pelagem, a.Peso, a.ProximaVacina1, a.ProximaVacina2, r.Raca, a.RelatorioBanhoTosa, a.RelatorioClinico, a.RelatorioDevacinas, a.RelatorioHospedagem, a.RetornoPara, a.Sexo, a.UltimaVacina1, a.UltimaVacina2, a.VacinaAplicadaDomicilio, c.Bairro, c.Categoria, c.cep, c.Cidade, c.ClienteBanhoTosa, c.Codigo_Proprietario, c.Convenio, c.CPF, c.Credito, c.DataAlteracao, c.DataDivida, c.Devedor, c.Email, c.EndComercial, c.Endereco, c.Estado, c.Fone, c.FormaPag, c.Lembrete, c.NomeCompleto, c.RelatFinanceiro, c.SaldoDevedor, c.Veterinario FROM animais AS a INNER JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario INNER JOIN racas AS r ON r.Codigo_Raca = a.Codigo_Raca WHERE a.id_assinante = " & Id_do_Assinante & " AND a.Codigo_Animal = " & strCodigoAnimal
+            strsql = "SELECT a.Codigo_Animal, a.DataDaProximaVacina1, a.DataDaProximaVacina2, a.DataDaUltimaVacina1, a.DataDaUltimaVacina2, a.DataRetorno, a.Especie, a.FotoAnimal, a.HospedagemEntrada, a.HospedagemSaida, a.Identificacao, a.NascAno, a.NascDia, a.NascMes, a.NomeAnimal, a.Obito, a.Pelagem, a.Peso, a.ProximaVacina1, a.ProximaVacina2, a.Raca, a.RelatorioBanhoTosa, a.RelatorioClinico, a.RelatorioDevacinas, a.RelatorioHospedagem, a.RetornoPara, a.Sexo, a.UltimaVacina1, a.UltimaVacina2, a.VacinaAplicadaDomicilio, c.Bairro, c.Categoria, c.cep, c.Cidade, c.ClienteBanhoTosa, c.Codigo_Proprietario, c.Convenio, c.CPF, c.Credito, c.DataAlteracao, c.DataDivida, c.Devedor, c.Email, c.EndComercial, c.Endereco, c.Estado, c.Fone, c.FormaPag, c.Lembrete, c.NomeCompleto, c.RelatFinanceiro, c.SaldoDevedor, c.Veterinario FROM animais AS a INNER JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario WHERE a.id_assinante = " & Id_do_Assinante & " AND a.Codigo_Animal = " & strCodigoAnimal
             BD.AtivaRdrRegistro(strsql)
 
             BD.rdrRegistro.Read()
@@ -327,7 +330,7 @@ Public Class FormBtCadAnCli
 
             BD.Fechar()
 
-            acao = "NovoAnimal"
+            acao = "ADICIONAR"
 
             funcoes.LimparCampos(Me)
             PreencherDadosDoProprietario()
@@ -350,6 +353,9 @@ Public Class FormBtCadAnCli
             If Not Permissao_Para_adicionar Then
                 Exit Sub
             End If
+            ' Gravar inserts the next animal instead of overwriting the one just saved.
+            acao = "ADICIONAR"
+            strCodigoAnimal = ""
 
             'ADICIONA NA BASE ***********************************************
             If MesmoDono And respostaDono.Length > 0 Then
@@ -370,6 +376,7 @@ Public Class FormBtCadAnCli
 
                 Dim FormClientesLocalizar As New FormClientesLocalizar
                 FormClientesLocalizar.ShowDialog()
+                strCodigoCliente = FormClientesLocalizar.strCodigoDoProprietario
 
                 If strCodigoCliente = "" Then
                     MsgBox("Selecione um proprietário")
@@ -456,7 +463,7 @@ Public Class FormBtCadAnCli
         'ALTERAR SE ACAO FOR EDITAR
 
         Dim sqlUpdate As String = "UPDATE animais SET "
-        sqlUpdate += "NomeCompleto = '" & ArquivoRotinasDiversas.SanitizaCampo(NomeCompletoTextBox.Text) & "', "
+        sqlUpdate += "NomeCompleto = '" & ArquivoRotinasDiversas.SanitizaCampo(NomeCompleto2TextBox.Text) & "', "
         sqlUpdate += "NomeAnimal = '" & ArquivoRotinasDiversas.SanitizaCampo(NomeAnimalTextBox.Text) & "', "
         sqlUpdate += "SEXO = '" & ArquivoRotinasDiversas.SanitizaCampo(SexoTextBox.Text) & "', "
         sqlUpdate += "NASCDIA = '" & ArquivoRotinasDiversas.SanitizaCampo(NascDiaTextBox.Text) & "', "
@@ -477,10 +484,10 @@ Public Class FormBtCadAnCli
         sqlUpdate += "OBITO = '" & IIf(ObitoCheckBox.Checked, "S", "N") & "' "
         sqlUpdate += " WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_Animal = " & strCodigoAnimal
 
-        Dim sqlInsert As String = "INSERT INTO animais (Codigo_Proprietario, NOMECOMPLETO, NOMEANIMAL, SEXO, NASCDIA, NASCMES, NASCANO, ESPECIE, RACA, PESO, PELAGEM, IDENTIFICACAO, RelatorioBanhoTosa,  OBITO, FotoAnimal) "
-        sqlInsert += "VALUES ("
+        Dim sqlInsert As String = "INSERT INTO animais (id_assinante, Codigo_Proprietario, NOMECOMPLETO, NOMEANIMAL, SEXO, NASCDIA, NASCMES, NASCANO, ESPECIE, RACA, PESO, PELAGEM, IDENTIFICACAO, RelatorioBanhoTosa,  OBITO, FotoAnimal) "
+        sqlInsert += "VALUES (" & Id_do_Assinante & ","
         sqlInsert += " " & strCodigoCliente & ", "
-        sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(NomeCompletoTextBox.Text) & "', "
+        sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(NomeCompleto2TextBox.Text) & "', "
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(NomeAnimalTextBox.Text) & "', "
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(SexoTextBox.Text) & "', "
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(NascDiaTextBox.Text) & "', "
@@ -542,6 +549,7 @@ Public Class FormBtCadAnCli
                     End Try
 
                     Mensagem("Registro adicionado com sucesso.")
+                    acao = "EDITAR"
 
                 ElseIf acao = "EDITAR" Then
                     Mensagem("Registro salvo com sucesso.")
@@ -740,6 +748,10 @@ Public Class FormBtCadAnCli
                 txtIdade.Text = totaldias
         End Select
 
+    End Sub
+
+    Private Sub txtIdade_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdade.KeyPress
+        If e.KeyChar = ChrW(Keys.Return) Then PreencherDiaMesAno(True)
     End Sub
 
     Private Sub cmbAnos_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAnos.SelectedIndexChanged

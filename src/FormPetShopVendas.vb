@@ -88,15 +88,15 @@ Public Class FormPetShopVendas
         Item(xIndice) = RotDiv.TamanhoFixo(ComboBoxITEM.Text.ToUpper, " ", 15, "E")
         Unidades(xIndice) = RotDiv.TamanhoFixo(TextBoxUNIDADE.Text, " ", 3, "E")
         Item(xIndice) = RotDiv.TamanhoFixo(ComboBoxITEM.Text.ToUpper, " ", 15, "E")
-        Preco(xIndice) = RotDiv.TamanhoFixo(TextBoxUNITARIO.Text, " ", 5, "E")
-        Parcial(xIndice) = RotDiv.TamanhoFixo(TextBoxPARCIAL.Text, " ", 5, "E")
+        Preco(xIndice) = RotDiv.TamanhoFixo(TextBoxUNITARIO.Text, " ", 8, "E")
+        Parcial(xIndice) = RotDiv.TamanhoFixo(TextBoxPARCIAL.Text, " ", 8, "E")
         ' SubTotal holds the running total after this line, not the line's own value.
-        SubTotal(xIndice) = RotDiv.TamanhoFixo(TextBoxTOTAL.Text, " ", 5, "E")
-        Estoque(xIndice) = RotDiv.TamanhoFixo(TextBoxESTOQUE.Text, " ", 3, "E")
+        SubTotal(xIndice) = RotDiv.TamanhoFixo(TextBoxTOTAL.Text, " ", 8, "E")
+        Estoque(xIndice) = RotDiv.TamanhoFixo(TextBoxESTOQUE.Text, " ", 5, "E")
         xCodigo_Item(xIndice) = TextBoxCodigo_Item.Text
 
         ' Fixed column layout, aligned by the Courier New font: units 1-3, item 6-20, unit price
-        ' 23-27, partial 30-34, subtotal 37-41, stock 44-46, then "  |" and the code. Vender and
+        ' 23-30, partial 33-40, subtotal 43-50, stock 53-57, then "  |" and the code. Vender and
         ' ListaDeVendas cut fields at these positions, so every field must keep its TamanhoFixo
         ' width.
         ListBox1.Items.Add(Unidades(xIndice) & "  " & Item(xIndice) & "  " & Preco(xIndice) & "  " & Parcial(xIndice) & "  " & SubTotal(xIndice) & "  " & Estoque(xIndice) & "  |" & xCodigo_Item(xIndice))
@@ -158,6 +158,7 @@ Public Class FormPetShopVendas
             Parcial2(i) = Parcial(i + 1)
             Estoque2(i) = Estoque(i + 1)
             xCodigo_Item2(i) = xCodigo_Item(i + 1)
+            Codigo(i) = Codigo(i + 1)
         Next
         ' Subtotals before the removed line stay valid; from there on they are rebuilt, e.g.
         ' partials 10, 5, 3 with subtotals 10, 15, 18 become 10, 13 after removing the 5.
@@ -210,7 +211,7 @@ Processa_Erro:
                 ' added minus its units, e.g. 10 - 3 = 7. With two lines for the same product, the
                 ' later write wins.
                 Est = Val(Estoque(i)) - U
-                Msg += vbCrLf & Mid(ListBox1.Items(i).ToString, 1, 34)
+                Msg += vbCrLf & Mid(ListBox1.Items(i).ToString, 1, 40)
                 Itens(i) = ListBox1.Items(i).ToString
                 If Codigo(i) <> Nothing Then
                     If Codigo(i).Length > 0 Then
@@ -266,9 +267,9 @@ Processa_Erro:
                     If LabelCliente.Text.Length > 0 Then
                         xCliente = LabelCliente.Text
                     End If
-                    ' Characters 30-34 are the line's partial, the amount entered in the cash
+                    ' Characters 33-40 are the line's partial, the amount entered in the cash
                     ' book.
-                    Valor_S_Mascara = Mid(ListBox1.Items(i).ToString, 30, 5).ToString.Trim
+                    Valor_S_Mascara = Mid(ListBox1.Items(i).ToString, 33, 8).ToString.Trim
 
                     INSERT = "INSERT INTO livrocaixa (id_assinante, Codigo_Proprietario, data, cliente, cidade, referente, veterinario, entrada, saida, FormaDePgto) "
                     INSERT &= " VALUES ("
@@ -287,7 +288,7 @@ Processa_Erro:
                     BancoDados.CriaComandoSQL()
                     BancoDados.AdicionaParametros("@codprop", xCodProp)
                     BancoDados.AdicionaParametros("@data", RotDiv.DataInvertida(Today.ToShortDateString, False))
-                    BancoDados.AdicionaParametros("@cliente", LabelCliente.Text)
+                    BancoDados.AdicionaParametros("@cliente", xCliente)
                     BancoDados.AdicionaParametros("@cidade", xCidade)
                     BancoDados.AdicionaParametros("@referente", ProprTemp)
                     BancoDados.AdicionaParametros("@vendedor", ComboBoxVendedor.Text)
@@ -380,10 +381,10 @@ Processa_Erro:
                 AreaDeImpressao &= vbCrLf & "Endereço: " & Endereco
             End If
         End If
-        AreaDeImpressao &= vbCrLf & vbCrLf & "UN.  ITEM             UNIT.  PARC.  SUBTOTAL"
+        AreaDeImpressao &= vbCrLf & vbCrLf & "UN.  ITEM             UNIT.     PARC.     SUBTOTAL"
         For ex = 0 To ListBox1.Items.Count - 1
-            ' Characters 1-42 run from units through subtotal, leaving out stock and item code.
-            AreaDeImpressao &= vbCrLf & Mid(ListBox1.Items(ex), 1, 42)
+            ' Characters 1-50 run from units through subtotal, leaving out stock and item code.
+            AreaDeImpressao &= vbCrLf & Mid(ListBox1.Items(ex), 1, 50)
         Next
         AreaDeImpressao &= vbCrLf & RotDiv.Replicar(63, "=")
         AreaDeImpressao &= vbCrLf & vbCrLf & "Total: R$ " & TextBoxTOTAL.Text

@@ -5,3 +5,11 @@ INSERT INTO assinantes (id_assinante, vet1, vet2, vet3, crmv1, crmv2, crmv3, end
 VALUES (2, 'Dra. Ana Demonstração', 'Dr. Bruno Exemplo', '', 'CRMV-SP 12345', 'CRMV-SP 23456', '', 'Rua das Flores, 100', 'Centro',
   'São Paulo', 3550308, 'SP', '01000-000', '(11) 3000-0000', 'Clínica Veterinária Demonstração', '123.456.789-00', '',
   'Dra. Ana Demonstração', '01/01/2026', 'Clínica de demonstração', 'Atendimento de segunda a sábado', 'N');
+
+-- Pet shop products of the demonstration clinic (no screen adds them). Prices keep the decimal comma that
+-- the sales screen reads.
+INSERT INTO petshop (id_assinante, Produto, CodigoDeBarra, Data, Preco_Compra, Preco_Venda, Estoque, Fornecedor) VALUES
+  (2, 'Ração Premium Cães 15kg', '7890000000017', '20260101', '85,00', '120,00', '20', 'Distribuidora Exemplo'),
+  (2, 'Shampoo Neutro 500ml', '7890000000024', '20260101', '18,00', '35,90', '30', 'Distribuidora Exemplo'),
+  (2, 'Coleira Antipulgas', '7890000000031', '20260101', '28,00', '49,90', '15', 'Distribuidora Exemplo'),
+  (2, 'Petisco Bifinho 65g', '7890000000048', '20260101', '4,50', '9,50', '50', 'Distribuidora Exemplo');
