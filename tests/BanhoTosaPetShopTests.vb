@@ -63,4 +63,91 @@ Public Class BanhoTosaPetShopTests
         Assert.Equal("20260316,20260330", Consultar("SELECT GROUP_CONCAT(Data ORDER BY Data) FROM bthorarios WHERE id_assinante = 2 AND Codigo_Animal = " & Rex & " AND Codigo_Tosador = " & Bia & " AND Hora = '10:00'"))
     End Sub
 
+    <Fact>
+    Public Sub CadAnCliAddsANewOwnerWithAnimalAndOpensThemAgain()
+        NovoBanco()
+        Id_do_Assinante = 2
+        Dim Lido As String = ""
+        Executar(Sub()
+                     Dim f As New FormBtCadAnCli("0", "", "ADICIONARNOVOPROPRIETARIO")
+                     f.Show()
+                     f.NomeCompleto2TextBox.Text = "JOÃO BANHO"
+                     f.ClienteBanhoTosaCheckBox.Checked = True
+                     f.NomeAnimalTextBox.Text = "TOBY"
+                     f.EspecieComboBox.Text = "CANINA"
+                     Botao(f, "btnGravar").PerformClick()
+                     f.Close()
+                 End Sub)
+        Dim Animal As String = Consultar("SELECT Codigo_Animal FROM animais WHERE id_assinante = 2 AND NomeAnimal = 'TOBY' AND NomeCompleto = 'JOÃO BANHO'").ToString
+        Dim Prop As String = Consultar("SELECT Codigo_Proprietario FROM clientes WHERE id_assinante = 2 AND NomeCompleto = 'JOÃO BANHO' AND ClienteBanhoTosa = 'S'").ToString
+        Assert.Equal(Prop, Consultar("SELECT Codigo_Proprietario FROM animais WHERE Codigo_Animal = " & Animal).ToString)
+        Executar(Sub()
+                     Dim f As New FormBtCadAnCli(Animal, Prop, "EDITAR")
+                     f.Show()
+                     Lido = f.NomeCompleto2TextBox.Text & "/" & f.NomeAnimalTextBox.Text & "/" & f.EspecieComboBox.Text & "/" & f.ClienteBanhoTosaCheckBox.Checked
+                     f.Close()
+                 End Sub)
+        Assert.Equal("JOÃO BANHO/TOBY/CANINA/True", Lido)
+    End Sub
+
+    Private Function Produto(nome As String) As String
+        Return CStr(Consultar("SELECT Codigo_Item FROM petshop WHERE id_assinante = 2 AND Produto = '" & nome & "'"))
+    End Function
+
+    <Fact>
+    Public Sub SaleLowersTheStockOfTheLinesLeftAndRecordsTheirAmounts()
+        Dim Prop, Rex, Bia As Long
+        Clinica(Prop, Rex, Bia)
+        Resposta = DialogResult.Yes
+        Executar(Sub()
+                     Dim f As New FormPetShopVendas("Maria Teste", Prop.ToString, "São Paulo", "")
+                     f.Show()
+                     ' Coleira, then Ração 120,00 and 2 Shampoo 35,90; the Coleira line is removed again.
+                     For Each Linha In {({0, 1}), ({2, 1}), ({3, 2})}
+                         f.ComboBoxITEM.SelectedIndex = Linha(0)
+                         f.TextBoxUNIDADE.Text = Linha(1).ToString
+                         f.ToolStripButtonADICIONAR.PerformClick()
+                     Next
+                     f.ListBox1.SelectedIndex = 0
+                     f.ToolStripButtonEXCLUIR.PerformClick()
+                     f.BtnVender.PerformClick()
+                     f.Close()
+                 End Sub)
+        Resposta = DialogResult.OK
+        Assert.Contains("Operação concluída.", Mensagens)
+        Assert.Equal("15", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Coleira Antipulgas")))
+        Assert.Equal("19", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Ração Premium Cães 15kg")))
+        Assert.Equal("28", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Shampoo Neutro 500ml")))
+        Assert.Equal("120,00 71,80", Consultar("SELECT GROUP_CONCAT(Entrada ORDER BY Codigo_Referente SEPARATOR ' ') FROM livrocaixa WHERE id_assinante = 2 AND Cliente = 'Maria Teste' AND Codigo_Proprietario = " & Prop))
+        Assert.Equal(Produto("Ração Premium Cães 15kg") & ":1 " & Produto("Shampoo Neutro 500ml") & ":2",
+                     Consultar("SELECT GROUP_CONCAT(Codigo_Item, ':', Unidades ORDER BY Codigo_Relat_Venda SEPARATOR ' ') FROM relat_vendas WHERE id_assinante = 2 AND Codigo_Proprietario = " & Prop))
+    End Sub
+
+    <Fact>
+    Public Sub SalesReportListsTheMonthsSalesByClientAndTotals()
+        Dim Prop, Rex, Bia As Long
+        Clinica(Prop, Rex, Bia)
+        Dim Hoje As String = Today.ToString("yyyyMMdd")
+        Inserir("INSERT INTO relat_vendas (id_assinante, Data, Codigo_Item, Unidades, Codigo_Proprietario) VALUES (2, @p0, @p1, 1, @p2)", Hoje, Produto("Ração Premium Cães 15kg"), Prop)
+        Inserir("INSERT INTO relat_vendas (id_assinante, Data, Codigo_Item, Unidades, Codigo_Proprietario) VALUES (2, @p0, @p1, 2, 0)", Hoje, Produto("Shampoo Neutro 500ml"))
+        Dim Clientes, Anonimos, Totais As String
+        Executar(Sub()
+                     Dim f As New FormRelatVendas
+                     f.Show()
+                     Dim Linhas = Function() String.Join(" | ", From r As DataGridViewRow In f.DataGridView1.Rows Where Not r.IsNewRow
+                                                                 Select String.Join(";", From c As DataGridViewCell In r.Cells Select c.FormattedValue))
+                     Clientes = Linhas()
+                     f.ToolStripComboBox1.Text = "Clientes Não Identificados"
+                     f.ToolStripButtonOK.PerformClick()
+                     Anonimos = Linhas()
+                     f.ToolStripComboBox1.Text = "Totais"
+                     f.ToolStripButtonOK.PerformClick()
+                     Totais = Linhas()
+                     f.Close()
+                 End Sub)
+        Assert.Equal(Today.ToString("dd/MM/yyyy") & ";Maria Teste;1;Ração Premium Cães 15kg", Clientes)
+        Assert.Equal(Today.ToString("dd/MM/yyyy") & ";2;Shampoo Neutro 500ml", Anonimos)
+        Assert.Equal("Ração Premium Cães 15kg;1;120,00 | Shampoo Neutro 500ml;2;71,80", Totais)
+    End Sub
+
 End Class
