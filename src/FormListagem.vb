@@ -11,6 +11,7 @@
 '''                   Nothing lists only (no Adicionar / Editar). Also a settable property.
 '''   Carregar()  reloads the grid.   Adicionar() / Editar()  open the dialog modally, then reload.
 '''   Valor(coluna)  the selected row's value ("" when none).
+'''   Parametros  further named values of the SQL (@name -> value).
 '''   Escolher = True makes it a picker: "Escolher" closes it with the selected key in CodigoEscolhido
 '''   ("" when the window is closed otherwise).
 ''' Columns whose name starts with "Data" are shown as dd/MM/yyyy.
@@ -19,6 +20,7 @@ Public Class FormListagem
 
     Public AbrirCadastro As Func(Of String, String, Form)
     Public CodigoEscolhido As String = ""
+    Public Parametros As New Dictionary(Of String, String)
     Private SQLListagem As String
     Private CampoPesquisa As String
 
@@ -63,6 +65,9 @@ Public Class FormListagem
         BD.CriaComandoSQL()
         BD.AdicionaParametros("@id_assinante", Id_do_Assinante.ToString)
         BD.AdicionaParametros("@pesquisa", "%" & TextBoxPesquisa.Text & "%")
+        For Each P In Parametros
+            BD.AdicionaParametros(P.Key, P.Value)
+        Next
         BD.CriaDataAdapter()
         BD.DataAdapterComando()
         BD.PreencherDataSet(Tabela)

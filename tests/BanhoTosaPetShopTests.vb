@@ -31,10 +31,14 @@ Public Class BanhoTosaPetShopTests
     End Sub
 
     <Fact>
-    Public Sub SelecionarHandsBackTheChosenGroomer()
+    Public Sub AgendaShowsOnlyTheDayAndGroomerChosenInSelecionar()
         Dim Prop, Rex, Bia As Long
         Clinica(Prop, Rex, Bia)
-        Dim Retorno As String = ""
+        For Each Horario In {({"20260315", Bia - 1}), ({"20260315", Bia}), ({"20260316", Bia})}
+            Inserir("INSERT INTO bthorarios (id_assinante, Data, Hora, Codigo_Tosador, Codigo_Animal, Codigo_Proprietario, Procedimento, Credito) VALUES (2, @p0, '09:00', @p1, @p2, @p3, 'Banho', '40,00')",
+                    Horario(0), Horario(1), Rex, Prop)
+        Next
+        Dim Retorno As String = "", Linhas As String = ""
         Executar(Sub()
                      Dim f As New FormBtSelecionar(Prop.ToString, "15/03/2026")
                      f.Show()
@@ -42,8 +46,16 @@ Public Class BanhoTosaPetShopTests
                      f.TosadorComboBox.SelectedIndex = 1
                      Botao(f, "btnOk").PerformClick()
                      Retorno = f.strValorRetorno
+                     Dim Agenda As New FormBtAgenda
+                     Agenda.Show()
+                     FormBtAgenda.Filtrar(Agenda, Retorno)
+                     Agenda.Carregar()
+                     Linhas = String.Join(" | ", From r As DataGridViewRow In Agenda.DataGridView1.Rows Where Not r.IsNewRow
+                                                 Select r.Cells("Data").Value & " " & r.Cells("Tosador").Value & " " & r.Cells("Animal").Value & " " & r.Cells("Proprietário").Value)
+                     Agenda.Close()
                  End Sub)
         Assert.Equal("d20260315t" & Bia, Retorno)
+        Assert.Equal("15/03/2026 Bia Rex Maria Teste", Linhas)
     End Sub
 
     <Fact>
