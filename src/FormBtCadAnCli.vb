@@ -58,7 +58,7 @@ Public Class FormBtCadAnCli
 
         'CARREGAR FOTOS NO BOX
         Dim fotosarray() As String
-        For Each foto As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\ARQUIVOS\BMP")
+        For Each foto As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\Arquivos\BMP")
             Dim intTotc As Integer = foto.Length
 
             For intCont1 As Integer = 5 To intTotc
