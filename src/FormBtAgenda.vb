@@ -10,8 +10,8 @@ Public Class FormBtAgenda
     ''' <summary>The end of the agenda's and Comissão's WHERE; Filtrar gives its parameters.</summary>
     Public Const Filtro As String = " AND h.Data >= @de AND h.Data < @ate AND (@prop = '' OR h.Codigo_Proprietario = @prop) AND (@tosador = '' OR h.Codigo_Tosador = @tosador)"
 
-    Private WithEvents btnPeriodo As New Button With {.Text = "Período", .Location = New Point(366, -2), .Size = New Size(65, 57)}
-    Private WithEvents btnAgAuto As New Button With {.Text = "Ag. automático", .Location = New Point(437, -2), .Size = New Size(65, 57)}
+    Private WithEvents btnPeriodo As New Button With {.Text = "Período"}
+    Private WithEvents btnAgAuto As New Button With {.Text = "Ag. automático"}
 
     Public Sub New()
         MyBase.New("Agenda - Banho e Tosa", "SELECT h.Codigo_Horarios AS Código, h.Data, h.Hora, t.Tosador, a.NomeAnimal AS Animal, c.NomeCompleto AS Proprietário, " &
@@ -21,6 +21,8 @@ Public Class FormBtAgenda
         AbrirCadastro = Function(id, acao) If(acao = "ADICIONAR", New FormBtCadAnCli("0", "", "ADICIONARNOVOPROPRIETARIO"), New FormBtCadAnCli(Valor(12), Valor(13), "EDITAR"))
         btnAdicionar.Text = "Novo cliente"
         btnEditar.Text = "Cliente"
+        btnPeriodo.Bounds = New Rectangle(btnSair.Right + 6, btnSair.Top, btnSair.Width, btnSair.Height)
+        btnAgAuto.Bounds = New Rectangle(btnPeriodo.Right + 6, btnSair.Top, btnSair.Width, btnSair.Height)
         Panel1.Controls.AddRange({btnPeriodo, btnAgAuto})
         Filtrar(Me, "")
         Parametros("@de") = New ClasseRotinasDiversas().DataInvertida(Today, False)

@@ -331,6 +331,7 @@ Public Class FormBtCadAnCli
             BD.Fechar()
 
             acao = "ADICIONAR"
+            strCodigoAnimal = ""
 
             funcoes.LimparCampos(Me)
             PreencherDadosDoProprietario()
@@ -473,6 +474,7 @@ Public Class FormBtCadAnCli
         sqlUpdate += "RACA = '" & ArquivoRotinasDiversas.SanitizaCampo(RacaComboBox.Text) & "', "
         sqlUpdate += "PESO = '" & ArquivoRotinasDiversas.SanitizaCampo(PesoTextBox.Text) & "', "
         sqlUpdate += "PELAGEM = '" & ArquivoRotinasDiversas.SanitizaCampo(PelagemComboBox.Text) & "', "
+        sqlUpdate += "Codigo_Raca = @Codigo_Raca, "
 
         If IdentificacaoTextBox.Text.Length = 0 Then
             IdentificacaoTextBox.Text = strCodigoAnimal
@@ -484,7 +486,7 @@ Public Class FormBtCadAnCli
         sqlUpdate += "OBITO = '" & IIf(ObitoCheckBox.Checked, "S", "N") & "' "
         sqlUpdate += " WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_Animal = " & strCodigoAnimal
 
-        Dim sqlInsert As String = "INSERT INTO animais (id_assinante, Codigo_Proprietario, NOMECOMPLETO, NOMEANIMAL, SEXO, NASCDIA, NASCMES, NASCANO, ESPECIE, RACA, PESO, PELAGEM, IDENTIFICACAO, RelatorioBanhoTosa,  OBITO, FotoAnimal) "
+        Dim sqlInsert As String = "INSERT INTO animais (id_assinante, Codigo_Proprietario, NOMECOMPLETO, NOMEANIMAL, SEXO, NASCDIA, NASCMES, NASCANO, ESPECIE, RACA, PESO, PELAGEM, IDENTIFICACAO, RelatorioBanhoTosa,  OBITO, FotoAnimal, Codigo_Raca) "
         sqlInsert += "VALUES (" & Id_do_Assinante & ","
         sqlInsert += " " & strCodigoCliente & ", "
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(NomeCompleto2TextBox.Text) & "', "
@@ -500,7 +502,7 @@ Public Class FormBtCadAnCli
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(IdentificacaoTextBox.Text) & "', "
         sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(RelatorioBanhoTosaTextBox.Text) & "', "
         sqlInsert += " '" & IIf(ObitoCheckBox.Checked, "S", "N") & "', "
-        sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(FotoAnimalComboBox.Text) & "')"
+        sqlInsert += " '" & ArquivoRotinasDiversas.SanitizaCampo(FotoAnimalComboBox.Text) & "', @Codigo_Raca)"
 
         Dim BD As New ClasseBancoDados
 
@@ -516,6 +518,7 @@ Public Class FormBtCadAnCli
             End If
 
             BD.CriaComandoSQL()
+            BD.AdicionaParametros("@Codigo_Raca", ArquivoRotinasDiversas.RetornaId_Raca(EspecieComboBox.Text, RacaComboBox.Text))
 
             resultado = BD.ExecutaSQL()
 

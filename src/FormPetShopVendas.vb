@@ -424,7 +424,7 @@ Processa_Erro:
             'ESCREVENDO O TEXTO A SER IMPRESSO
             Dim LARGURA_DE_IMPRESSÃO As Integer = LARGURA_PADRÂO - 2 * MARGEM_PADRÃO_X
             'Carregando Logotipo
-            myGraphics.DrawImage(Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\Arquivos\BMP\Logotipo.bmp"), MARGEM_PADRÃO_X, INICIO_Y)
+            myGraphics.DrawImage(Drawing.Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "BMP", "Logotipo.bmp")), MARGEM_PADRÃO_X, INICIO_Y)
             DadosConfig = RotDiv.CarregaConfig
             Texto_a_Imprimir1 = DadosConfig.NomeDaClinica
             Texto_a_Imprimir1 = RotDiv.CentraCourier(FONTE_PADRÂO_A3.SizeInPoints, LARGURA_PADRÂO, Texto_a_Imprimir1)

@@ -90,7 +90,7 @@ Public Class BanhoTosaPetShopTests
                      Botao(f, "btnGravar").PerformClick()
                      f.Close()
                  End Sub)
-        Dim Animal As String = Consultar("SELECT Codigo_Animal FROM animais WHERE id_assinante = 2 AND NomeAnimal = 'TOBY' AND NomeCompleto = 'JOÃO BANHO'").ToString
+        Dim Animal As String = Consultar("SELECT Codigo_Animal FROM animais WHERE id_assinante = 2 AND NomeAnimal = 'TOBY' AND NomeCompleto = 'JOÃO BANHO' AND Identificacao = Codigo_Animal").ToString
         Dim Prop As String = Consultar("SELECT Codigo_Proprietario FROM clientes WHERE id_assinante = 2 AND NomeCompleto = 'JOÃO BANHO' AND ClienteBanhoTosa = 'S'").ToString
         Assert.Equal(Prop, Consultar("SELECT Codigo_Proprietario FROM animais WHERE Codigo_Animal = " & Animal).ToString)
         Executar(Sub()
@@ -122,11 +122,14 @@ Public Class BanhoTosaPetShopTests
                      Next
                      f.ListBox1.SelectedIndex = 0
                      f.ToolStripButtonEXCLUIR.PerformClick()
+                     f.PrintDocument1.PrintController = New Drawing.Printing.PreviewPrintController
+                     f.PrintDocument1.Print()
                      f.BtnVender.PerformClick()
                      f.Close()
                  End Sub)
         Resposta = DialogResult.OK
         Assert.Contains("Operação concluída.", Mensagens)
+        Assert.DoesNotContain(Mensagens, Function(m) m.Contains("Exception"))
         Assert.Equal("15", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Coleira Antipulgas")))
         Assert.Equal("19", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Ração Premium Cães 15kg")))
         Assert.Equal("28", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Shampoo Neutro 500ml")))
