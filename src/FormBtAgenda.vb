@@ -10,8 +10,8 @@ Public Class FormBtAgenda
     ''' <summary>The end of the agenda's and Comissão's WHERE; Filtrar gives its parameters.</summary>
     Public Const Filtro As String = " AND h.Data >= @de AND h.Data < @ate AND (@prop = '' OR h.Codigo_Proprietario = @prop) AND (@tosador = '' OR h.Codigo_Tosador = @tosador)"
 
-    Private WithEvents btnPeriodo As New Button With {.Text = "Período"}
-    Private WithEvents btnAgAuto As New Button With {.Text = "Ag. automático"}
+    Private WithEvents btnPeriodo As New Button With {.Text = "Período", .TextAlign = ContentAlignment.BottomCenter}
+    Private WithEvents btnAgAuto As New Button With {.Text = "Ag. automático", .TextAlign = ContentAlignment.BottomCenter}
 
     Public Sub New()
         MyBase.New("Agenda - Banho e Tosa", "SELECT h.Codigo_Horarios AS Código, h.Data, h.Hora, t.Tosador, a.NomeAnimal AS Animal, c.NomeCompleto AS Proprietário, " &
