@@ -21,8 +21,8 @@ Public Class FormBtAgenda
         AbrirCadastro = Function(id, acao) If(acao = "ADICIONAR", New FormBtCadAnCli("0", "", "ADICIONARNOVOPROPRIETARIO"), New FormBtCadAnCli(Valor(12), Valor(13), "EDITAR"))
         btnAdicionar.Text = "Novo cliente"
         btnEditar.Text = "Cliente"
-        btnPeriodo.Bounds = New Rectangle(btnSair.Right + 6, btnSair.Top, btnSair.Width, btnSair.Height)
-        btnAgAuto.Bounds = New Rectangle(btnPeriodo.Right + 6, btnSair.Top, btnSair.Width, btnSair.Height)
+        btnPeriodo.Size = btnSair.Size
+        btnAgAuto.Size = btnSair.Size
         Panel1.Controls.AddRange({btnPeriodo, btnAgAuto})
         Filtrar(Me, "")
         Parametros("@de") = New ClasseRotinasDiversas().DataInvertida(Today, False)
