@@ -156,10 +156,17 @@ Partial Public Class frmPrincipal
     Private Const SQLAgendaBT As String = "SELECT h.Codigo_Horarios AS Código, t.Tosador, h.Data, h.Hora, c.NomeCompleto AS Proprietário, a.NomeAnimal AS Animal, " &
         "h.Procedimento, h.Credito AS Crédito, h.Pago, h.Transporte, h.Status FROM bthorarios AS h LEFT JOIN tosadores AS t ON h.Codigo_Tosador = t.Codigo_Tosador " &
         "LEFT JOIN animais AS a ON h.Codigo_Animal = a.Codigo_Animal LEFT JOIN clientes AS c ON h.Codigo_Proprietario = c.Codigo_Proprietario " &
-        "WHERE h.id_assinante = @id_assinante ORDER BY "
+        "WHERE h.id_assinante = @id_assinante" & FormBtAgenda.Filtro & " ORDER BY "
 
+    ''' <summary>The appointments of the period and groomer chosen with FormBtSelecionar, by groomer.</summary>
     Private Sub Comissao_Click(sender As Object, e As EventArgs) Handles btnBTComissao.Click, ComissãoToolStripMenuItem.Click
-        Listar("BANHOTOSA", "Comissão", SQLAgendaBT & "t.Tosador, h.Data, h.Hora", "t.Tosador")
+        Abrir("BANHOTOSA", Function()
+                               Dim Selecionar As New FormBtSelecionar("", Today.ToShortDateString)
+                               Selecionar.ShowDialog()
+                               Dim Comissao As New FormListagem("Comissão", SQLAgendaBT & "t.Tosador, h.Data, h.Hora", "t.Tosador", Nothing)
+                               FormBtAgenda.Filtrar(Comissao, Selecionar.strValorRetorno)
+                               Return Comissao
+                           End Function)
     End Sub
 
     Private Sub Precos_Click(sender As Object, e As EventArgs) Handles btnBTPrecos.Click, PreçosToolStripMenuItem.Click
@@ -169,7 +176,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub AgendaBT_Click(sender As Object, e As EventArgs) Handles Agenda.Click, AgendaToolStripMenuItem1.Click
-        Listar("BANHOTOSA", "Agenda de Banho e Tosa", SQLAgendaBT & "h.Data, h.Hora", "c.NomeCompleto")
+        Abrir("BANHOTOSA", Function() New FormBtAgenda)
     End Sub
 
     '------------------------------------------------------------ Pet Shop

@@ -42,3 +42,11 @@ VALUES
    '25 mg/kg', '', 'Oral', 'Dor e febre', '', 'Genérico', 'Humana'),
   (2, 'Dermatológico', 'Pomada cicatrizante', 'Sulfadiazina de prata', '0', '', 'pomada', '0', '', '0', '', 'duas vezes ao dia.',
    '', 'Aplique uma fina camada sobre a lesão ', 'Tópico', 'Feridas e queimaduras', '', 'Genérico', 'Vet');
+
+-- Pet shop products of the demonstration clinic (no screen adds them). Prices keep the decimal comma that
+-- the sales screen reads.
+INSERT INTO petshop (id_assinante, Produto, CodigoDeBarra, Data, Preco_Compra, Preco_Venda, Estoque, Fornecedor) VALUES
+  (2, 'Ração Premium Cães 15kg', '7890000000017', '20260101', '85,00', '120,00', '20', 'Distribuidora Exemplo'),
+  (2, 'Shampoo Neutro 500ml', '7890000000024', '20260101', '18,00', '35,90', '30', 'Distribuidora Exemplo'),
+  (2, 'Coleira Antipulgas', '7890000000031', '20260101', '28,00', '49,90', '15', 'Distribuidora Exemplo'),
+  (2, 'Petisco Bifinho 65g', '7890000000048', '20260101', '4,50', '9,50', '50', 'Distribuidora Exemplo');
