@@ -47,7 +47,7 @@ Public Module Ambiente
         Dim Erro As Exception = Nothing
         Mensagens.Clear()
         Dim t As New Thread(Sub()
-                                Dim Relogio As New System.Windows.Forms.Timer With {.Interval = 100}
+                                Dim Relogio As New System.Windows.Forms.Timer With {.Interval = 20}
                                 AddHandler Relogio.Tick, Sub() ResponderCaixas()
                                 Relogio.Start()
                                 Try
