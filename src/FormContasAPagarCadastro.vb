@@ -153,7 +153,7 @@ Public Class FormContasAPagarCadastro
         Close()
     End Sub
 
-    Private Sub ValorCompraTextBox_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ValorCompraTextBox_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ValorCompraTextBox.KeyPress
         Dim rotinas As New ClasseRotinasDiversas
         e.KeyChar = Chr(rotinas.NumeroEVirgula(e))
     End Sub

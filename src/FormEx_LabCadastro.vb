@@ -102,7 +102,7 @@ Public Class FormEx_LabCadastro
         Me.Close()
     End Sub
 
-    Private Sub TipoComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TipoComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TipoComboBox.SelectedIndexChanged
         NomeComboBox.Items.Clear()
 
         Select Case TipoComboBox.SelectedIndex

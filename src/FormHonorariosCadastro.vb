@@ -131,7 +131,7 @@ Public Class FormHonorariosCadastro
         End If
     End Sub
 
-    Private Sub ValorTextBox_Leave(sender As Object, e As EventArgs)
+    Private Sub ValorTextBox_Leave(sender As Object, e As EventArgs) Handles ValorTextBox.Leave
 
         Try
             ' "###.00" keeps two decimals with no forced leading zero, so 0.5 shows as ".50" and
@@ -143,7 +143,7 @@ Public Class FormHonorariosCadastro
     End Sub
 
 
-    Private Sub CategoriaComboBox_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub CategoriaComboBox_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CategoriaComboBox.KeyPress
         Dim Rotinas As ClasseRotinasDiversas
         Rotinas = New ClasseRotinasDiversas
 
