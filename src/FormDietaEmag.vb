@@ -57,7 +57,7 @@ Public Class FormDietaEmag
             PesoTrab2 = Peso
             ' Each run overwrites the previous report. The folder must already exist, or the
             ' constructor throws.
-            Dim Arqdieta As New StreamWriter(My.Application.Info.DirectoryPath & "\Arquivos\Impressos\DietaEmagrecimento.rtf", False, System.Text.Encoding.Default)
+            Dim Arqdieta As New StreamWriter(My.Application.Info.DirectoryPath & "\Arquivos\Impressos\DietaEmagrecimento.rtf", False, System.Text.Encoding.GetEncoding(1252))
             ' The default font f0 is Courier New, a monospaced font, so the space padding below
             ' lines up the two columns.
             Arqdieta.WriteLine("{\rtf1\ansi\ansicpg1252\deff0\deflang1046{\fonttbl{\f0\fmodern\fprq1\fcharset0 Courier New;}{\f1\fswiss\fcharset0 Arial;}}")
@@ -148,7 +148,7 @@ Public Class FormDietaEmag
             Next Semana
             Arqdieta.WriteLine("}")
             Arqdieta.Close()
-            rotina.ExecutarArquivo(My.Application.Info.DirectoryPath & "\Arquivos\Impressos\DietaEmagrecimento.RTF")
+            rotina.ExecutarArquivo(My.Application.Info.DirectoryPath & "\Arquivos\Impressos\DietaEmagrecimento.rtf")
         Catch ex As Exception
             MsgBox(ex.ToString())
         End Try
@@ -160,7 +160,7 @@ Public Class FormDietaEmag
         Close()
     End Sub
 
-    Private Sub PesoAtualTextBox_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub PesoAtualTextBox_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PesoAtualTextBox.KeyPress
         e.KeyChar = Chr(rotina.NumeroEVirgula(e))
     End Sub
 

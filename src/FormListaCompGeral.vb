@@ -43,7 +43,7 @@ Public Class FormListaCompGeral
         sSQL &= "FROM clientes AS c "
         sSQL &= "INNER JOIN animais AS a  ON (c.Codigo_Proprietario = a.Codigo_Proprietario) "
         sSQL &= "WHERE  c.id_assinante = " & Id_do_Assinante.ToString & " AND (a.DataRetorno BETWEEN '" & Rotinas.SanitizaCampo(Rotinas.DataInvertida(CDate(DataToolStripTextBox.Text), False)) & "'  AND '" & Rotinas.SanitizaCampo(Rotinas.DataInvertida(CDate(Data1ToolStripTextBox.Text), False)) & "') "
-        sSQL &= "GROUP BY Data ORDER BY Data"
+        sSQL &= "ORDER BY Data"
 
 
         Dim ctl_conClientes As New ClasseBancoDados
@@ -75,7 +75,7 @@ Public Class FormListaCompGeral
 
         End Try
 
-        For L = 0 To (DataGridView1.RowCount - 1)
+        For L = 0 To (DataGridView1.RowCount - 2)
             Try
                 ' The value is written through CurrentCell, so each row is selected before its
                 ' date is converted.

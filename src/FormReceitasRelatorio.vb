@@ -54,7 +54,7 @@ Public Class FormReceitasRelatorio
             consulta = "SELECT DATE_FORMAT(relat_receitas.data, '%d/%m/%Y') AS 'Data'," &
                                 "medicamentos.NOME AS 'Medicamento' " &
                                 "FROM relat_receitas INNER JOIN medicamentos ON (relat_receitas.Codigo_Medicamento = medicamentos.Codigo_Medicamento) " &
-                                "WHERE relat_receitas.id_assinante = " & Id_do_Assinante & " AND (relat_receitas.data  BETWEEN '" & ConsultaDe & "' AND '" & ConsultaAte & "') " &
+                                "WHERE relat_receitas.id_assinante = " & Id_do_Assinante & " AND relat_receitas.Codigo_Animal = 0 AND (relat_receitas.data  BETWEEN '" & ConsultaDe & "' AND '" & ConsultaAte & "') " &
                                 "ORDER BY relat_receitas.data,medicamentos.NOME"
             ' If the query throws, DataSource is not replaced and the grid keeps the previous
             ' result.

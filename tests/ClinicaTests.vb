@@ -1,0 +1,147 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Clinic tools: doses, diet, anamnesis aid, applied vaccines, general appointments, exam names,
+''' prescriptions and their report, each driven through the program's own forms.
+''' </summary>
+Public Class ClinicaTests
+
+    ''' <summary>Runs a parameterized INSERT on the test database and returns the new row's id.</summary>
+    Private Function Inserir(sql As String, ParamArray valores() As Object) As Long
+        Using c As New MySqlConnection(Conexao)
+            c.Open()
+            Dim cmd As New MySqlCommand(sql, c)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cmd.ExecuteNonQuery()
+            Return cmd.LastInsertedId
+        End Using
+    End Function
+
+    ''' <summary>Fresh database for the demo subscriber with the owner João and his dog Rex of 7,5 kg; returns Rex's code.</summary>
+    Private Function NovoBancoComRex() As Long
+        NovoBanco()
+        Id_do_Assinante = 2
+        Dim Dono = Inserir("INSERT INTO clientes (id_assinante, NomeCompleto, Endereco, Cidade, Estado) VALUES (2, @p0, @p1, @p2, 'SP')",
+                           "João da Silva", "Rua A, 10", "São Paulo")
+        Dim Raca = Inserir("INSERT INTO racas (id_assinante, Especie, Raca) VALUES (2, 'CANINA', @p0)", "Poodle")
+        Return Inserir("INSERT INTO animais (id_assinante, Codigo_Proprietario, Codigo_Raca, NomeAnimal, Especie, Sexo, Peso) VALUES (2, @p0, @p1, 'Rex', 'CANINA', 'M', @p2)",
+                       Dono, Raca, "7,5")
+    End Function
+
+    <Fact>
+    Public Sub DoseForKnownWeightAndStrength()
+        Dim Resultado As String = ""
+        Executar(Sub()
+                     Dim f As New FormCalcDose
+                     f.Show()
+                     f.PESOTextBox.Text = "7,5"
+                     f.DOSETextBox.Text = "20"
+                     f.CONCENTRACAOTextBox.Text = "50"
+                     Resultado = f.RESULTADOLabel.Text
+                     f.Close()
+                 End Sub)
+        Assert.Equal("3,0 ml", Resultado)
+    End Sub
+
+    <Fact>
+    Public Sub DietForKnownWeightIsWrittenToTheReport()
+        Dim Pasta = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Arquivos", "Impressos")
+        IO.Directory.CreateDirectory(Pasta)
+        Dim Arquivo = IO.Path.Combine(Pasta, "DietaEmagrecimento.rtf")
+        IO.File.Delete(Arquivo)
+        Executar(Sub()
+                     Dim f As New FormDietaEmag
+                     f.Show()
+                     f.PesoAtualTextBox.Text = "10"
+                     f.PesoIdealTextBox.Text = "9"
+                     f.BtnOk.PerformClick()
+                 End Sub)
+        Dim Texto = IO.File.ReadAllText(Arquivo, Text.Encoding.GetEncoding(1252))
+        ' 110 x 10^0.75 = 618.6 kcal a day; the defaults give 327 kcal/100 g, so 189.17 g a day.
+        Assert.Contains("DIETA DE EMAGRECIMENTO EM CÃES", Texto)
+        Assert.Contains("Calorias:      327 Kcal/100g", Texto)
+        Assert.Contains("Peso:                   10,00 kg", Texto)
+        Assert.Contains("Qde. Ração para Manut.: 189.17 g/dia", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub AnamnesisTextReachesTheCaller()
+        Dim Texto As String = Nothing
+        Executar(Sub()
+                     Dim f As New FormAuxAnamnese
+                     f.Show()
+                     f.QueixaTextBox.Text = "vômitos"
+                     f.ApetiteCheckBox.Checked = True
+                     f.ApetiteTextBox.Text = "reduzido"
+                     f.DiagnosticoTextBox.Text = "gastrite"
+                     f.btnOk.PerformClick()
+                     Texto = f.strRetorno
+                 End Sub)
+        Assert.Equal(Today.ToShortDateString & ": vômitos" & vbCrLf & "Apetite:reduzido" & vbCrLf & "Diagnóstico Provável: gastrite" &
+                     vbCrLf & "Tratamento: " & vbCrLf & "Receitado: ", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ExamTypeListsItsExamNames()
+        Dim Nomes As New List(Of String)
+        Executar(Sub()
+                     Dim f As New FormEx_LabCadastro("", "ADICIONAR")
+                     f.Show()
+                     f.TipoComboBox.SelectedIndex = 1
+                     Nomes.AddRange(f.NomeComboBox.Items.Cast(Of String))
+                     f.Close()
+                 End Sub)
+        Assert.Equal(7, Nomes.Count)
+        Assert.Equal("Leucócitos (mil/ml)", Nomes(0))
+    End Sub
+
+    <Fact>
+    Public Sub AppliedVaccineIsAddedAndEditedForTheAnimal()
+        Dim Rex = NovoBancoComRex()
+        Dim Dono As String = ""
+        Executar(Sub()
+                     Dim f As New FormVacAplic("", Rex.ToString, "ADICIONAR", "V10")
+                     f.Show()
+                     Dono = f.TextBoxNomeCompleto.Text
+                     f.ButtonOk.PerformClick()
+                 End Sub)
+        Assert.Equal("João da Silva", Dono)
+        Dim Codigo = Consultar("SELECT Codigo_VacinaAplicada FROM vacinasaplicadas WHERE Codigo_Animal = " & Rex & " AND VacinaAplicada = 'V10'")
+        Assert.Equal(DateTime.Today.ToString("yyyyMMdd"), Consultar("SELECT Data FROM vacinasaplicadas WHERE Codigo_VacinaAplicada = " & Codigo))
+
+        Executar(Sub()
+                     Dim f As New FormVacAplic(Codigo.ToString, "", "EDITAR", "")
+                     f.Show()
+                     f.TextBoxData.Text = "05/01/2026"
+                     f.TextBoxVacinaAplicada.Text = "Antirrábica"
+                     f.ButtonOk.PerformClick()
+                 End Sub)
+        Assert.Equal("20260105", Consultar("SELECT Data FROM vacinasaplicadas WHERE Codigo_VacinaAplicada = " & Codigo))
+        Assert.Equal("Antirrábica", Consultar("SELECT VacinaAplicada FROM vacinasaplicadas WHERE Codigo_VacinaAplicada = " & Codigo))
+    End Sub
+
+    <Fact>
+    Public Sub GeneralAppointmentsListEveryReturnOfTheSameDay()
+        Dim Rex = NovoBancoComRex()
+        Dim Dia = DateTime.Today.AddDays(2).ToString("yyyyMMdd")
+        Consultar("UPDATE animais SET DataRetorno = '" & Dia & "', RetornoPara = 'Revisão' WHERE Codigo_Animal = " & Rex)
+        Inserir("INSERT INTO animais (id_assinante, Codigo_Proprietario, NomeAnimal, DataRetorno, RetornoPara) SELECT 2, Codigo_Proprietario, 'Mimi', @p0, 'Curativo' FROM animais WHERE Codigo_Animal = @p1", Dia, Rex)
+        Inserir("INSERT INTO agendadecompromissos (id_assinante, Data, Compromissos) VALUES (2, @p0, 'Reunião')", Dia)
+        Dim Linhas As New List(Of String)
+        Executar(Sub()
+                     Dim f As New FormListaCompGeral
+                     f.Show()
+                     For Each r As DataGridViewRow In f.DataGridView1.Rows
+                         If Not r.IsNewRow Then Linhas.Add(r.Cells(0).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value)
+                     Next
+                     f.Close()
+                 End Sub)
+        Dim Data = DateTime.Today.AddDays(2).ToString("dd/MM/yyyy")
+        Assert.Equal(3, Linhas.Count)
+        Assert.Contains(Data & " Rex Revisão", Linhas)
+        Assert.Contains(Data & " Mimi Curativo", Linhas)
+    End Sub
+
+End Class
