@@ -385,8 +385,8 @@ Public Class FormRecRapida
             xNomeM = CStr(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento"))
 
             xResult32 = IIf(xResult32.Length > 0, _
-                            xResult32 & vbCrLf & EscreveReceita(CInt(xNomeM), CDbl(Peso), N_Itens), _
-                            EscreveReceita(CInt(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento")), CDbl(Peso), N_Itens))
+                            xResult32 & vbCrLf & EscreveReceita(CInt(xNomeM), Val(Replace(Peso, ",", ".")), N_Itens), _
+                            EscreveReceita(CInt(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento")), Val(Replace(Peso, ",", ".")), N_Itens))
 
 
             xComandoSQL1 = "INSERT INTO relat_receitas (Codigo_Medicamento,id_assinante,Codigo_Animal,Data) "

@@ -144,4 +144,99 @@ Public Class ClinicaTests
         Assert.Contains(Data & " Mimi Curativo", Linhas)
     End Sub
 
+    ''' <summary>Amoxicilina 250 mg: 20 mg/kg a tablet of 250 mg every 12 hours; returns its code.</summary>
+    Private Function InserirAmoxicilina() As Long
+        Return Inserir("INSERT INTO medicamentos (id_assinante, NOME, PRINCATIVO, DOSEVALOR, DOSEEM, APRESENTAC, UNIDADE_CONTEM, UNIDADE_EM, ADMINISTRAR_CADA, MEDIDA_TEMPO, PERIODO, USO, LINHA) " &
+                       "VALUES (2, @p0, 'Amoxicilina', '20', 'MG/KG', 'comprimido', '250', 'MG', '12', 'horas', @p1, 'Oral', 'Vet')", "Amoxicilina 250 mg", "durante 7 dias.")
+    End Function
+
+    ''' <summary>Quick prescription of Amoxicilina for the animal, with the weight typed as Peso ("" keeps the animal's); returns animal|owner|text shown.</summary>
+    Private Function ReceitaRapidaDeAmoxicilina(Animal As String, Peso As String) As String
+        Dim Texto As String = ""
+        Executar(Sub()
+                     Dim f As New FormRecRapida(Animal)
+                     f.Show()
+                     If Peso <> "" Then f.PesoTextBox.Text = Peso
+                     f.TextSelecMed.Text = "amoxi"
+                     f.btnSeleciona.PerformClick()
+                     f.ListTodos.SelectedIndex = 0
+                     f.BtnAdicionarUm.PerformClick()
+                     f.btnOkFinalizar.PerformClick()
+                     Dim Receita = Application.OpenForms.OfType(Of FormreceitasCadastro).Single()
+                     Texto = Receita.TextBoxANIMAL.Text & "|" & Receita.TextBoxPROPRIETARIO.Text & "|" & Receita.TextBoxReceita.Text
+                     Receita.Close()
+                 End Sub)
+        Return Texto
+    End Function
+
+    <Fact>
+    Public Sub QuickPrescriptionGivesTheDoseForTheAnimalsWeightAndIsRecorded()
+        Dim Rex = NovoBancoComRex()
+        Dim Amoxicilina = InserirAmoxicilina()
+        Dim Texto = ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
+        ' 20 mg/kg x 7,5 kg / 250 mg = 0,6 of a tablet.
+        Assert.Equal("Rex|João da Silva|Uso Oral" & vbCrLf & "--------" & vbCrLf & "(Vet) Amoxicilina 250 mg --------------" & vbCrLf &
+                     "Dê 0,6 comprimidos cada 12 horas durante 7 dias." & vbCrLf, Texto)
+        Assert.Equal(Texto.Split("|"c)(2), Consultar("SELECT Receita FROM receitas WHERE Nome = 'Geral' AND id_assinante = 2"))
+        Assert.Equal(DateTime.Today.ToString("yyyyMMdd"), Consultar("SELECT Data FROM relat_receitas WHERE id_assinante = 2 AND Codigo_Animal = " & Rex & " AND Codigo_Medicamento = " & Amoxicilina))
+    End Sub
+
+    <Fact>
+    Public Sub QuickPrescriptionReadsAWeightTypedWithADot()
+        NovoBanco()
+        Id_do_Assinante = 2
+        InserirAmoxicilina()
+        Dim Texto = ReceitaRapidaDeAmoxicilina("0", "7.5")
+        Assert.Contains("Dê 0,6 comprimidos", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub PrescriptionSavedUnderANameIsListedAndTheIssuedOneIsInTheReport()
+        Dim Rex = NovoBancoComRex()
+        InserirAmoxicilina()
+        ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
+        Dim Geral = Consultar("SELECT Codigo_Receita FROM receitas WHERE Nome = 'Geral'").ToString
+        Dim Listadas As New List(Of String)
+        Dim Relatorio As New List(Of String)
+        Executar(Sub()
+                     Dim f As New FormreceitasCadastro(Geral, Rex.ToString, "EDITAR")
+                     f.Show()
+                     f.NomeReceitaTextBox.Text = "Rex otite"
+                     CType(f.Controls.Find("btnSair", True)(0), Button).PerformClick()
+                     Dim Lista As New FormReceitaListagem(Rex.ToString)
+                     Lista.Show()
+                     For Each r As DataGridViewRow In Lista.DataGridView1.Rows
+                         If Not r.IsNewRow Then Listadas.Add(r.Cells(1).Value.ToString)
+                     Next
+                     Lista.Close()
+
+                     Dim Rel As New FormReceitasRelatorio
+                     Rel.Show()
+                     For Each r As DataGridViewRow In Rel.DataGridView1.Rows
+                         If Not r.IsNewRow Then Relatorio.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString)))
+                     Next
+                     Rel.Close()
+                 End Sub)
+        Assert.Contains("Rex otite", Listadas)
+        Assert.Equal({DateTime.Today.ToString("dd/MM/yyyy") & "|João da Silva|Rex|Amoxicilina 250 mg"}, Relatorio)
+    End Sub
+
+    <Fact>
+    Public Sub UnidentifiedReportListsOnlyPrescriptionsWithNoAnimal()
+        Dim Rex = NovoBancoComRex()
+        Dim Amoxicilina = InserirAmoxicilina()
+        Dim Hoje = DateTime.Today.ToString("yyyyMMdd")
+        Inserir("INSERT INTO relat_receitas (Codigo_Medicamento, id_assinante, Codigo_Animal, Data) VALUES (@p0, 2, @p1, @p2), (@p0, 2, 0, @p2)", Amoxicilina, Rex, Hoje)
+        Dim Linhas As Integer
+        Executar(Sub()
+                     Dim Rel As New FormReceitasRelatorio
+                     Rel.Show()
+                     Rel.ToolStripComboBox1.Text = "Clientes Não Identificados"
+                     Rel.ToolStripButtonOK.PerformClick()
+                     Linhas = Rel.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                     Rel.Close()
+                 End Sub)
+        Assert.Equal(1, Linhas)
+    End Sub
+
 End Class
