@@ -399,7 +399,7 @@ Public Class FormreceitasCadastro
         RecRapida()
     End Sub
 
-    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click, SairToolStripMenuItem.Click
         Sair()
     End Sub
 
