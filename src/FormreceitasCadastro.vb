@@ -21,7 +21,7 @@ Public Class FormreceitasCadastro
 
         'carrega a foto do logotipo da empresa
         Try
-            PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Arquivos\BMP\Logotipo.bmp")
+            PictureBox1.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "BMP", "Logotipo.bmp"))
         Catch ex As Exception
         End Try
 
@@ -211,7 +211,7 @@ Public Class FormreceitasCadastro
         Dim printTextWidth As Integer = PaperWidth - (2 * Margin)
 
         'envia a imagem
-        newGraphic.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Arquivos\BMP\Logotipo.bmp"), Margin, CurrentTextHeigth)
+        newGraphic.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "BMP", "Logotipo.bmp")), Margin, CurrentTextHeigth)
 
         Dim xImpress As String
         Dim x As New ClasseRotinasDiversas
