@@ -144,10 +144,9 @@ Public Class ClinicaTests
         Assert.Contains(Data & " Mimi Curativo", Linhas)
     End Sub
 
-    ''' <summary>Amoxicilina 250 mg: 20 mg/kg a tablet of 250 mg every 12 hours; returns its code.</summary>
-    Private Function InserirAmoxicilina() As Long
-        Return Inserir("INSERT INTO medicamentos (id_assinante, NOME, PRINCATIVO, DOSEVALOR, DOSEEM, APRESENTAC, UNIDADE_CONTEM, UNIDADE_EM, ADMINISTRAR_CADA, MEDIDA_TEMPO, PERIODO, USO, LINHA) " &
-                       "VALUES (2, @p0, 'Amoxicilina', '20', 'MG/KG', 'comprimido', '250', 'MG', '12', 'horas', @p1, 'Oral', 'Vet')", "Amoxicilina 250 mg", "durante 7 dias.")
+    ''' <summary>The shipped Amoxicilina 250 mg (20 mg/kg, a 250 mg tablet every 12 hours); returns its code.</summary>
+    Private Function Amoxicilina() As Long
+        Return CLng(Consultar("SELECT Codigo_Medicamento FROM medicamentos WHERE id_assinante = 2 AND NOME = 'Amoxicilina 250 mg'"))
     End Function
 
     ''' <summary>Quick prescription of Amoxicilina for the animal, with the weight typed as Peso ("" keeps the animal's); returns animal|owner|text shown.</summary>
@@ -172,7 +171,7 @@ Public Class ClinicaTests
     <Fact>
     Public Sub QuickPrescriptionGivesTheDoseForTheAnimalsWeightAndIsRecorded()
         Dim Rex = NovoBancoComRex()
-        Dim Amoxicilina = InserirAmoxicilina()
+        Dim Amoxicilina = Me.Amoxicilina()
         Dim Texto = ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
         ' 20 mg/kg x 7,5 kg / 250 mg = 0,6 of a tablet.
         Assert.Equal("Rex|João da Silva|Uso Oral" & vbCrLf & "--------" & vbCrLf & "(Vet) Amoxicilina 250 mg --------------" & vbCrLf &
@@ -185,7 +184,6 @@ Public Class ClinicaTests
     Public Sub QuickPrescriptionReadsAWeightTypedWithADot()
         NovoBanco()
         Id_do_Assinante = 2
-        InserirAmoxicilina()
         Dim Texto = ReceitaRapidaDeAmoxicilina("0", "7.5")
         Assert.Contains("Dê 0,6 comprimidos", Texto)
     End Sub
@@ -193,7 +191,6 @@ Public Class ClinicaTests
     <Fact>
     Public Sub PrescriptionSavedUnderANameIsListedAndTheIssuedOneIsInTheReport()
         Dim Rex = NovoBancoComRex()
-        InserirAmoxicilina()
         ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
         Dim Geral = Consultar("SELECT Codigo_Receita FROM receitas WHERE Nome = 'Geral'").ToString
         Dim Listadas As New List(Of String)
@@ -224,7 +221,7 @@ Public Class ClinicaTests
     <Fact>
     Public Sub UnidentifiedReportListsOnlyPrescriptionsWithNoAnimal()
         Dim Rex = NovoBancoComRex()
-        Dim Amoxicilina = InserirAmoxicilina()
+        Dim Amoxicilina = Me.Amoxicilina()
         Dim Hoje = DateTime.Today.ToString("yyyyMMdd")
         Inserir("INSERT INTO relat_receitas (Codigo_Medicamento, id_assinante, Codigo_Animal, Data) VALUES (@p0, 2, @p1, @p2), (@p0, 2, 0, @p2)", Amoxicilina, Rex, Hoje)
         Dim Linhas As Integer
