@@ -25,6 +25,7 @@ Partial Class FormRelatorios
         Me.btnVacinas = New System.Windows.Forms.Button()
         Me.btnVacinasAVencer = New System.Windows.Forms.Button()
         Me.btnBanhoTosa = New System.Windows.Forms.Button()
+        Me.btnReceitas = New System.Windows.Forms.Button()
         Me.btnSair = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -61,14 +62,25 @@ Partial Class FormRelatorios
         Me.btnBanhoTosa.Text = "Agenda de banho e tosa"
         Me.btnBanhoTosa.UseVisualStyleBackColor = True
         '
+        'btnReceitas
+        '
+        Me.btnReceitas.Image = My.Resources.Resources.medicamentos
+        Me.btnReceitas.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnReceitas.Location = New System.Drawing.Point(12, 165)
+        Me.btnReceitas.Name = "btnReceitas"
+        Me.btnReceitas.Size = New System.Drawing.Size(260, 45)
+        Me.btnReceitas.TabIndex = 3
+        Me.btnReceitas.Text = "Receitas emitidas"
+        Me.btnReceitas.UseVisualStyleBackColor = True
+        '
         'btnSair
         '
         Me.btnSair.Image = My.Resources.Resources.Sair1
         Me.btnSair.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btnSair.Location = New System.Drawing.Point(12, 165)
+        Me.btnSair.Location = New System.Drawing.Point(12, 216)
         Me.btnSair.Name = "btnSair"
         Me.btnSair.Size = New System.Drawing.Size(260, 45)
-        Me.btnSair.TabIndex = 3
+        Me.btnSair.TabIndex = 4
         Me.btnSair.Text = "Sair"
         Me.btnSair.UseVisualStyleBackColor = True
         '
@@ -76,10 +88,11 @@ Partial Class FormRelatorios
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 222)
+        Me.ClientSize = New System.Drawing.Size(284, 273)
         Me.Controls.Add(Me.btnVacinas)
         Me.Controls.Add(Me.btnVacinasAVencer)
         Me.Controls.Add(Me.btnBanhoTosa)
+        Me.Controls.Add(Me.btnReceitas)
         Me.Controls.Add(Me.btnSair)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -91,5 +104,6 @@ Partial Class FormRelatorios
     Friend WithEvents btnVacinas As System.Windows.Forms.Button
     Friend WithEvents btnVacinasAVencer As System.Windows.Forms.Button
     Friend WithEvents btnBanhoTosa As System.Windows.Forms.Button
+    Friend WithEvents btnReceitas As System.Windows.Forms.Button
     Friend WithEvents btnSair As System.Windows.Forms.Button
 End Class

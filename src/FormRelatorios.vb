@@ -36,6 +36,10 @@ Public Class FormRelatorios
                  {"Data", "Hora", "Proprietário", "Animal", "Procedimento", "Tosador", "Pg", "Tp", "Pr", "St", "Devedor"})
     End Sub
 
+    Private Sub btnReceitas_Click(sender As Object, e As EventArgs) Handles btnReceitas.Click
+        FormReceitasRelatorio.Show()
+    End Sub
+
     Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
         Me.Close()
     End Sub

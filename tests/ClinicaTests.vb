@@ -207,12 +207,15 @@ Public Class ClinicaTests
                      Next
                      Lista.Close()
 
-                     Dim Rel As New FormReceitasRelatorio
-                     Rel.Show()
+                     Dim Relatorios As New FormRelatorios
+                     Relatorios.Show()
+                     Relatorios.btnReceitas.PerformClick()
+                     Dim Rel = Application.OpenForms.OfType(Of FormReceitasRelatorio).Single()
                      For Each r As DataGridViewRow In Rel.DataGridView1.Rows
                          If Not r.IsNewRow Then Relatorio.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString)))
                      Next
                      Rel.Close()
+                     Relatorios.Close()
                  End Sub)
         Assert.Contains("Rex otite", Listadas)
         Assert.Equal({DateTime.Today.ToString("dd/MM/yyyy") & "|João da Silva|Rex|Amoxicilina 250 mg"}, Relatorio)
