@@ -54,6 +54,7 @@ Partial Class FormEspFarm
         Me.Codigo_VacinaTextBox.Name = "Codigo_VacinaTextBox"
         Me.Codigo_VacinaTextBox.Size = New System.Drawing.Size(43, 20)
         Me.Codigo_VacinaTextBox.TabIndex = 13
+        Me.Codigo_VacinaTextBox.TabStop = False
         '
         'btnCancelar
         '

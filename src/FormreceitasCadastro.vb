@@ -520,9 +520,9 @@ Public Class FormreceitasCadastro
     Private Sub Listar()
         'chama o programa de listagem de receitas
         Dim aaa As New FormReceitaListagem(xCodigoAnimal)
-        aaa.Show()
-
         Sair()
+
+        aaa.Show()
     End Sub
 
     Private Sub ListarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListarToolStripMenuItem.Click

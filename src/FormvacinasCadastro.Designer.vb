@@ -46,6 +46,7 @@ Partial Class FormvacinasCadastro
         Me.Codigo_VacinaTextBox.Name = "Codigo_VacinaTextBox"
         Me.Codigo_VacinaTextBox.Size = New System.Drawing.Size(43, 20)
         Me.Codigo_VacinaTextBox.TabIndex = 2
+        Me.Codigo_VacinaTextBox.TabStop = False
         '
         'VacinaTextBox
         '

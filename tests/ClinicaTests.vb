@@ -189,7 +189,7 @@ Public Class ClinicaTests
     End Sub
 
     <Fact>
-    Public Sub PrescriptionSavedUnderANameIsListedAndTheIssuedOneIsInTheReport()
+    Public Sub PrescriptionRenamedIsSavedBeforeItsListingAndTheIssuedOneIsInTheReport()
         Dim Rex = NovoBancoComRex()
         ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
         Dim Geral = Consultar("SELECT Codigo_Receita FROM receitas WHERE Nome = 'Geral'").ToString
@@ -199,9 +199,8 @@ Public Class ClinicaTests
                      Dim f As New FormreceitasCadastro(Geral, Rex.ToString, "EDITAR")
                      f.Show()
                      f.NomeReceitaTextBox.Text = "Rex otite"
-                     CType(f.Controls.Find("btnSair", True)(0), Button).PerformClick()
-                     Dim Lista As New FormReceitaListagem(Rex.ToString)
-                     Lista.Show()
+                     CType(f.Controls.Find("btnListar", True)(0), Button).PerformClick()
+                     Dim Lista = Application.OpenForms.OfType(Of FormReceitaListagem).Single()
                      For Each r As DataGridViewRow In Lista.DataGridView1.Rows
                          If Not r.IsNewRow Then Listadas.Add(r.Cells(1).Value.ToString)
                      Next
@@ -237,6 +236,19 @@ Public Class ClinicaTests
                      Rel.Close()
                  End Sub)
         Assert.Equal(1, Linhas)
+    End Sub
+
+    <Fact>
+    Public Sub PharmaceuticalSpecialtyDialogOpensOnItsTextBox()
+        NovoBanco()
+        Id_do_Assinante = 2
+        Executar(Sub()
+                     Dim f As New FormEspFarm("0", "ADICIONAR")
+                     f.Show()
+                     f.ActiveControl.Text = "Antibiótico"
+                     f.btnOK.PerformClick()
+                 End Sub)
+        Assert.Equal("Antibiótico", Consultar("SELECT Descritivo FROM espfarm WHERE id_assinante = 2"))
     End Sub
 
 End Class
