@@ -315,8 +315,6 @@ Public Class FormreceitasCadastro
             xImpress = xImpress & vbCrLf & vbCrLf & y.Cidade & ", " & Today.ToLongDateString
         End If
         e.Graphics.DrawString(xImpress, fonteItens, Brushes.Black, New RectangleF(Margin, CurrentTextHeigth, printTextWidth, PaperHeigth - CurrentTextHeigth - BottomMargin), formatString)
-
-        newGraphic.Dispose()
     End Sub
 
     Private Sub ToolStripButtonReceitaRapida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceitaRápidaToolStripMenuItem.Click
