@@ -21,7 +21,7 @@ Public Class FormreceitasCadastro
 
         'carrega a foto do logotipo da empresa
         Try
-            PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Arquivos\BMP\Logotipo.bmp")
+            PictureBox1.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "BMP", "Logotipo.bmp"))
         Catch ex As Exception
         End Try
 
@@ -211,7 +211,7 @@ Public Class FormreceitasCadastro
         Dim printTextWidth As Integer = PaperWidth - (2 * Margin)
 
         'envia a imagem
-        newGraphic.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Arquivos\BMP\Logotipo.bmp"), Margin, CurrentTextHeigth)
+        newGraphic.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "BMP", "Logotipo.bmp")), Margin, CurrentTextHeigth)
 
         Dim xImpress As String
         Dim x As New ClasseRotinasDiversas
@@ -315,8 +315,6 @@ Public Class FormreceitasCadastro
             xImpress = xImpress & vbCrLf & vbCrLf & y.Cidade & ", " & Today.ToLongDateString
         End If
         e.Graphics.DrawString(xImpress, fonteItens, Brushes.Black, New RectangleF(Margin, CurrentTextHeigth, printTextWidth, PaperHeigth - CurrentTextHeigth - BottomMargin), formatString)
-
-        newGraphic.Dispose()
     End Sub
 
     Private Sub ToolStripButtonReceitaRapida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceitaRápidaToolStripMenuItem.Click
@@ -399,7 +397,7 @@ Public Class FormreceitasCadastro
         RecRapida()
     End Sub
 
-    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click, SairToolStripMenuItem.Click
         Sair()
     End Sub
 
@@ -520,9 +518,9 @@ Public Class FormreceitasCadastro
     Private Sub Listar()
         'chama o programa de listagem de receitas
         Dim aaa As New FormReceitaListagem(xCodigoAnimal)
-        aaa.Show()
-
         Sair()
+
+        aaa.Show()
     End Sub
 
     Private Sub ListarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListarToolStripMenuItem.Click
