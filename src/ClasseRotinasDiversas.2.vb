@@ -321,6 +321,7 @@ Partial Public Class ClasseRotinasDiversas
         SQL(22) = "CREATE TABLE livrocaixa (" &
           "Codigo_Referente int(10) NOT NULL AUTO_INCREMENT," &
           "id_assinante int(4) NOT NULL," &
+          "Codigo_Proprietario int(10) DEFAULT NULL," &
           "Data varchar(10) DEFAULT NULL," &
           "Cliente varchar(50) DEFAULT NULL," &
           "Cidade varchar(40) DEFAULT NULL," &
@@ -328,6 +329,7 @@ Partial Public Class ClasseRotinasDiversas
           "Veterinario varchar(25) DEFAULT NULL," &
           "Entrada varchar(12) DEFAULT NULL," &
           "Saida varchar(12) DEFAULT NULL," &
+          "Haver varchar(12) DEFAULT NULL," &
           "FormaDePgto varchar(30) DEFAULT NULL," &
           "PRIMARY KEY (Codigo_Referente,id_assinante)," &
           "UNIQUE KEY Codigo_Referente (Codigo_Referente)" &
