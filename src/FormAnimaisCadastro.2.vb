@@ -10,7 +10,7 @@ Partial Public Class FormAnimaisCadastro
     Dim strNomeProp As String
     Dim strDataPost As String
     Dim SalvoAlteracoes As String = "N"
-    Dim DiretorioFotos As String = My.Application.Info.DirectoryPath & "\arquivos\bmp\fotos"
+    Dim DiretorioFotos As String = My.Application.Info.DirectoryPath & "\Arquivos\BMP\fotos"
     Dim JaCarregadoAnexos As Boolean = False
 
     Public Sub New(ByVal id_Animal As String, ByVal id_Prop As String, ByVal xAcao As String)
@@ -31,7 +31,7 @@ Partial Public Class FormAnimaisCadastro
         TabControlanimais.SelectedIndex = 0         ' Coloca o foco na aba principal do formulário
 
         ' Carrega Lista de Imagens do Paciente: Foto do Animal
-        For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\ARQUIVOS\BMP")
+        For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\Arquivos\BMP")
             ' The search for a backslash starts 5 characters from the end and moves left. Exit For
             ' keeps only the text after the last backslash. When i reaches the length, Mid gets
             ' start 0 and throws, which the Try swallows.

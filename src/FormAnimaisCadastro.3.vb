@@ -10,43 +10,43 @@ Partial Public Class FormAnimaisCadastro
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub VencimentoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub VencimentoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles VencimentoToolStripMenuItem1.Click
         VisualizarImpresso("Aviso de Vencimento de Vacinas")
     End Sub
-    Private Sub ReciboToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ReciboToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReciboToolStripMenuItem.Click
         VisualizarImpresso("Recibo")
     End Sub
-    Private Sub NotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub NotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NotaPromissóriaToolStripMenuItem.Click
         VisualizarImpresso("Nota Promissória")
     End Sub
-    Private Sub HonoráriosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub HonoráriosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HonoráriosToolStripMenuItem.Click
         VisualizarImpresso("Aviso de Honorários")
     End Sub
-    Private Sub CartaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CartaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CartaToolStripMenuItem.Click
         VisualizarImpresso("Carta de Cobrança")
     End Sub
-    Private Sub ComNotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ComNotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ComNotaPromissóriaToolStripMenuItem.Click
         VisualizarImpresso("Cobrança com Nota")
     End Sub
-    Private Sub SemNotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SemNotaPromissóriaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SemNotaPromissóriaToolStripMenuItem.Click
         VisualizarImpresso("Cobrança sem Nota")
     End Sub
-    Private Sub CirurgiasToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CirurgiasToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CirurgiasToolStripMenuItem.Click
         VisualizarImpresso("Termo de Responsabilidade")
     End Sub
-    Private Sub EutanásiaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub EutanásiaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EutanásiaToolStripMenuItem.Click
         VisualizarImpresso("Eutanásia")
     End Sub
-    Private Sub EnderecementoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub EnderecementoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles EnderecementoToolStripMenuItem1.Click
         VisualizarImpresso("Endereçamento")
     End Sub
-    Private Sub RemetenteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RemetenteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RemetenteToolStripMenuItem.Click
         VisualizarImpresso("Remetente")
     End Sub
-    Private Sub FichaToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub FichaToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles FichaToolStripMenuItem1.Click
         VisualizarImpresso("Ficha")
     End Sub
-    Private Sub AtestadoDeSaúdeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AtestadoDeSaúdeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AtestadoDeSaúdeToolStripMenuItem.Click
         VisualizarImpresso("Atestado de Saúde")
     End Sub
     ''' <summary>
@@ -284,11 +284,11 @@ Partial Public Class FormAnimaisCadastro
         Return Texto
     End Function
 
-    Private Sub AtestadoVacRaivaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AtestadoVacRaivaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AtestadoVacRaivaToolStripMenuItem.Click
         VisualizarImpresso("Atestado Vacinação Antirrábica")
     End Sub
 
-    Private Sub PartidaVacRaivaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PartidaVacRaivaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PartidaVacRaivaToolStripMenuItem.Click
         GravarPartidaVacRaiva()
     End Sub
     Private Sub GravarPartidaVacRaiva()
@@ -315,11 +315,11 @@ Partial Public Class FormAnimaisCadastro
     End Sub
 
     'Relatórios
-    Private Sub btnRelatorios_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnRelatorios_Click(sender As System.Object, e As System.EventArgs) Handles btnRelatorios.Click, RelatóriosToolStripMenuItem.Click
         FormRelatorios.Show()
     End Sub
 
-    Private Sub DevedorCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DevedorCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DevedorCheckBox.CheckedChanged
         DevedorEmVermelho()
         ' Val reads only up to the comma, so "150,00" counts as 150 but a balance of "0,50" counts
         ' as 0 and clears without confirmation.
@@ -342,7 +342,7 @@ Partial Public Class FormAnimaisCadastro
         SaldoDevedorTextBox.Visible = DevedorCheckBox.Checked
         LabelSaldoRS.Visible = DevedorCheckBox.Checked
     End Sub
-    Private Sub SaldoDevedorTextBox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SaldoDevedorTextBox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles SaldoDevedorTextBox.KeyPress
         'trava campo de números com vírgula
         Dim Rotinas As New ClasseRotinasDiversas
         e.KeyChar = Chr(Rotinas.NumeroEVirgula(e))
@@ -459,7 +459,7 @@ Partial Public Class FormAnimaisCadastro
         BD.Fechar()
         CarregaTabelaRelatFinanc()
     End Sub
-    Private Sub txtIdade_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtIdade_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdade.KeyPress
         Select Case Asc(e.KeyChar.ToString)
             ' Enter computes the birth date. Backspace, comma, digits and Delete pass, and any
             ' other key is swallowed by setting it to Chr(0).

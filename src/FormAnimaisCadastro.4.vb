@@ -68,25 +68,25 @@ Partial Public Class FormAnimaisCadastro
         End With
     End Sub
     'Se mudar o ano de medida
-    Private Sub cmbAnos_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbAnos_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAnos.SelectedIndexChanged
         CalcularIdade()
     End Sub
 
     'Se houver alteração dos numeros
-    Private Sub NascAnoTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NascAnoTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NascAnoTextBox.TextChanged
         CalcularIdade()
     End Sub
 
     'Inserir e visualizar anexos
-    Private Sub InserirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InserirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InserirToolStripMenuItem.Click, btnInserirAnexo.Click
         InserirAnexo()
     End Sub
 
-    Private Sub VisualizarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VisualizarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisualizarToolStripMenuItem.Click, BtnVisualizarAnexo.Click
         VisualizarAnexo()
     End Sub
 
-    Private Sub ExcluirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExcluirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcluirImagemToolStripMenuItem.Click, btnExcluirAnexo.Click
         ExcluirAnexo()
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class FormAnimaisCadastro
         End Select
     End Sub
     'Proibe aspas simples e duplay quote no relatório clínico
-    Private Sub RelatorioClinicoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub RelatorioClinicoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RelatorioClinicoTextBox.KeyPress
         Select Case e.KeyChar
             Case Chr(39), """" 'aspas
                 e.KeyChar = ""
@@ -219,7 +219,7 @@ Partial Public Class FormAnimaisCadastro
     End Sub
 
     'Impede a mudança de cliente enquanto abas estiverem abertas
-    Private Sub btnEscolheAnimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEscolheAnimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.CellDoubleClick
         ' When the chosen cell already shows the open animal's name, the record is not reloaded or
         ' saved again.
         If DataGridView1.CurrentCell.Value.ToString = NomeAnimalTextBox.Text Then
@@ -230,28 +230,28 @@ Partial Public Class FormAnimaisCadastro
     End Sub
 
     'Coloca data no relatório financeiro
-    Private Sub DataDividaTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataDividaTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataDividaTextBox.DoubleClick
         DataDividaTextBox.Text = Today.ToShortDateString
     End Sub
 
-    Private Sub btnmedicamentos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnmedicamentos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmedicamentos.Click, medicamentosToolStripMenuItem.Click
         FormmedicamentosListagem.Show()
     End Sub
 
-    Private Sub btnDoses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDoses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoses.Click, DosesToolStripMenuItem.Click
         FormCalcDose.Show()
     End Sub
 
-    Private Sub btnEstudos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEstudos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstudos.Click, EstudosToolStripMenuItem.Click
         FormEstudosListagem.Show()
 
     End Sub
 
-    Private Sub btnDieta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDieta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDieta.Click, DietaToolStripMenuItem.Click
         FormDietaEmag.Show()
     End Sub
     'Alterar proprietario
-    Private Sub AlterarProprietárioToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlterarProprietárioToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlterarProprietárioToolStripMenuItem.Click
         Dim rotinas As New ClasseRotinasDiversas
         Dim bd As New ClasseBancoDados
         bd.Abrir()
@@ -306,12 +306,12 @@ Partial Public Class FormAnimaisCadastro
         bd.Fechar()
     End Sub
 
-    Private Sub btnTabHonor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTabHonor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTabHonor.Click, TabelaDeHonoráriosToolStripMenuItem.Click
         FormHonorariosListagem.Show()
     End Sub
 
     'Envia e-mail através do GMAIL com formulário
-    Private Sub GeralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GeralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeralToolStripMenuItem.Click
         ' The subject is left empty. Only the recipient is prefilled.
         Dim formnovoemail As New FormGmail(EmailTextBox.Text, "") 'Só o email não Vai no assunto
         formnovoemail.Show()
@@ -469,11 +469,11 @@ Partial Public Class FormAnimaisCadastro
 
     End Sub
 
-    Private Sub vacinasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub vacinasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vacinasToolStripMenuItem.Click, btnEmailVac.Click
         EmailVacinas()
     End Sub
     'Controla a idade
-    Private Sub txtIdade_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtIdade_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIdade.Leave
         PreencherDiaMesAno(True)
         SanitizarString(sender.Text, sender)
         Dim rotinas As New ClasseRotinasDiversas
@@ -481,7 +481,7 @@ Partial Public Class FormAnimaisCadastro
     End Sub
 
     'Coloca as datas prováveis.
-    Private Sub DataDaProximaVacina1TextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataDaProximaVacina1TextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataDaProximaVacina1TextBox.DoubleClick
         Dim Datas(4) As String
         Try
             Datas(0) = CDate(DataDaUltimaVacina1TextBox.Text).AddDays(14).ToShortDateString

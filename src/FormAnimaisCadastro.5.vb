@@ -5,7 +5,7 @@ Partial Public Class FormAnimaisCadastro
 
 #Region "Aba Vacinas"
 
-    Private Sub DataDaProximaVacina2TextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataDaProximaVacina2TextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataDaProximaVacina2TextBox.DoubleClick
         Dim strDataVacAplicada(4) As String
         Try
             strDataVacAplicada(0) = CDate(DataDaUltimaVacina2TextBox.Text).AddDays(14).ToShortDateString
@@ -135,12 +135,12 @@ Pergunta:
 
 #Region "Menu Lateral da Ficha do animal"
 
-    Private Sub btnExLab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExLab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExLab.Click, ExLaboratóriosToolStripMenuItem.Click
         Dim myRotinaDiversas As New ClasseRotinasDiversas
         myRotinaDiversas.ExecutarArquivo("http://portal.example/assinantes/cl_hemog_interpretar.php")
     End Sub
 
-    Private Sub btnlivrocaixa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnlivrocaixa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLivoCaixa.Click, livrocaixaToolStripMenuItem.Click, ButtonCadastraLivroCaixa.Click
 
         Dim vmsg As String
         Dim vtitulo As String
@@ -171,11 +171,11 @@ Pergunta:
 
     End Sub
 
-    Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem.Click
         FormSobre.Show()
     End Sub
 
-    Private Sub btnAdicionarMais_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdicionarMais_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdicionarMais.Click, AdicionarMaisToolStripMenuItem.Click
         Dim myClassePodeCadastrar As New ClasseRotinasDiversas
         If myClassePodeCadastrar.PodeCadastrar("animais") Then
             Adicionar(True)
@@ -184,7 +184,7 @@ Pergunta:
         End If
     End Sub
 
-    Private Sub HemogramaCaesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HemogramaCaesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HemogramaCaesToolStripMenuItem.Click
         If EspecieComboBox.Text <> "CANINA" Then
             MsgBox("O impresso é para cães")
             Exit Sub
@@ -197,7 +197,7 @@ Pergunta:
             MsgBox(Err.Description)
         End Try
     End Sub
-    Private Sub HemogramaGatosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HemogramaGatosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HemogramaGatosToolStripMenuItem.Click
         If EspecieComboBox.Text <> "FELINA" Then
             MsgBox("O impresso é para gatos")
             Exit Sub
@@ -213,7 +213,7 @@ Pergunta:
 
 #Region "CARTÃO DE VACINAÇÃO"
 
-    Private Sub FrenteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrenteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrenteToolStripMenuItem.Click
         Dim myClasseRotinas As New ClasseRotinasDiversas
         Try
             myClasseRotinas.ExecutarArquivo(My.Application.Info.DirectoryPath & "\Arquivos\RTF\CartVacFrente.rtf")
@@ -222,7 +222,7 @@ Pergunta:
         End Try
     End Sub
 
-    Private Sub VersoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VersoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersoToolStripMenuItem.Click
         Dim myClasseRotinas As New ClasseRotinasDiversas
         Try
             myClasseRotinas.ExecutarArquivo(My.Application.Info.DirectoryPath & "\Arquivos\RTF\CartVacVerso.rtf")
@@ -231,12 +231,12 @@ Pergunta:
         End Try
     End Sub
 
-    Private Sub PreencherToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PreencherToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreencherToolStripMenuItem.Click, btnPreencCartVac.Click
         PrintDialog1.ShowDialog()
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim myImpressao As Graphics = e.Graphics
         Dim f As New Font("Courier New", 10, FontStyle.Bold)
         Dim strLinha As String
@@ -301,7 +301,7 @@ Pergunta:
         myImpressao.Dispose()
     End Sub
 
-    Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs)
+    Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
         Dim pspSETTINGS As New Printing.PaperSize("A4", 827, 1169)
         e.PageSettings.PaperSize = pspSETTINGS
         e.PageSettings.Margins.Left = 0
@@ -336,9 +336,9 @@ Pergunta:
         vetorPosicao(8, 1) = "285"
         vetorPosicao(9, 1) = "321"
         vetorPosicao(10, 1) = "630"
-        If File.Exists(My.Application.Info.DirectoryPath & "\ARQUIVOS\SVT\CartVacPosCampos.svt") Then
+        If File.Exists(My.Application.Info.DirectoryPath & "\Arquivos\svt\CartVacPosCampos.svt") Then
             Try
-                Dim sr As New StreamReader(My.Application.Info.DirectoryPath & "\ARQUIVOS\SVT\CartVacPosCampos.svt", System.Text.Encoding.Default)
+                Dim sr As New StreamReader(My.Application.Info.DirectoryPath & "\Arquivos\svt\CartVacPosCampos.svt", System.Text.Encoding.Default)
                 vetorPosicao(0, 0) = sr.ReadLine().Trim
                 vetorPosicao(1, 0) = sr.ReadLine().Trim
                 vetorPosicao(2, 0) = sr.ReadLine().Trim
@@ -370,7 +370,7 @@ Pergunta:
 
 #End Region
 
-    Private Sub GmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GmailToolStripMenuItem.Click
         Dim myClasseRotinas As New ClasseRotinasDiversas
         myClasseRotinas.ExecutarArquivo("https://mail.google.com/mail/")
     End Sub
@@ -379,7 +379,7 @@ Pergunta:
 
 #Region "Comportamento"
 
-    Private Sub CategoriaTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CategoriaTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoriaTextBox.DoubleClick
         Select Case CategoriaTextBox.Text
             Case "A"
                 CategoriaTextBox.Text = "B"
@@ -399,7 +399,7 @@ Pergunta:
         End Select
     End Sub
 
-    Private Sub CategoriaTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub CategoriaTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CategoriaTextBox.KeyPress
         Select Case e.KeyChar
             Case "A", "B", "C", "D"
             Case Else

@@ -132,6 +132,14 @@ Public Class FormVacAplic
     End Sub
 
     Private Sub ButtonExcluir_Click(sender As Object, e As EventArgs) Handles ButtonExcluir.Click
-
+        If MsgBox("Excluir a vacina aplicada?", MsgBoxStyle.YesNo, "Vacinas aplicadas") <> MsgBoxResult.Yes Then Exit Sub
+        Dim BancoDados As New ClasseBancoDados
+        BancoDados.Abrir()
+        BancoDados.ComandoSQL = "DELETE FROM vacinasaplicadas WHERE Codigo_VacinaAplicada = @Codigo_VacinaAplicada"
+        BancoDados.CriaComandoSQL()
+        BancoDados.AdicionaParametros("@Codigo_VacinaAplicada", strCodigoVacAplic)
+        If BancoDados.ExecutaSQL = False Then MsgBox("Falha ao executar comando.")
+        BancoDados.Fechar()
+        Me.Close()
     End Sub
 End Class
