@@ -1,5 +1,4 @@
-' Adicionar / Editar of the owners' and animals' listing. Out of the build (SolvaNix.vbproj) until
-' FormAnimaisCadastro builds.
+' Adicionar / Editar of the owners' and animals' listing.
 Partial Public Class FormClientesListagem
     Private Sub LigarCadastro()
         AbrirCadastro = Function(id, acao) If(acao = "ADICIONAR", New FormAnimaisCadastro("0", "0", "ADICIONARNOVOPROPRIETARIO"), New FormAnimaisCadastro(id, Valor(1), "EDITAR"))

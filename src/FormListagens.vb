@@ -52,8 +52,7 @@ End Class
 
 ''' <summary>
 ''' The animals with their owners (key Codigo_Animal, column 1 the owner's code). Adicionar / Editar
-''' open FormAnimaisCadastro, joined in FormClientesListagemAnimais.vb; until that file is in the
-''' build, this listing lists only.
+''' open FormAnimaisCadastro, joined in FormClientesListagemAnimais.vb.
 ''' </summary>
 Public Class FormClientesListagem
     Inherits FormListagem
