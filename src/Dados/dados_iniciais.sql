@@ -29,3 +29,31 @@ INSERT INTO assinantes (id_assinante, vet1, vet2, vet3, crmv1, crmv2, crmv3, end
 VALUES (2, 'Dra. Ana Demonstração', 'Dr. Bruno Exemplo', '', 'CRMV-SP 12345', 'CRMV-SP 23456', '', 'Rua das Flores, 100', 'Centro',
   'São Paulo', 3550308, 'SP', '01000-000', '(11) 3000-0000', 'Clínica Veterinária Demonstração', '123.456.789-00', '',
   'Dra. Ana Demonstração', '01/01/2026', 'Clínica de demonstração', 'Atendimento de segunda a sábado', 'N');
+
+-- Printed documents of the patient record (FormAnimaisCadastro, Impressos menu) and the header put
+-- above them. RTF with "~" for the backslash; X<FIELD> markers (animais, clientes), Vdados<n>
+-- (the clinic) and XVARIAVEL1 (today) are filled when printed.
+INSERT INTO impressos (id_assinante, nome, rtf) VALUES
+  (2, 'Cabeçalho', '{~rtf1~ansi~deff0{~fonttbl{~f0~fswiss Arial;}}~f0~fs20~qc~b Cl~''ednica Veterin~''e1ria Demonstra~''e7~''e3o~b0~par Dra. Ana Demonstra~''e7~''e3o - CRMV-SP 12345~par Rua das Flores, 100 - Centro - S~''e3o Paulo/SP - Fone: (11) 3000-0000~par~pard~par}'),
+  (2, 'Atestado de Saúde', '~qc~b ATESTADO DE SA~''daDE~b0~par~par~qj Atesto que examinei o animal XNOMEANIMAL, esp~''e9cie XESPECIE, ra~''e7a XRACA, sexo XSEXO, pelagem XPELAGEM, de XNOMECOMPLETO, residente em XENDERECO, XCIDADE/XESTADO, e que ele se encontra em bom estado de sa~''fade, sem sinais de doen~''e7as infectocontagiosas.~par~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par Vdados1 - Vdados9~par'),
+  (2, 'Atestado Vacinação Antirrábica', '~qc~b ATESTADO DE VACINA~''c7~''c3O ANTIRR~''c1BICA~b0~par~par~qj Atesto que o animal XNOMEANIMAL, esp~''e9cie XESPECIE, ra~''e7a XRACA, de XNOMECOMPLETO, foi vacinado contra a raiva. Vacinas aplicadas:~par XRELATORIODEVACINAS~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par Vdados1 - Vdados9~par'),
+  (2, 'Aviso de Vencimento de Vacinas', '~b AVISO DE VENCIMENTO DE VACINAS~b0~par~par Prezado(a) XNOMECOMPLETO,~par~par lembramos que a vacina XPROXIMAVACINA1 de XNOMEANIMAL vence em XDATADAPROXIMAVACINA1. Agende pelo telefone Vdados7.~par~par Vacinas aplicadas:~par XRELATORIODEVACINAS~par Vdados4, XVARIAVEL1~par'),
+  (2, 'Recibo', '~qc~b RECIBO~b0~par~par~qj Recebi de XNOMECOMPLETO, CPF XCPF, a import~''e2ncia de R$ XCREDITO (XFORMAPAG) pelos servi~''e7os veterin~''e1rios prestados ao animal XNOMEANIMAL.~par~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par Vdados8~par'),
+  (2, 'Nota Promissória', '~qc~b NOTA PROMISS~''d3RIA - R$ XSALDODEVEDOR~b0~par~par~qj No dia XDATADIVIDA pagarei por esta nota promiss~''f3ria a Vdados8 a quantia de R$ XSALDODEVEDOR.~par~par Emitente: XNOMECOMPLETO - CPF XCPF~par Endere~''e7o: XENDERECO, XBAIRRO, XCIDADE/XESTADO~par~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par XNOMECOMPLETO~par'),
+  (2, 'Aviso de Honorários', '~b AVISO DE HONOR~''c1RIOS~b0~par~par Prezado(a) XNOMECOMPLETO,~par~par consta em aberto o valor de R$ XSALDODEVEDOR, desde XDATADIVIDA, pelos servi~''e7os prestados a XNOMEANIMAL.~par~par Vdados4, XVARIAVEL1~par Vdados8 - Fone: Vdados7~par'),
+  (2, 'Carta de Cobrança', '~b CARTA DE COBRAN~''c7A~b0~par~par Prezado(a) XNOMECOMPLETO,~par~par n~''e3o identificamos o pagamento de R$ XSALDODEVEDOR, vencido em XDATADIVIDA. Pedimos a gentileza de regularizar o d~''e9bito.~par~par Vdados4, XVARIAVEL1~par Vdados8~par'),
+  (2, 'Cobrança com Nota', '~b NOTIFICA~''c7~''c3O DE COBRAN~''c7A~b0~par~par A XNOMECOMPLETO, CPF XCPF, XENDERECO, XCIDADE/XESTADO:~par~par fica notificado(a) do d~''e9bito de R$ XSALDODEVEDOR, vencido em XDATADIVIDA e representado por nota promiss~''f3ria, sob pena de cobran~''e7a judicial.~par~par Vdados4, XVARIAVEL1~par Vdados8~par'),
+  (2, 'Cobrança sem Nota', '~b NOTIFICA~''c7~''c3O DE COBRAN~''c7A~b0~par~par A XNOMECOMPLETO, CPF XCPF, XENDERECO, XCIDADE/XESTADO:~par~par fica notificado(a) do d~''e9bito de R$ XSALDODEVEDOR, vencido em XDATADIVIDA, pelos servi~''e7os prestados ao animal XNOMEANIMAL, sob pena de cobran~''e7a judicial.~par~par Vdados4, XVARIAVEL1~par Vdados8~par'),
+  (2, 'Termo de Responsabilidade', '~qc~b TERMO DE RESPONSABILIDADE - CIRURGIA~b0~par~par~qj Eu, XNOMECOMPLETO, CPF XCPF, respons~''e1vel pelo animal XNOMEANIMAL (XESPECIE, XRACA), autorizo Vdados1 a realizar o procedimento cir~''fargico necess~''e1rio, ciente dos riscos da anestesia e da cirurgia.~par~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par XNOMECOMPLETO~par'),
+  (2, 'Eutanásia', '~qc~b AUTORIZA~''c7~''c3O DE EUTAN~''c1SIA~b0~par~par~qj Eu, XNOMECOMPLETO, CPF XCPF, respons~''e1vel pelo animal XNOMEANIMAL (XESPECIE, XRACA), autorizo Vdados1 a realizar a eutan~''e1sia do animal, ciente de que o procedimento ~''e9 irrevers~''edvel.~par~par~qr Vdados4, XVARIAVEL1~par~par~qc ______________________________~par XNOMECOMPLETO~par'),
+  (2, 'Endereçamento', '~fs28 XNOMECOMPLETO~par XENDERECO~par XBAIRRO~par XCEP - XCIDADE/XESTADO~par'),
+  (2, 'Remetente', '~fs20 Remetente:~par Vdados8~par Vdados2 - Vdados3~par Vdados6 - Vdados4/Vdados5~par'),
+  (2, 'Ficha', '~b FICHA CL~''cdNICA~b0~par~par Propriet~''e1rio: XNOMECOMPLETO - CPF: XCPF - Fone: XFONE~par Endere~''e7o: XENDERECO - XBAIRRO - XCIDADE/XESTADO~par~par Animal: XNOMEANIMAL - Esp~''e9cie: XESPECIE - Ra~''e7a: XRACA - Sexo: XSEXO~par Nascimento: XNASCDIA/XNASCMES/XNASCANO - Peso: XPESO kg - Pelagem: XPELAGEM - Microchip: XIDENTIFICACAO~par~par Relat~''f3rio cl~''ednico:~par XRELATORIOCLINICO~par~par Vacinas aplicadas:~par XRELATORIODEVACINAS~par');
+
+-- Species and breeds, shared by all subscribers.
+INSERT INTO racas (Especie, Raca) VALUES
+  ('CANINA', 'SRD'), ('CANINA', 'Labrador'), ('CANINA', 'Poodle'), ('CANINA', 'Pastor Alemão'), ('CANINA', 'Yorkshire'),
+  ('FELINA', 'SRD'), ('FELINA', 'Siamês'), ('FELINA', 'Persa');
+
+-- A groomer of the demonstration clinic, for the Tosa tab.
+INSERT INTO tosadores (id_assinante, Tosador) VALUES (2, 'Carla Tosadora');
