@@ -177,7 +177,7 @@ Partial Public Class FormAnimaisCadastro
 
                     ' Rows are ordered by Entrada DESC, so this selects the oldest stay. With zero
                     ' rows the index is -1 and throws; the outer Catch ends the block quietly.
-                    .CurrentCell = .Item(0, .RowCount - 1)
+                    .CurrentCell = .Item(0, .RowCount - 2)
 
                 End With
             Catch ex As Exception
@@ -237,7 +237,7 @@ Partial Public Class FormAnimaisCadastro
 
                     ' Same as the stay grid: this selects the oldest appointment within the
                     ' window, and an empty result throws into the outer Catch.
-                    .CurrentCell = .Item(0, .RowCount - 1)
+                    .CurrentCell = .Item(0, .RowCount - 2)
 
                 End With
             Catch ex As Exception

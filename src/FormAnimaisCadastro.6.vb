@@ -151,9 +151,10 @@ Partial Public Class FormAnimaisCadastro
         If acao <> "ADICIONAR" And acao <> "EDITAR" Then Return False
         Dim Rotinas As New ClasseRotinasDiversas
         Dim BD As New ClasseBancoDados
+        Dim Novo As Boolean = (acao = "ADICIONAR")
         BD.Abrir()
         If Val(strCodigoCliente) = 0 Then strCodigoCliente = NovoRegistro(BD, "clientes")
-        If acao = "ADICIONAR" Then strCodigoAnimal = NovoRegistro(BD, "animais")
+        If Novo Then strCodigoAnimal = NovoRegistro(BD, "animais")
         Dim Animal() As Object = CamposDoAnimal().Concat({"NomeCompleto", NomeCompletoTextBox.Text, "Codigo_Proprietario", strCodigoCliente,
                                   "Codigo_Raca", Rotinas.RetornaId_Raca(EspecieComboBox.Text, RacaComboBox.Text)}).ToArray
         Dim Salvo As Boolean = GravarCampos(BD, "clientes", CamposDoCliente(), "Codigo_Proprietario", strCodigoCliente) And
@@ -165,6 +166,7 @@ Partial Public Class FormAnimaisCadastro
             Mensagem("Registro salvo com sucesso.")
             If Not JaGravadaAplicVac() Then CadastraVacina()
         End If
+        If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa()
         PreencheTabelaanimais()
         PreencheLabelProp()
         Return Salvo
@@ -387,6 +389,9 @@ Partial Public Class FormAnimaisCadastro
         Next
         BD.ExecutaSQL()
         BD.Fechar()
+        ' The grid's pending new line is dropped, so that the reload shows the saved rows (Mono hides them otherwise).
+        Grade.CancelEdit()
+        BindingContext(Grade.DataSource).CancelCurrentEdit()
     End Sub
 
     ''' <summary>
