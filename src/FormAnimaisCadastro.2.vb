@@ -32,8 +32,8 @@ Partial Public Class FormAnimaisCadastro
 
         ' Carrega Lista de Imagens do Paciente: Foto do Animal
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\Arquivos\BMP")
-            ' The search for a backslash starts 5 characters from the end and moves left. Exit For
-            ' keeps only the text after the last backslash. When i reaches the length, Mid gets
+            ' The search for a path separator (\ or /) starts 5 characters from the end and moves
+            ' left. Exit For keeps only the text after the last separator. When i reaches the length, Mid gets
             ' start 0 and throws, which the Try swallows.
             For i As Integer = 5 To foundFile.Length
                 Try
@@ -41,7 +41,7 @@ Partial Public Class FormAnimaisCadastro
                     ' are "FT", in any case. For "C:\x\REXFT.BMP" (length 14), Mid(…, 9, 2) is
                     ' "FT", and the first backslash found walking left is at position 5, so
                     ' "REXFT.BMP" is added.
-                    If (Mid(foundFile, foundFile.Length - i, 1) = "\" And Mid(foundFile, foundFile.Length - 5, 2).ToUpper = "FT") Then
+                    If (Mid(foundFile, foundFile.Length - i, 1) Like "[\/]" And Mid(foundFile, foundFile.Length - 5, 2).ToUpper = "FT") Then
                         FotoAnimalComboBox.Items.Add(Mid(foundFile, foundFile.Length - i + 1))
                         Exit For
                     End If

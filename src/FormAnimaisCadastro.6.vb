@@ -166,8 +166,9 @@ Partial Public Class FormAnimaisCadastro
             Mensagem("Registro salvo com sucesso.")
             If Not JaGravadaAplicVac() Then CadastraVacina()
         End If
-        If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa()
-        PreencheTabelaanimais()
+        ' A new animal gets its grids and its line in the owner's table (reloading that table
+        ' always would lose the row AbrirOutraFicha reads after saving).
+        If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa() : PreencheTabelaanimais()
         PreencheLabelProp()
         Return Salvo
     End Function
@@ -232,7 +233,7 @@ Partial Public Class FormAnimaisCadastro
         For Each Linha As DataGridViewRow In DataGridView1.Rows
             If Convert.ToString(Linha.Cells("Codigo_Animal").Value) = strCodigoAnimal Then Posicao = Linha.Index + 1
         Next
-        AnimaisTextBox.Text = NomeAnimalTextBox.Text & " (" & Posicao & ":" & DataGridView1.Rows.Count & ")"
+        AnimaisTextBox.Text = NomeAnimalTextBox.Text & " (" & Posicao & ":" & (DataGridView1.Rows.Count - If(DataGridView1.NewRowIndex >= 0, 1, 0)) & ")"
     End Sub
 
     Private Sub PreencheLabelProp()
