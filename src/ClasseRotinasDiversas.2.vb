@@ -329,6 +329,7 @@ Partial Public Class ClasseRotinasDiversas
           "Veterinario varchar(25) DEFAULT NULL," &
           "Entrada varchar(12) DEFAULT NULL," &
           "Saida varchar(12) DEFAULT NULL," &
+          "Haver varchar(12) DEFAULT NULL," &
           "FormaDePgto varchar(30) DEFAULT NULL," &
           "PRIMARY KEY (Codigo_Referente,id_assinante)," &
           "UNIQUE KEY Codigo_Referente (Codigo_Referente)" &

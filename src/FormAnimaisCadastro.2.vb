@@ -10,7 +10,7 @@ Partial Public Class FormAnimaisCadastro
     Dim strNomeProp As String
     Dim strDataPost As String
     Dim SalvoAlteracoes As String = "N"
-    Dim DiretorioFotos As String = My.Application.Info.DirectoryPath & "\arquivos\bmp\fotos"
+    Dim DiretorioFotos As String = My.Application.Info.DirectoryPath & "\Arquivos\BMP\fotos"
     Dim JaCarregadoAnexos As Boolean = False
 
     Public Sub New(ByVal id_Animal As String, ByVal id_Prop As String, ByVal xAcao As String)
@@ -31,9 +31,9 @@ Partial Public Class FormAnimaisCadastro
         TabControlanimais.SelectedIndex = 0         ' Coloca o foco na aba principal do formulário
 
         ' Carrega Lista de Imagens do Paciente: Foto do Animal
-        For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\ARQUIVOS\BMP")
-            ' The search for a backslash starts 5 characters from the end and moves left. Exit For
-            ' keeps only the text after the last backslash. When i reaches the length, Mid gets
+        For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\Arquivos\BMP")
+            ' The search for a path separator (\ or /) starts 5 characters from the end and moves
+            ' left. Exit For keeps only the text after the last separator. When i reaches the length, Mid gets
             ' start 0 and throws, which the Try swallows.
             For i As Integer = 5 To foundFile.Length
                 Try
@@ -41,7 +41,7 @@ Partial Public Class FormAnimaisCadastro
                     ' are "FT", in any case. For "C:\x\REXFT.BMP" (length 14), Mid(…, 9, 2) is
                     ' "FT", and the first backslash found walking left is at position 5, so
                     ' "REXFT.BMP" is added.
-                    If (Mid(foundFile, foundFile.Length - i, 1) = "\" And Mid(foundFile, foundFile.Length - 5, 2).ToUpper = "FT") Then
+                    If (Mid(foundFile, foundFile.Length - i, 1) Like "[\/]" And Mid(foundFile, foundFile.Length - 5, 2).ToUpper = "FT") Then
                         FotoAnimalComboBox.Items.Add(Mid(foundFile, foundFile.Length - i + 1))
                         Exit For
                     End If
@@ -177,7 +177,7 @@ Partial Public Class FormAnimaisCadastro
 
                     ' Rows are ordered by Entrada DESC, so this selects the oldest stay. With zero
                     ' rows the index is -1 and throws; the outer Catch ends the block quietly.
-                    .CurrentCell = .Item(0, .RowCount - 1)
+                    .CurrentCell = .Item(0, .RowCount - 2)
 
                 End With
             Catch ex As Exception
@@ -237,7 +237,7 @@ Partial Public Class FormAnimaisCadastro
 
                     ' Same as the stay grid: this selects the oldest appointment within the
                     ' window, and an empty result throws into the outer Catch.
-                    .CurrentCell = .Item(0, .RowCount - 1)
+                    .CurrentCell = .Item(0, .RowCount - 2)
 
                 End With
             Catch ex As Exception
