@@ -593,7 +593,12 @@ Partial Public Class ClasseRotinasDiversas
     Public Sub ExecutarArquivo(ByRef Arquivo As String)
         Try
             ' Opens the file with its associated program. Any failure shows this same message.
-            System.Diagnostics.Process.Start(Arquivo)
+            ' Mono's shell execute on Linux never reaches xdg-open, so there it is called directly.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & Arquivo.Replace("\", "/") & """")
+            Else
+                System.Diagnostics.Process.Start(Arquivo)
+            End If
         Catch
             MsgBox("Arquivo já aberto" & vbCrLf & Err.Description)
         End Try

@@ -61,7 +61,7 @@ Namespace Microsoft.Office.Interop.Excel
             Next
             IO.File.WriteAllText(Arquivo, Texto.ToString, Text.Encoding.UTF8)
             Try
-                Diagnostics.Process.Start(Arquivo)
+                Diagnostics.Process.Start("xdg-open", """" & Arquivo & """")
             Catch
             End Try
         End Sub
