@@ -66,6 +66,7 @@ Partial Class FormConveniosCadastro
         Me.Codigo_VacinaTextBox.Name = "Codigo_VacinaTextBox"
         Me.Codigo_VacinaTextBox.Size = New System.Drawing.Size(43, 20)
         Me.Codigo_VacinaTextBox.TabIndex = 13
+        Me.Codigo_VacinaTextBox.TabStop = False
         '
         'btnCancelar
         '

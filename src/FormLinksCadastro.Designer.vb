@@ -91,6 +91,7 @@ Partial Class FormLinksCadastro
         Me.Codigo_VacinaTextBox.Name = "Codigo_VacinaTextBox"
         Me.Codigo_VacinaTextBox.Size = New System.Drawing.Size(43, 20)
         Me.Codigo_VacinaTextBox.TabIndex = 18
+        Me.Codigo_VacinaTextBox.TabStop = False
         '
         'TextBoxTitulo
         '

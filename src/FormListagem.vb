@@ -51,7 +51,7 @@ Public Class FormListagem
 
     Public Sub Carregar()
         Dim sSQL As String = SQLListagem
-        If CampoPesquisa <> "" Then
+        If CampoPesquisa <> "" AndAlso TextBoxPesquisa.Text <> "" Then
             Dim Pos As Integer = InStr(1, sSQL, " GROUP BY ", CompareMethod.Text)
             If Pos = 0 Then Pos = InStr(1, sSQL, " ORDER BY ", CompareMethod.Text)
             If Pos = 0 Then Pos = sSQL.Length + 1

@@ -103,6 +103,7 @@ Public Class TelaPrincipalTests
         Consultar("INSERT INTO animais (id_assinante, Codigo_Proprietario, NomeAnimal, ProximaVacina1, DataDaProximaVacina1) " &
                   "SELECT 2, Codigo_Proprietario, 'Totó', 'V10', DATE_FORMAT(CURDATE() + INTERVAL 5 DAY, '%Y%m%d') FROM clientes WHERE NomeCompleto = 'Rita Dona'")
         Dim Planilha = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Arquivos", "Impressos", "planilha.xls")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Planilha)) ' as the build makes it beside the program
         IO.File.Delete(Planilha)
         Executar(Sub()
                      Dim Principal = Clicar("btnRelatorios")
@@ -115,6 +116,26 @@ Public Class TelaPrincipalTests
         Assert.Contains("Rita Dona", Texto)
         Assert.Contains("V10", Texto)
         Assert.Contains(Today.AddDays(5).ToString("dd/MM/yyyy"), Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ListingShowsRowWithoutOwnerUntilSearched()
+        Consultar("INSERT INTO clin_horarios (id_assinante, Data, Horario, Procedimento, Codigo_Proprietario) VALUES (2, '20250101', '09:00', 'Avulsa', 0)")
+        Dim Antes As New List(Of String), Depois As New List(Of String)
+        Executar(Sub()
+                     Dim Principal = Clicar("btnAgCons")
+                     Dim Lista = Application.OpenForms.OfType(Of FormListagem).Last()
+                     For Each Grade In {Antes, Depois}
+                         For Each r As DataGridViewRow In Lista.DataGridView1.Rows
+                             Grade.AddRange(r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, "").ToString))
+                         Next
+                         Lista.TextBoxPesquisa.Text = "Zeca"
+                     Next
+                     Lista.Close()
+                     Principal.Close()
+                 End Sub)
+        Assert.Contains("Avulsa", Antes)
+        Assert.DoesNotContain("Avulsa", Depois)
     End Sub
 
     <Fact>
