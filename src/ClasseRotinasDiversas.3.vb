@@ -309,7 +309,10 @@ Partial Public Class ClasseRotinasDiversas
 
         Dim BD As New ClasseBancoDados
         BD.Abrir()
-        BD.AtivaRdrRegistro(sql)
+        BD.ComandoSQL = sql
+        BD.CriaComandoSQL()
+        BD.AdicionaParametros("@id_assinante", Id_do_Assinante)
+        BD.rdrRegistro = BD.Comandos.ExecuteReader
 
         Do While BD.rdrRegistro.Read
 

@@ -52,7 +52,7 @@ End Class
 
 ''' <summary>
 ''' The animals with their owners (key Codigo_Animal, column 1 the owner's code). Adicionar / Editar
-''' open FormAnimaisCadastro, joined in FormClientesListagemAnimais.vb.
+''' open FormAnimaisCadastro.
 ''' </summary>
 Public Class FormClientesListagem
     Inherits FormListagem
@@ -60,8 +60,6 @@ Public Class FormClientesListagem
         MyBase.New("Proprietários / Animais", "SELECT a.Codigo_Animal AS Código, a.Codigo_Proprietario AS Cód_Prop, c.NomeCompleto AS Proprietário, a.NomeAnimal AS Animal, " &
                    "a.Especie AS Espécie, a.Raca AS Raça, c.Fone FROM animais AS a INNER JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario " &
                    "WHERE a.id_assinante = @id_assinante ORDER BY c.NomeCompleto, a.NomeAnimal", "c.NomeCompleto", Nothing)
-        LigarCadastro()
-    End Sub
-    Partial Private Sub LigarCadastro()
+        AbrirCadastro = Function(id, acao) If(acao = "ADICIONAR", New FormAnimaisCadastro("0", "0", "ADICIONARNOVOPROPRIETARIO"), New FormAnimaisCadastro(id, Valor(1), "EDITAR"))
     End Sub
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Reports of the clinic's lists, exported to a spreadsheet by SqlParaExcell. Dates are kept as
-''' yyyyMMdd text, so "today" is DATE_FORMAT(CURDATE(), '%Y%m%d').
+''' Reports of the clinic's lists, exported to a spreadsheet by SqlParaExcell, which gives the subscriber
+''' as @id_assinante. Dates are kept as yyyyMMdd text, so "today" is DATE_FORMAT(CURDATE(), '%Y%m%d').
 ''' </summary>
 Public Class FormRelatorios
 
@@ -8,22 +8,21 @@ Public Class FormRelatorios
                                                    "Vacina_2", "Data_Vac_2", "Próxima_2", "Data_Prox_Vac_2", "Fone", "Devedor"}
     Private Const SQLVacinas As String = "SELECT c.NomeCompleto, a.NomeAnimal, a.UltimaVacina1, a.DataDaUltimaVacina1, a.ProximaVacina1, a.DataDaProximaVacina1, " &
         "a.UltimaVacina2, a.DataDaUltimaVacina2, a.ProximaVacina2, a.DataDaProximaVacina2, c.Fone, c.Devedor " &
-        "FROM animais AS a INNER JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario WHERE a.id_assinante = "
+        "FROM animais AS a INNER JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario WHERE a.id_assinante = @id_assinante "
 
     Private Sub Exportar(ByVal SQL As String, ByVal Campos() As String)
-        IO.Directory.CreateDirectory(IO.Path.Combine(My.Application.Info.DirectoryPath, "Arquivos", "Impressos"))
         Dim Rotinas As New ClasseRotinasDiversas
         Rotinas.SqlParaExcell(SQL, Campos)
     End Sub
 
     Private Sub btnVacinas_Click(sender As Object, e As EventArgs) Handles btnVacinas.Click
-        Exportar(SQLVacinas & Id_do_Assinante & " ORDER BY c.NomeCompleto, a.NomeAnimal", CamposVacinas)
+        Exportar(SQLVacinas & "ORDER BY c.NomeCompleto, a.NomeAnimal", CamposVacinas)
     End Sub
 
     ''' <summary>Next vaccines overdue or due within 30 days.</summary>
     Private Sub btnVacinasAVencer_Click(sender As Object, e As EventArgs) Handles btnVacinasAVencer.Click
         Dim Limite As String = "DATE_FORMAT(CURDATE() + INTERVAL 30 DAY, '%Y%m%d')"
-        Exportar(SQLVacinas & Id_do_Assinante & " AND ((a.DataDaProximaVacina1 > '' AND a.DataDaProximaVacina1 <= " & Limite & ")" &
+        Exportar(SQLVacinas & "AND ((a.DataDaProximaVacina1 > '' AND a.DataDaProximaVacina1 <= " & Limite & ")" &
                  " OR (a.DataDaProximaVacina2 > '' AND a.DataDaProximaVacina2 <= " & Limite & ")) ORDER BY a.DataDaProximaVacina1", CamposVacinas)
     End Sub
 
@@ -32,7 +31,7 @@ Public Class FormRelatorios
         Exportar("SELECT h.Data, h.Hora, c.NomeCompleto, a.NomeAnimal, h.Procedimento, t.Tosador, h.Pago, h.Transporte, h.Promocao, h.Status, c.Devedor " &
                  "FROM bthorarios AS h LEFT JOIN animais AS a ON h.Codigo_Animal = a.Codigo_Animal " &
                  "LEFT JOIN clientes AS c ON h.Codigo_Proprietario = c.Codigo_Proprietario LEFT JOIN tosadores AS t ON h.Codigo_Tosador = t.Codigo_Tosador " &
-                 "WHERE h.id_assinante = " & Id_do_Assinante & " AND h.Data >= DATE_FORMAT(CURDATE(), '%Y%m%d') ORDER BY h.Data, h.Hora",
+                 "WHERE h.id_assinante = @id_assinante AND h.Data >= DATE_FORMAT(CURDATE(), '%Y%m%d') ORDER BY h.Data, h.Hora",
                  {"Data", "Hora", "Proprietário", "Animal", "Procedimento", "Tosador", "Pg", "Tp", "Pr", "St", "Devedor"})
     End Sub
 

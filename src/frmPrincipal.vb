@@ -233,7 +233,7 @@ Partial Public Class frmPrincipal
 
     '------------------------------------------------------------ Contabilidade
     Private Sub Honorarios_Click(sender As Object, e As EventArgs) Handles btnHonorarios.Click
-        Listar("CONTABILIDADE", "Honorários", "SELECT Código, Categoria, Procedimento, Valor FROM honorarios WHERE id_assinante = @id_assinante ORDER BY Categoria, Procedimento", "Procedimento")
+        Abrir("CONTABILIDADE", Function() New FormHonorariosListagem With {.AbrirCadastro = Nothing})
     End Sub
 
     Private Sub FluxoCaixa_Click(sender As Object, e As EventArgs) Handles btnFluxoCaixa.Click, FluxoDeCaixaToolStripMenuItem.Click
