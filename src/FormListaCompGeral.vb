@@ -8,6 +8,14 @@ Public Class FormListaCompGeral
     ''' <summary>
     ''' By default the range runs from today to seven days ahead, with both ends inclusive.
     ''' </summary>
+    ' Mono sizes a toolbar text box to the text it had when the toolbar was laid out (none here), so
+    ' the dates could not be seen or typed: each box is laid over its whole item.
+    Private Sub FormListaCompGeral_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        For Each Caixa As ToolStripTextBox In {DataToolStripTextBox, Data1ToolStripTextBox}
+            Caixa.TextBox.Bounds = New Rectangle(Caixa.Bounds.X + 2, Caixa.TextBox.Top, Caixa.Bounds.Width - 4, Caixa.TextBox.Height)
+        Next
+    End Sub
+
     Private Sub FormListaCompGeral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DataToolStripTextBox.Text = DateAndTime.Today.ToShortDateString
         Data1ToolStripTextBox.Text = DateAndTime.Today.AddDays(7).ToShortDateString

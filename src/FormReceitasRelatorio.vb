@@ -104,6 +104,14 @@ Public Class FormReceitasRelatorio
     End Sub
 
 
+    ' Mono sizes a toolbar text box to the text it had when the toolbar was laid out (none here), so
+    ' the dates could not be seen or typed: each box is laid over its whole item.
+    Private Sub FormReceitasRelatorio_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        For Each Caixa As ToolStripTextBox In {ToolStripTextBoxDe, ToolStripTextBoxAte}
+            Caixa.TextBox.Bounds = New Rectangle(Caixa.Bounds.X + 2, Caixa.TextBox.Top, Caixa.Bounds.Width - 4, Caixa.TextBox.Height)
+        Next
+    End Sub
+
     Private Sub FormReceitasRelatorio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Today minus 15 days; since BETWEEN includes both ends, the 5th to the 20th covers 16
