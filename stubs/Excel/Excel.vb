@@ -27,8 +27,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>The file that the last showing wrote.</summary>
-        Public Property Arquivo As String
+        Private Arquivo As String
 
         Public Property Visible As Boolean
             Get
