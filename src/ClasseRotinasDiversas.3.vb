@@ -324,7 +324,7 @@ Partial Public Class ClasseRotinasDiversas
                 sValor = TransformaHtml(sValor)
                 ' White text-box cell by default; the Select below replaces it only for the named
                 ' columns and values.
-                sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '{" & sValor & "}'></td>"
+                sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '" & sValor & "'></td>"
 
                 Select Case NomeCampo(x)
                     Case "Data"
@@ -332,50 +332,50 @@ Partial Public Class ClasseRotinasDiversas
                         ' as they are and keep the default cell.
                         If sValor.Length > 2 Then
                             sValor = DesinverteData(sValor)
-                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></td>"
                         End If
                     Case "Hora"
-                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 3 maxlength= 4  value = '{" & sValor & "}'></td>"
+                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 3 maxlength= 4  value = '" & sValor & "'></td>"
                     Case "Proprietário"
                         ' The red owner flag comes from the column at the last header position,
                         ' whatever that column's caption is.
                         If BD.rdrRegistro.Item(NomeCampo.Length - 1).ToString = "S" Then
-                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 10 maxlength= 100 value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 10 maxlength= 100 value = '" & sValor & "'></td>"
                         End If
                     Case "Data_Vac_1"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
-                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></td>"
                         End If
                     Case "Data_Vac_2"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
-                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></td>"
                         End If
                     Case "Data_Prox_Vac_1"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
                             If IsDate(sValor) AndAlso CDate(sValor) < Today Then
-                                sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                             If sValor = Today.ToShortDateString Then
-                                sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                             If IsDate(sValor) AndAlso CDate(sValor) > Today Then
-                                sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                         End If
                     Case "Data_Prox_Vac_2"
                         If BD.rdrRegistro.Item(x).ToString.Length > 2 Then
                             sValor = DesinverteData(sValor)
                             If IsDate(sValor) AndAlso CDate(sValor) < Today Then
-                                sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'red'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                             If sValor = Today.ToShortDateString Then
-                                sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'yellow'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                             If IsDate(sValor) AndAlso CDate(sValor) > Today Then
-                                sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '{" & sValor & "}'></font></td>"
+                                sCorDeFundo = "<td bgcolor = 'green'><font color = 'white'><input type='text' name='xxx' size = 7 maxlength=8  value = '" & sValor & "'></font></td>"
                             End If
                         End If
                     Case "Pg"
@@ -383,35 +383,35 @@ Partial Public Class ClasseRotinasDiversas
                         ' S gives blue and N gives red; any other value keeps the white default
                         ' set above.
                         If sValor = "S" Then
-                            sCorDeFundo = "<td bgcolor = 'blue'><input type='text' name='xxx' size = 1 maxlength= 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'blue'><input type='text' name='xxx' size = 1 maxlength= 1  value = '" & sValor & "'></td>"
                         End If
                         If sValor = "N" Then
-                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 1 maxlength= 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 1 maxlength= 1  value = '" & sValor & "'></td>"
                         End If
                     Case "Tp"
                         sValor = BD.rdrRegistro.Item(x).ToString
                         If sValor = "S" Then
-                            sCorDeFundo = "<td bgcolor = 'yellow'><input type='text' name='xxx' size = 1 maxlength= 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'yellow'><input type='text' name='xxx' size = 1 maxlength= 1  value = '" & sValor & "'></td>"
                         Else
-                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 1 maxlength= 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 1 maxlength= 1  value = '" & sValor & "'></td>"
                         End If
                     Case "Pr"
                         sValor = BD.rdrRegistro.Item(x).ToString
-                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 1 maxlength= 1  value = '{" & sValor & "}'></td>"
+                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 1 maxlength= 1  value = '" & sValor & "'></td>"
                     Case "St"
                         sValor = BD.rdrRegistro.Item(x).ToString
                         ' Status 1 is red, 2 yellow, 3 green; other values keep the white default.
                         If sValor = "1" Then
-                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 1 maxlength = 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'red'><input type='text' name='xxx' size = 1 maxlength = 1  value = '" & sValor & "'></td>"
                         End If
                         If sValor = "2" Then
-                            sCorDeFundo = "<td bgcolor = 'yellow'><input type='text' name='xxx' size = 1 maxlength = 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'yellow'><input type='text' name='xxx' size = 1 maxlength = 1  value = '" & sValor & "'></td>"
                         End If
                         If sValor = "3" Then
-                            sCorDeFundo = "<td bgcolor = 'green'><input type='text' name='xxx' size = 1 maxlength = 1  value = '{" & sValor & "}'></td>"
+                            sCorDeFundo = "<td bgcolor = 'green'><input type='text' name='xxx' size = 1 maxlength = 1  value = '" & sValor & "'></td>"
                         End If
                     Case Else
-                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '{" & sValor & "}'></td>"
+                        sCorDeFundo = "<td bgcolor = 'white'><input type='text' name='xxx' size = 10 maxlength= 100  value = '" & sValor & "'></td>"
                 End Select
 
                 Tabela_String = Tabela_String & sCorDeFundo

@@ -79,7 +79,7 @@ Public Class FormSistema
         Dim Texto As New System.Text.StringBuilder
         IO.Directory.CreateDirectory(Pasta)
         BD.Abrir()
-        For Each Tabela As String In BD.Pastas.Concat({"hotel"})
+        For Each Tabela As String In BD.Pastas.Concat({"hotel", "castracoes"})
             Try
                 BD.ComandoSQL = "SELECT * FROM " & Tabela & " WHERE id_assinante = @id_assinante"
                 BD.CriaComandoSQL()

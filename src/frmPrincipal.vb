@@ -206,7 +206,7 @@ Partial Public Class frmPrincipal
 
     '------------------------------------------------------------ Hotel and Agendas
     Private Sub Hospedes_Click(sender As Object, e As EventArgs) Handles btnHotelClientes.Click
-        Listar("", "Hóspedes", "SELECT h.Codigo_Hotel AS Código, c.NomeCompleto AS Proprietário, a.NomeAnimal AS Animal, h.Entrada, h.Saida AS Saída, h.Valor, h.Pago " &
+        Listar("", "Hóspedes", "SELECT h.Codigo_Hotel AS Código, c.NomeCompleto AS Proprietário, a.NomeAnimal AS Animal, h.Entrada AS Data_Entrada, h.Saida AS Data_Saída, h.Valor, h.Pago " &
                "FROM hotel AS h LEFT JOIN animais AS a ON h.Codigo_Animal = a.Codigo_Animal LEFT JOIN clientes AS c ON a.Codigo_Proprietario = c.Codigo_Proprietario " &
                "WHERE h.id_assinante = @id_assinante ORDER BY h.Entrada", "c.NomeCompleto")
     End Sub

@@ -111,6 +111,7 @@ Public Class SistemaTests
     Public Sub FormSistemaSavesTheSettingsAndBacksUpTheRows()
         Id_do_Assinante = 2
         Executa("INSERT INTO agendatelefonica (id_assinante, Nome) VALUES (2, @p0)", "Ana O'Brien")
+        Executa("INSERT INTO castracoes (id_assinante, Obs) VALUES (2, @p0)", "Castrar Mimi")
         Dim Arquivo As String = ""
         Executar(Sub()
                      Dim Tela As New FormSistema
@@ -128,5 +129,7 @@ Public Class SistemaTests
         Assert.Contains("INSERT INTO assinantes", Texto)
         Assert.Contains("Clínica Nova", Texto)
         Assert.Contains("Ana O\'Brien", Texto)
+        Assert.Contains("INSERT INTO castracoes", Texto)
+        Assert.Contains("Castrar Mimi", Texto)
     End Sub
 End Class

@@ -113,9 +113,9 @@ Public Class TelaPrincipalTests
                      Principal.Close()
                  End Sub)
         Dim Texto = IO.File.ReadAllText(Planilha)
-        Assert.Contains("Rita Dona", Texto)
-        Assert.Contains("V10", Texto)
-        Assert.Contains(Today.AddDays(5).ToString("dd/MM/yyyy"), Texto)
+        Assert.Contains("'Rita Dona'", Texto)
+        Assert.Contains("'V10'", Texto)
+        Assert.Contains("'" & Today.AddDays(5).ToString("dd/MM/yyyy") & "'", Texto)
     End Sub
 
     <Fact>
