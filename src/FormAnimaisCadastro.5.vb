@@ -297,8 +297,6 @@ Pergunta:
         Y = vetorPosicao(10, 1)
         strLinha = NomeAnimalTextBox.Text
         myImpressao.DrawString(strLinha, f, Brushes.Black, X, Y)
-
-        myImpressao.Dispose()
     End Sub
 
     Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings

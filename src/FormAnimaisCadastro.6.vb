@@ -166,9 +166,15 @@ Partial Public Class FormAnimaisCadastro
             Mensagem("Registro salvo com sucesso.")
             If Not JaGravadaAplicVac() Then CadastraVacina()
         End If
-        ' A new animal gets its grids and its line in the owner's table (reloading that table
-        ' always would lose the row AbrirOutraFicha reads after saving).
-        If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa() : PreencheTabelaanimais()
+        ' A new animal gets its grids. The owner's table is reloaded after every save with its current
+        ' row kept, since AbrirOutraFicha reads that row after saving.
+        If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa()
+        Dim Atual As String = If(DataGridView1.CurrentRow Is Nothing, "", Convert.ToString(DataGridView1.CurrentRow.Cells("Codigo_Animal").Value))
+        Dim Coluna As Integer = If(DataGridView1.CurrentCell Is Nothing, 0, DataGridView1.CurrentCell.ColumnIndex)
+        PreencheTabelaanimais()
+        For Each Linha As DataGridViewRow In DataGridView1.Rows
+            If Atual <> "" AndAlso Convert.ToString(Linha.Cells("Codigo_Animal").Value) = Atual Then DataGridView1.CurrentCell = Linha.Cells(Coluna)
+        Next
         PreencheLabelProp()
         Return Salvo
     End Function

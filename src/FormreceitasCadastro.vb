@@ -463,6 +463,8 @@ Public Class FormreceitasCadastro
 
     Private Sub ButtonImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonImprimir.Click, ImprimirToolStripMenuItem.Click
         'esta rotina imprime direto na impressora (verificar antes se a impressora está ok)
+        ' (Mono's preview leaves its own print controller on the document; a printer's is put back)
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         PrintDocument1.Print()
     End Sub
 

@@ -68,21 +68,27 @@ Public Class AnimaisCadastroTests
     End Sub
 
     <Fact>
-    Public Sub GravarUpdatesTheAnimalAndTheDebtorOwnerInRed()
+    Public Sub GravarUpdatesTheAnimalTheOwnersTableAndTheDebtorOwnerInRed()
         Preparar()
         Dim Codigos() As String = Rex()
+        Consultar("INSERT INTO animais (id_assinante, Codigo_Proprietario, NomeAnimal) VALUES (2, " & Codigos(1) & ", 'Tobi')")
         Executar(Sub()
                      Dim f As FormAnimaisCadastro = Ficha(Codigos)
+                     f.NomeAnimalTextBox.Text = "Rex II"
                      f.PesoTextBox.Text = "32"
                      f.SaldoDevedorTextBox.Text = "100,00"
                      f.DevedorCheckBox.Checked = True
                      f.btnGravar.PerformClick()
                      Assert.Equal(Drawing.Color.Red, f.LabelNomeProp0.ForeColor)
+                     Assert.Equal("Rex II", f.DataGridView1.Item("NomeAnimal", 0).Value)
+                     f.TabControlanimais.SelectedTab = f.TabPageTabela
+                     f.btnProximo.PerformClick()
+                     Assert.Equal("Tobi", f.NomeAnimalTextBox.Text)
                      f.Close()
                  End Sub)
         Assert.Equal("32", Consultar("SELECT Peso FROM animais WHERE Codigo_Animal = " & Codigos(0)))
         Assert.Equal("S", Consultar("SELECT Devedor FROM clientes WHERE Codigo_Proprietario = " & Codigos(1)))
-        Assert.Equal(1L, CLng(Consultar("SELECT COUNT(*) FROM animais")))
+        Assert.Equal(2L, CLng(Consultar("SELECT COUNT(*) FROM animais")))
     End Sub
 
     ''' <summary>Types into the grid as the user does: Pares are column, text...; Linha -1 is the new line.</summary>
@@ -197,6 +203,41 @@ Public Class AnimaisCadastroTests
         Assert.StartsWith("{\rtf1", Documento)
         Assert.Contains("animal Rex, esp\'e9cie CANINA, ra\'e7a Labrador", Documento)
         Assert.Contains("de Maria Teste", Documento)
+    End Sub
+
+    <Fact>
+    Public Sub HemogramaCaoIsFilledWithTheAnimalsName()
+        Preparar()
+        Dim Codigos() As String = Rex()
+        Dim Arquivo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Arquivos", "Impressos", "HemogramaCao.rtf")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Arquivo)) ' as the build makes it beside the program
+        IO.File.Delete(Arquivo)
+        Executar(Sub()
+                     Dim f As FormAnimaisCadastro = Ficha(Codigos)
+                     f.HemogramaCaesToolStripMenuItem.PerformClick()
+                     f.Close()
+                 End Sub)
+        Dim Documento As String = IO.File.ReadAllText(Arquivo)
+        Assert.Contains("Rex", Documento)
+        Assert.Contains("Maria Teste", Documento)
+    End Sub
+
+    <Fact>
+    Public Sub VaccineCardPageIsDrawnAndItsGraphicsLeftUndisposed()
+        Preparar()
+        Dim Codigos() As String = Rex()
+        Using Pagina As New Drawing.Bitmap(850, 1200), g As Drawing.Graphics = Drawing.Graphics.FromImage(Pagina)
+            g.Clear(Drawing.Color.White)
+            Executar(Sub()
+                         Dim f As FormAnimaisCadastro = Ficha(Codigos)
+                         Dim Args As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(0, 0, 827, 1169), New Drawing.Rectangle(0, 0, 827, 1169), f.PrintDocument1.DefaultPageSettings)
+                         GetType(FormAnimaisCadastro).GetMethod("PrintDocument1_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.PrintDocument1, Args})
+                         f.Close()
+                     End Sub)
+            g.DrawLine(Drawing.Pens.Black, 0, 0, 1, 1) ' throws once the drawing has disposed it
+            ' The animal's name at its position of CartVacPosCampos.svt (40, 73) left ink on the page.
+            Assert.True(Enumerable.Range(40, 40).Any(Function(x) Enumerable.Range(73, 15).Any(Function(y) Pagina.GetPixel(x, y).R < 128)))
+        End Using
     End Sub
 
     <Fact>
