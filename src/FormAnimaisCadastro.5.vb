@@ -233,6 +233,9 @@ Pergunta:
 
     Private Sub PreencherToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreencherToolStripMenuItem.Click, btnPreencCartVac.Click
         PrintDialog1.ShowDialog()
+        ' Mono's print dialog leaves a printer's controller on the document, and the preview then prints
+        ' to the printer instead of the screen; a plain one lets the preview put its own.
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
