@@ -170,10 +170,9 @@ Partial Public Class FormAnimaisCadastro
         ' row kept, since AbrirOutraFicha reads that row after saving.
         If Novo Then CarregaTabelaVacAplic() : CarregaTabelaHotel() : CarregaTabelaTosa()
         Dim Atual As String = If(DataGridView1.CurrentRow Is Nothing, "", Convert.ToString(DataGridView1.CurrentRow.Cells("Codigo_Animal").Value))
-        Dim Coluna As Integer = If(DataGridView1.CurrentCell Is Nothing, 0, DataGridView1.CurrentCell.ColumnIndex)
         PreencheTabelaanimais()
         For Each Linha As DataGridViewRow In DataGridView1.Rows
-            If Atual <> "" AndAlso Convert.ToString(Linha.Cells("Codigo_Animal").Value) = Atual Then DataGridView1.CurrentCell = Linha.Cells(Coluna)
+            If Atual <> "" AndAlso Convert.ToString(Linha.Cells("Codigo_Animal").Value) = Atual Then DataGridView1.CurrentCell = Linha.Cells(0)
         Next
         PreencheLabelProp()
         Return Salvo
