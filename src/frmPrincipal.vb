@@ -246,6 +246,17 @@ Partial Public Class frmPrincipal
                "RelCompra", Function(id, acao) New FormContasAPagarCadastro(id, acao))
     End Sub
 
+    Private Sub Calculos_Click(sender As Object, e As EventArgs) Handles btnCalcFinanc.Click, CálculosToolStripMenuItem.Click
+        Dim Rotinas As New ClasseRotinasDiversas
+        If Not Rotinas.PodeEntrar("CONTABILIDADE", True) Then Exit Sub
+        Try
+            ' The system's calculator: calc.exe on Windows, xcalc (Debian's x11-apps) under Mono on Linux.
+            System.Diagnostics.Process.Start(If(Environment.OSVersion.Platform = PlatformID.Unix, "xcalc", "calc.exe"))
+        Catch
+            MsgBox("Calculadora não encontrada" & vbCrLf & Err.Description)
+        End Try
+    End Sub
+
     Private Sub LivroCaixa_Click(sender As Object, e As EventArgs) Handles btnContabilidade.Click, LivroCaixaToolStripMenuItem.Click
         Listar("CONTABILIDADE", "Livro Caixa", "SELECT Codigo_Referente AS Código, Data, Cliente, Cidade, Referente, Veterinario AS Veterinário, Entrada, Saida AS Saída, " &
                "FormaDePgto AS Forma_de_Pgto FROM livrocaixa WHERE id_assinante = @id_assinante ORDER BY Data", "Cliente")

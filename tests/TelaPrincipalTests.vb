@@ -139,6 +139,20 @@ Public Class TelaPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub CalculosStartsTheCalculator()
+        ' .ci/test's stand-in xcalc notes its start in abertos.txt, in the tests' home.
+        Dim Notas = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "abertos.txt")
+        IO.File.Delete(Notas)
+        Executar(Sub() Clicar("btnCalcFinanc").Close())
+        For i = 1 To 50
+            If IO.File.Exists(Notas) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Contains("Acesso liberado.", Mensagens)
+        Assert.Contains("xcalc", IO.File.ReadAllLines(Notas))
+    End Sub
+
+    <Fact>
     Public Sub Level1UserIsRefusedContabilidade()
         Id_do_Assinante = 1
         strUsuarioNivelAcesso = "1"
