@@ -139,17 +139,26 @@ Public Class TelaPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub CalculosStartsTheCalculator()
+    Public Sub CalculosStartsTheCalculatorAndRefusesLevel4()
         ' .ci/test's stand-in xcalc notes its start in abertos.txt, in the tests' home.
         Dim Notas = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "abertos.txt")
         IO.File.Delete(Notas)
+        Id_do_Assinante = 1
+        strUsuarioNivelAcesso = "4"
+        Try
+            Executar(Sub() Clicar("btnCalcFinanc").Close())
+        Finally
+            Id_do_Assinante = 2
+            strUsuarioNivelAcesso = ""
+        End Try
+        Assert.Contains("Entre em contato com o administrador.", Mensagens)
         Executar(Sub() Clicar("btnCalcFinanc").Close())
         For i = 1 To 50
             If IO.File.Exists(Notas) Then Exit For
             Threading.Thread.Sleep(100)
         Next
         Assert.Contains("Acesso liberado.", Mensagens)
-        Assert.Contains("xcalc", IO.File.ReadAllLines(Notas))
+        Assert.Equal({"xcalc"}, IO.File.ReadAllLines(Notas))
     End Sub
 
     <Fact>
