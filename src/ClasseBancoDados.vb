@@ -312,12 +312,15 @@ Public Class ClasseBancoDados
     Public Function Proximo_Maior_Id(ByVal tabela As String, ByVal id As String) As String
         Dim num As Integer
 
-        ' Example: a MAX of 41 returns "42". On an empty table MAX gives NULL, and converting its
-        ' empty text to Integer throws.
+        ' Example: a MAX of 41 returns "42". On an empty table MAX gives NULL, and "1" is
+        ' returned.
         AtivaRdrRegistro("SELECT MAX(" & id & ") FROM " & tabela)
-        rdrRegistro.Read()
-        num = rdrRegistro(0).ToString
-        rdrRegistro.Dispose()
+        Try
+            rdrRegistro.Read()
+            If Not IsDBNull(rdrRegistro(0)) Then num = rdrRegistro(0).ToString
+        Finally
+            rdrRegistro.Dispose()
+        End Try
         num += 1
         Return num.ToString
 
@@ -325,12 +328,14 @@ Public Class ClasseBancoDados
     Public Function Maior_Id(ByVal tabela As String, ByVal id As String) As String
         Dim num As Integer
 
-        ' The same query as Proximo_Maior_Id without the increment. An empty table throws in the
-        ' same way.
+        ' The same query as Proximo_Maior_Id without the increment. An empty table returns "0".
         AtivaRdrRegistro("SELECT MAX(" & id & ") FROM " & tabela)
-        rdrRegistro.Read()
-        num = rdrRegistro(0).ToString
-        rdrRegistro.Dispose()
+        Try
+            rdrRegistro.Read()
+            If Not IsDBNull(rdrRegistro(0)) Then num = rdrRegistro(0).ToString
+        Finally
+            rdrRegistro.Dispose()
+        End Try
         Return num.ToString
 
     End Function
