@@ -4,7 +4,7 @@ Partial Public Class ClasseRotinasDiversas
         Cabecalho = ""
 
         Dim cab As RichTextBox = New RichTextBox
-        Dim Img As Image
+        Dim Img As Image = Nothing
         If Logotipo Then
             cab.SelectionAlignment = HorizontalAlignment.Center
             Try
@@ -16,6 +16,8 @@ Partial Public Class ClasseRotinasDiversas
                 cab.Paste()
                 cab.SelectedText = Cabecalho & Chr(13)
             Catch err As Exception
+            Finally
+                If Img IsNot Nothing Then Img.Dispose()
             End Try
         End If
 
@@ -149,7 +151,6 @@ Partial Public Class ClasseRotinasDiversas
         Dim ComAcento() As String
         Dim SemAcento() As String
         Dim i, j, p, Sw As Integer
-        Dim Tam As Integer
         Dim carac As String
 
         ReDim ComAcento(25)
@@ -187,10 +188,10 @@ Partial Public Class ClasseRotinasDiversas
             Lugar = 1
             i = i + 1
         Loop While i <= 24
-        Tam = Texto.Length
 
         'TRANSFORMANDO Chr(13)Chr(10) E Chr(10) PARA \PAR
-        For i = 1 To Tam
+        i = 1
+        Do While i <= Texto.Length
             carac = Mid(Texto, i, 1)
             ' Only a CR followed by an LF becomes "\par "; a lone CR or LF is left as it is.
             If carac = Chr(10) Then
@@ -200,7 +201,8 @@ Partial Public Class ClasseRotinasDiversas
                 End If
             End If
 
-        Next
+            i = i + 1
+        Loop
 
         TransformaRtf = Texto
 
@@ -287,18 +289,18 @@ Partial Public Class ClasseRotinasDiversas
         Dim Cabecalho As String
         ' Accented letters become RTF escapes here so they can be matched against the raw text of
         ' the RTF file.
-        Cabecalho = TransformaRtf(vdados(8))
+        Cabecalho = TransformaRtf((vdados(8)))
         Dim Acentos() As String = {"\'e0", "\'c0", "\'e1", "\'c1", "\'e3", "\'c3", "\'e2", "\'c2", "\'e9", "\'c9", "\'ed", "\'cd", "\'f3", "\'d3", "\'f4", "\'d4", "\'fa", "\'da", "\'e7", "\'c7", "\'f5", "\'d5", "\'ca", "\'ea"}
         Dim Linha(50) As String
         'retira acentos
         For i = 1 To 3
             Select Case i
                 Case 1
-                    Cabecalho = TransformaRtf(vdados(8))
+                    Cabecalho = TransformaRtf((vdados(8)))
                 Case 2
-                    Cabecalho = TransformaRtf(vdados(1))
+                    Cabecalho = TransformaRtf((vdados(1)))
                 Case 3
-                    Cabecalho = TransformaRtf(vdados(4))
+                    Cabecalho = TransformaRtf((vdados(4)))
             End Select
             If Relatorio Then
                 MsgBox("Pesquisando: " & Cabecalho, , "Conferindo")
@@ -434,7 +436,7 @@ Partial Public Class ClasseRotinasDiversas
     End Function
 
     Public Function Formatar(ByRef TextoParaFormatar As String, ByVal LarguraFolha As Integer, ByVal TamanhoFonte As Integer)
-        Dim ContaCaracteres, UltEspaco, J, Tam As Integer
+        Dim ContaCaracteres, UltEspaco, J, Tam, Volta As Integer
         Dim Texto As String
 
         Texto = TextoParaFormatar
@@ -451,9 +453,12 @@ Partial Public Class ClasseRotinasDiversas
                     If (Asc(Mid(Texto, ContaCaracteres + 1, 1)) <> 10) Then
                         If (Asc(Mid(Texto, ContaCaracteres + 1, 1)) <> 13) Then
                             ' Stepping back to the last space makes the break fall between words.
-                            Do While (Mid(Texto, ContaCaracteres, 1) <> " ")
+                            ' With no space on the current line, the break stays where the line is full.
+                            Volta = ContaCaracteres
+                            Do While ContaCaracteres > UltEspaco AndAlso (Mid(Texto, ContaCaracteres, 1) <> " ")
                                 ContaCaracteres = ContaCaracteres - 1
                             Loop
+                            If ContaCaracteres <= UltEspaco Then ContaCaracteres = Volta
                             Texto = Left(Texto, ContaCaracteres) & vbCrLf & Right(Texto, Tam - ContaCaracteres)
                             Tam = Len(Texto)
                             UltEspaco = ContaCaracteres + 3
