@@ -224,7 +224,7 @@ Partial Public Class ClasseRotinasDiversas
             U = 10
             xEscala = Resultado & " E " & Unidade(ValorComoTexto, U)
         Else
-            xEscala = ValorComoTexto
+            If Resultado = "" Then xEscala = ValorComoTexto
         End If
         Return xEscala
     End Function
@@ -269,7 +269,7 @@ Partial Public Class ClasseRotinasDiversas
             U = 10
             xEscala = Resultado & " E " & Unidade(ValorComoTexto, U)
         Else
-            xEscala = ValorComoTexto
+            If Resultado = "" Then xEscala = ValorComoTexto
         End If
         Return xEscala
     End Function
