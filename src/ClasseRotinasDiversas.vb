@@ -9,8 +9,9 @@ Partial Public Class ClasseRotinasDiversas
     Function ExisteTabela(ByVal tabela As String)
         Dim existe As Boolean
         existe = True
+        Dim banco As ClasseBancoDados = Nothing
         Try
-            Dim banco As New ClasseBancoDados
+            banco = New ClasseBancoDados
             Dim SQL As String
 
             banco.Abrir()
@@ -20,6 +21,8 @@ Partial Public Class ClasseRotinasDiversas
             banco.rdrRegistro.Read()
         Catch ex As Exception
             existe = False
+        Finally
+            If banco IsNot Nothing Then banco.Fechar()
         End Try
 
         Return existe
