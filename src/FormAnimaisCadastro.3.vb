@@ -72,45 +72,49 @@ Partial Public Class FormAnimaisCadastro
         strConteudoRTF = ""
         strSQL = "SELECT rtf FROM impressos WHERE id_assinante = " & Id_do_Assinante & " AND nome = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(NomeImpresso) & "'"
 
-        Dim BD As New ClasseBancoDados
-        BD.Abrir()
         Try
-            BD.AtivaRdrRegistro(strSQL)
-            ' Only the first row is used. With no row, reading column 0 throws, the message is
-            ' shown, and an empty template is still filled and written.
-            BD.rdrRegistro.Read()  'somente o primeiro registro
-            strConteudoRTF = BD.rdrRegistro(0).ToString
-            ' "~" and "|" both become "\", so neither character can stay literal in a stored
-            ' template.
-            strConteudoRTF = Replace(strConteudoRTF, "¨", "'") 'caracter apóstrofo' trocado porq dá erro de sintaxe no SQL
-            strConteudoRTF = Replace(strConteudoRTF, "~", "\")
-            strConteudoRTF = Replace(strConteudoRTF, "|", "\")
-        Catch ex As Exception
-            MsgBox("Não localizado o registro:  " & NomeImpresso, , "Cadastre o Arquivo em Impressos")
-        End Try
-        BD.Fechar()
+            Dim BD As New ClasseBancoDados
+            BD.Abrir()
+            Try
+                BD.AtivaRdrRegistro(strSQL)
+                ' Only the first row is used. With no row, reading column 0 throws, the message is
+                ' shown, and an empty template is still filled and written.
+                BD.rdrRegistro.Read()  'somente o primeiro registro
+                strConteudoRTF = BD.rdrRegistro(0).ToString
+                ' "~" and "|" both become "\", so neither character can stay literal in a stored
+                ' template.
+                strConteudoRTF = Replace(strConteudoRTF, "¨", "'") 'caracter apóstrofo' trocado porq dá erro de sintaxe no SQL
+                strConteudoRTF = Replace(strConteudoRTF, "~", "\")
+                strConteudoRTF = Replace(strConteudoRTF, "|", "\")
+            Catch ex As Exception
+                MsgBox("Não localizado o registro:  " & NomeImpresso, , "Cadastre o Arquivo em Impressos")
+            End Try
+            BD.Fechar()
 
-        If Cabecalho = True Then
-            strCabecalho = Rotinas.RetornaTextoCabecalho
-            ' Drops the header's last character, and the "}" appended below closes the combined
-            ' document. An empty header makes the length -1, which Mid rejects with an exception.
-            strCabecalho = Mid(strCabecalho.Trim, 1, strCabecalho.Trim.Length - 1)
-        End If
+            If Cabecalho = True Then
+                strCabecalho = Rotinas.RetornaTextoCabecalho
+                ' Drops the header's last character, and the "}" appended below closes the combined
+                ' document. An empty header makes the length -1, which Mid rejects with an exception.
+                strCabecalho = Mid(strCabecalho.Trim, 1, strCabecalho.Trim.Length - 1)
+            End If
 
-        ' Clients run before animals. NOMECOMPLETO and DataAlteracao appear in both lists, so they
-        ' are filled from the owner, and their markers are already gone by the animals pass.
-        strConteudoRTF = PreencheCamposPasta(strConteudoRTF, "clientes", Maiusculas, xVar1, xVar2, xVar3)
-        strConteudoRTF = PreencheCamposPasta(strConteudoRTF, "animais", Maiusculas, xVar1, xVar2, xVar3)
+            ' Clients run before animals. NOMECOMPLETO and DataAlteracao appear in both lists, so they
+            ' are filled from the owner, and their markers are already gone by the animals pass.
+            strConteudoRTF = PreencheCamposPasta(strConteudoRTF, "clientes", Maiusculas, xVar1, xVar2, xVar3)
+            strConteudoRTF = PreencheCamposPasta(strConteudoRTF, "animais", Maiusculas, xVar1, xVar2, xVar3)
 
-        If Cabecalho = True Then
-            strConteudoRTF = strCabecalho & strConteudoRTF & "}"
-        End If
+            If Cabecalho = True Then
+                strConteudoRTF = strCabecalho & strConteudoRTF & "}"
+            End If
 
-        Try
-            objArqImp.Write(strConteudoRTF)
+            Try
+                objArqImp.Write(strConteudoRTF)
+                objArqImp.Close()
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+            End Try
+        Finally
             objArqImp.Close()
-        Catch ex As Exception
-            MsgBox(ex.ToString)
         End Try
 
         'executar o arquivo
@@ -135,13 +139,14 @@ Partial Public Class FormAnimaisCadastro
     Public Sub AbrirArquivoBase(ByVal NomeArquivo As String, ByVal Cabecalho As Boolean, ByVal Maiusculas As Boolean,
                                 ByVal xVar1 As String, ByVal xVar2 As String, ByVal xVar3 As String)
         Dim Rotinas As New ClasseRotinasDiversas
+        Dim arquivoRtf As IO.StreamReader = Nothing : Dim objArqImp As IO.StreamWriter = Nothing
         Try
             Dim Path As String = My.Application.Info.DirectoryPath & "\Arquivos\Impressos\" & NomeArquivo
             Dim PathRTF As String = My.Application.Info.DirectoryPath & "\Arquivos\RTF\" & NomeArquivo
             ' Templates are read in the system ANSI code page from Arquivos\RTF. The filled copy
             ' goes to Arquivos\Impressos under the same name and overwrites it.
-            Dim arquivoRtf As IO.StreamReader = New IO.StreamReader(PathRTF, System.Text.Encoding.Default)
-            Dim objArqImp As IO.StreamWriter = New IO.StreamWriter(Path)
+            arquivoRtf = New IO.StreamReader(PathRTF, System.Text.Encoding.Default)
+            objArqImp = New IO.StreamWriter(Path)
             Dim stemp As String = arquivoRtf.ReadToEnd()
             arquivoRtf.Close()
 
@@ -170,6 +175,9 @@ Partial Public Class FormAnimaisCadastro
             Rotinas.ExecutarArquivo(Path)
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If arquivoRtf IsNot Nothing Then arquivoRtf.Close()
+            If objArqImp IsNot Nothing Then objArqImp.Close()
         End Try
     End Sub
 
@@ -262,9 +270,8 @@ Partial Public Class FormAnimaisCadastro
                                     " FROM vacinasaplicadas AS v WHERE v.Codigo_Animal = " & strCodigoAnimal & _
                                     " ORDER BY v.Data"
                         ' Lists the animal's applied vaccines by date and ends with an RTF
-                        ' paragraph break. A failure is ignored and leaves ConteudoTraduzido as it
-                        ' was.
-                        Try : ConteudoTraduzido = Rotinas.TransformaRtf(Rotinas.Tabela_str(strSql)) & "\par " : Catch ex As Exception : End Try
+                        ' paragraph break. A failure is shown and leaves the list empty.
+                        Try : ConteudoTraduzido = Rotinas.TransformaRtf(Rotinas.Tabela_str(strSql)) & "\par " : Catch ex As Exception : ConteudoTraduzido = "" : MsgBox(ex.ToString) : End Try
 
                     Case "DATARETORNO", "DATADAULTIMAVACINA1", "DATADAPROXIMAVACINA1", "DATADAULTIMAVACINA2", _
                         "DATADAPROXIMAVACINA2", "DATAALTERACAO", "DATADIVIDA" 'formato "AAAA-MM-DD"
@@ -321,9 +328,9 @@ Partial Public Class FormAnimaisCadastro
 
     Private Sub DevedorCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DevedorCheckBox.CheckedChanged
         DevedorEmVermelho()
-        ' Val reads only up to the comma, so "150,00" counts as 150 but a balance of "0,50" counts
-        ' as 0 and clears without confirmation.
-        If DevedorCheckBox.Checked = False And Val(SaldoDevedorTextBox.Text) > 0 Then 'foi desmarcado
+        ' The comma is read as the decimal point, so "150,00" counts as 150 and a balance of "0,50"
+        ' counts as 0.5.
+        If DevedorCheckBox.Checked = False And Val(Replace(SaldoDevedorTextBox.Text, ",", ".")) > 0 Then 'foi desmarcado
             'Pago  valor total?
             Dim strMsg, strTit As String : strMsg = "Foi pago o valor de R$ " & SaldoDevedorTextBox.Text & "." : strTit = NomeCompletoTextBox.Text
             If MsgBoxResult.No = MsgBox(strMsg, MsgBoxStyle.YesNo, strTit) Then
@@ -352,9 +359,9 @@ Partial Public Class FormAnimaisCadastro
     ''' True means no cash-book insert is needed.
     ''' </summary>
     Private Function JaGravadoNoLivroCaixa() As Boolean
-        ' Zero credit reports "already recorded" so no cash-book entry follows. Val also reads
-        ' "0,50" as 0.
-        If Val(CreditoTextBox.Text) = 0 Then 'Não há dinheiro para gravar
+        ' Zero credit reports "already recorded" so no cash-book entry follows. The comma is read
+        ' as the decimal point, so "0,50" counts as 0.5.
+        If Val(Replace(CreditoTextBox.Text, ",", ".")) = 0 Then 'Não há dinheiro para gravar
             Return True
         End If
         Dim Rotinas As New ClasseRotinasDiversas
