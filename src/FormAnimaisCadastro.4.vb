@@ -117,13 +117,13 @@ Partial Public Class FormAnimaisCadastro
                 .Text &= "CONSULTA"
             End If
 
-            ' Val reads only leading digits and a dot, so "0,50" gives 0 and no payment is added.
+            ' The comma is read as the decimal point, so "0,50" counts as 0.5.
             ' strCredito falls back to "0,00" when CDbl cannot parse the text.
-            If Val(CreditoTextBox.Text) > 0 Then
+            If Val(Replace(CreditoTextBox.Text, ",", ".")) > 0 Then
                 .Text &= ". " & FormaPagComboBox.Text & " R$ " & strCredito
             End If
             Try
-                If Val(SaldoDevedorTextBox.Text) > 0 Then
+                If Val(Replace(SaldoDevedorTextBox.Text, ",", ".")) > 0 Then
                     .Text &= ". DEVE R$ " & Format(CDbl(SaldoDevedorTextBox.Text), "#,###.00").ToString
                 End If
             Catch ex As Exception
@@ -166,6 +166,7 @@ Partial Public Class FormAnimaisCadastro
             Dim bd As New ClasseBancoDados
             bd.Abrir()
             DataGridView1.DataSource = bd.RetornaTable(strSQL)
+            bd.Fechar()
             AcertaTabelaAnimal()
             PreencheTextBoxAnimais()
         Catch ex As Exception
@@ -178,12 +179,16 @@ Partial Public Class FormAnimaisCadastro
     Private Sub AcertaTabelaAnimal()
         Dim rotinas As New ClasseRotinasDiversas
         Dim UltimaVacina1, DataDasVacinas2 As String
-        ' A row whose conversion throws is skipped. If column 4 fails, column 6 of that row is
-        ' left unconverted too.
+        ' A date whose conversion throws is left as it is. Columns 4 and 6 are converted
+        ' independently.
         For linha = 0 To DataGridView1.RowCount - 1
             Try
                 UltimaVacina1 = DataGridView1.Item(4, linha).Value
                 DataGridView1.Item(4, linha).Value = rotinas.DesinverteData(UltimaVacina1)
+            Catch ex As Exception
+
+            End Try
+            Try
                 DataDasVacinas2 = DataGridView1.Item(6, linha).Value
                 DataGridView1.Item(6, linha).Value = rotinas.DesinverteData(DataDasVacinas2)
             Catch ex As Exception
@@ -268,10 +273,12 @@ Partial Public Class FormAnimaisCadastro
                     ' An empty code from the search form means the user picked no owner.
                     If strNovoProprietario.Length = 0 Then
                         MsgBox("Operação cancelada")
+                        bd.Fechar()
                         Exit Sub
                     End If
 
                     Try
+                        bd.Fechar()
                         bd = New ClasseBancoDados
                         bd.Abrir()
                         rotinas = New ClasseRotinasDiversas
@@ -296,6 +303,7 @@ Partial Public Class FormAnimaisCadastro
                     End Select
 
                 Else
+                    bd.Fechar()
                     Exit Sub
                 End If
 
@@ -341,8 +349,8 @@ Partial Public Class FormAnimaisCadastro
             MsgBox("Você ainda não cadastrou sua senha do Gmail")
             If rotinas.PodeEntrar("CONFIGURACOES", True) Then
                 FormSistema.Show()
-                Exit Sub
             End If
+            Exit Sub
         End If
 
 
@@ -454,8 +462,8 @@ Partial Public Class FormAnimaisCadastro
             formnovoemail.Body = body
             formnovoemail.IsBodyHtml = True
             formnovoemail.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure
-            ' The whole field, commas included, is passed as the reply-to list.
-            formnovoemail.ReplyToList.Add(EmailTextBox.Text)
+            ' Replies go to the clinic's Gmail account.
+            formnovoemail.ReplyToList.Add(config.Gmail)
             client.Send(formnovoemail)
             MsgBox("E-mail enviado com sucesso")
 
