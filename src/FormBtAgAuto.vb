@@ -114,9 +114,9 @@ Public Class FormBtAgAuto
                        & Escapar(Codigo_Proprietario) & "', '" _
                        & Escapar(Procedimento) & "', '" _
                        & Escapar(Credito) & "', " _
-                       & " '" & Situacao & "', '" _
+                       & " '" & Pago & "', '" _
                        & Escapar(Transporte) & "', '" _
-                       & Pago & "')"
+                       & Situacao & "')"
             ' Each insert opens its own connection with no shared transaction. If a later insert
             ' fails, the rows already inserted remain.
             Try
@@ -129,11 +129,13 @@ Public Class FormBtAgAuto
                     Exit Sub
                 Else
                     MsgBox("Inserido registro com sucesso.", vbOKOnly, "Banho e Tosa - " + Datas(Cont))
-                    Conn.Fechar()
                 End If
             Catch ex As Exception
                 ' An exception only shows a message, and the loop goes on to the next date.
                 MsgBox(ex.ToString)
+            Finally
+                If Conn IsNot Nothing Then Conn.Fechar()
+                Conn = Nothing
             End Try
         Next
         Me.Close()
