@@ -82,7 +82,8 @@ Public Class FormCalcDose
 
     Private Sub Calcular()
 
-        ' An empty field leaves the previous result showing.
+        ' An empty field leaves the result blank.
+        RESULTADOLabel.Text = ""
         If Len(DOSETextBox.Text) = 0 Then Exit Sub
         If Len(PESOTextBox.Text) = 0 Then Exit Sub
         If Len(CONCENTRACAOTextBox.Text) = 0 Then Exit Sub
