@@ -31,15 +31,17 @@ Public Class FormCompromissosCadastro
             Dim BD As New ClasseBancoDados
 
             BD.Abrir()
-            BD.AtivaRdrRegistro(comandoSQL)
-            BD.rdrRegistro.Read()
+            Try
+                BD.AtivaRdrRegistro(comandoSQL)
+                BD.rdrRegistro.Read()
 
-            ' The Data column is read as text and passed through DesinverteData before CDate. If
-            ' no row matches, reading the field throws and the catch reports it.
-            Me.DateTimePicker1.Value = CDate(Rotinas.DesinverteData(BD.rdrRegistro("Data").ToString))
-            Me.CompromissosTextBox.Text = BD.rdrRegistro("Compromissos").ToString
-
-            BD.Fechar()
+                ' The Data column is read as text and passed through DesinverteData before CDate. If
+                ' no row matches, reading the field throws and the catch reports it.
+                Me.DateTimePicker1.Value = CDate(Rotinas.DesinverteData(BD.rdrRegistro("Data").ToString))
+                Me.CompromissosTextBox.Text = BD.rdrRegistro("Compromissos").ToString
+            Finally
+                BD.Fechar()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString, , "Erro ao carregar campos")
