@@ -32,9 +32,9 @@ Public Class FormContasAPagarCadastro
             Dim rotinas As New ClasseRotinasDiversas
             Dim xComandoSQL As String = ""
 
-            Try
+            Dim b As New ClasseBancoDados
 
-                Dim b As New ClasseBancoDados
+            Try
 
                 b.Abrir()
 
@@ -57,11 +57,11 @@ Public Class FormContasAPagarCadastro
                 ValorCompraTextBox.Text = b.rdrRegistro("ValorCompra").ToString
                 ValorDespesasTextBox.Text = b.rdrRegistro("ValorDespesas").ToString
 
-                b.Fechar()
-
             Catch ex As Exception
                 ' Se capturar erros na conexão.
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                b.Fechar()
             End Try
 
         End If
