@@ -17,18 +17,19 @@ Public Class FormEspFarm
     Private Sub PreencherCampos()
 
         If strValorCodRegistro <> "" Then
+            Dim ban As New ClasseBancoDados
             Try
                 Dim sql As String = "SELECT * FROM espfarm WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_EspFarm = " & strValorCodRegistro
 
-                Dim ban As New ClasseBancoDados
                 ban.Abrir()
                 ban.AtivaRdrRegistro(sql)
                 ban.rdrRegistro.Read()
                 EspFarmTextBox.Text = ban.rdrRegistro("Descritivo").ToString
-                ban.Fechar()
 
             Catch ex As Exception
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                ban.Fechar()
             End Try
         End If
 
