@@ -74,9 +74,9 @@ Public Class FormEstudosCadastro
         End Try
 
         If strValorCodRegistro <> "" Then
+            Dim xBanco As New ClasseBancoDados
             Try
                 SQL = "SELECT * FROM estudos WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_Estudo = " & strValorCodRegistro
-                Dim xBanco As New ClasseBancoDados
                 xBanco.Abrir()
                 xBanco.AtivaRdrRegistro(SQL)
                 xBanco.rdrRegistro.Read()
@@ -86,9 +86,10 @@ Public Class FormEstudosCadastro
                 strtextoEstudo = Replace(strtextoEstudo, "¨", "'")
                 strtextoEstudo = Replace(strtextoEstudo, "~", "\")
                 EstudoRichTextBox.Rtf = strtextoEstudo
-                xBanco.Fechar()
             Catch ex As Exception
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                xBanco.Fechar()
             End Try
         End If
 
