@@ -13,11 +13,10 @@ Public Class FormEx_LabCadastro
 
     Private Sub PreencherCampos()
         If strValorCodRegistro <> "" Then
+            Dim bancodados As New ClasseBancoDados
             Try
                 Dim SelectLab As String = "SELECT * FROM ex_laboratorio " &
                             "WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_exame = " & CLng(strValorCodRegistro)
-
-                Dim bancodados As New ClasseBancoDados
 
                 bancodados.Abrir()
                 bancodados.AtivaRdrRegistro(SelectLab)
@@ -31,10 +30,10 @@ Public Class FormEx_LabCadastro
                 MinimoTextBox.Text = bancodados.rdrRegistro.Item("Minimo").ToString
                 MaximoTextBox.Text = bancodados.rdrRegistro.Item("Maximo").ToString
 
-                bancodados.Fechar()
-
             Catch ex As Exception
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                bancodados.Fechar()
             End Try
         End If
     End Sub
