@@ -25,27 +25,29 @@ Public Class FormHonorariosCadastro
         Dim comando As String
 
         If strValorCodHonorario <> "" Then
+            Dim CadastroDB As ClasseBancoDados = Nothing
             Try
                 comando = "SELECT * FROM honorarios " &
                            "WHERE id_assinante = " & Id_do_Assinante &
                            " AND Código = " & CLng(Val(strValorCodHonorario))
-                Dim CadastroDB As ClasseBancoDados
 
                 CadastroDB = New ClasseBancoDados
                 CadastroDB.Abrir()
                 CadastroDB.AtivaRdrRegistro(comando)
-                ' If no row matches, the field reads below throw and end in the Catch, so Fechar
-                ' is not reached.
+                ' If no row matches, the field reads below throw and end in the Catch; Fechar
+                ' still runs in the Finally.
                 CadastroDB.rdrRegistro.Read()
 
                 ProcedimenotTextBox.Text = CadastroDB.rdrRegistro("Procedimento").ToString
                 CodigoCategoriaTextBox.Text = CadastroDB.rdrRegistro("Categoria").ToString
                 ValorTextBox.Text = CadastroDB.rdrRegistro("Valor").ToString
 
-                CadastroDB.Fechar()
-
             Catch ex As Exception
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                If CadastroDB IsNot Nothing Then
+                    CadastroDB.Fechar()
+                End If
             End Try
 
         End If
