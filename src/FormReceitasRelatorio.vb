@@ -10,12 +10,12 @@ Public Class FormReceitasRelatorio
         Dim cData As New ClasseRotinasDiversas
         Dim objeto_bd As New ClasseBancoDados
 
-        objeto_bd.Abrir()
-
         ' CDate parses with the current culture, the same one ToShortDateString uses in Load, so
         ' the default dates convert back; text that is not a date throws here, outside any Try.
         ConsultaDe = cData.DataInvertida(CDate(ToolStripTextBoxDe.Text), False)
         ConsultaAte = cData.DataInvertida(CDate(ToolStripTextBoxAte.Text), False)
+
+        objeto_bd.Abrir()
 
         ' The branch is chosen by the exact combo text, which must match the Items strings set in
         ' the designer; any other typed text falls through to the medication totals.
@@ -44,6 +44,8 @@ Public Class FormReceitasRelatorio
                 End With
 
             Catch ex As Exception
+                DataGridView1.DataSource = Nothing
+                MsgBox(ex.Message)
 
             End Try
 
@@ -56,8 +58,7 @@ Public Class FormReceitasRelatorio
                                 "FROM relat_receitas INNER JOIN medicamentos ON (relat_receitas.Codigo_Medicamento = medicamentos.Codigo_Medicamento) " &
                                 "WHERE relat_receitas.id_assinante = " & Id_do_Assinante & " AND relat_receitas.Codigo_Animal = 0 AND (relat_receitas.data  BETWEEN '" & ConsultaDe & "' AND '" & ConsultaAte & "') " &
                                 "ORDER BY relat_receitas.data,medicamentos.NOME"
-            ' If the query throws, DataSource is not replaced and the grid keeps the previous
-            ' result.
+            ' If the query throws, the grid is cleared and the error is shown.
             Try
 
                 With DataGridView1
@@ -69,6 +70,8 @@ Public Class FormReceitasRelatorio
                 End With
 
             Catch ex As Exception
+                DataGridView1.DataSource = Nothing
+                MsgBox(ex.Message)
 
             End Try
 
@@ -94,6 +97,8 @@ Public Class FormReceitasRelatorio
                 End With
 
             Catch ex As Exception
+                DataGridView1.DataSource = Nothing
+                MsgBox(ex.Message)
 
             End Try
 
