@@ -19,13 +19,14 @@ Public Class FormTelefonesCadastro
 
         If strValorCodRegistro <> "" Then
 
+            Dim nBanco As New ClasseBancoDados
+
             Try
 
                 Dim strSQL As String = "SELECT * FROM agendatelefonica " & _
                     "WHERE id_assinante = " & Id_do_Assinante & _
                     " AND Codigo_Nome = " & strValorCodRegistro
 
-                Dim nBanco As New ClasseBancoDados
                 nBanco.Abrir()
                 nBanco.AtivaRdrRegistro(strSQL)
                 nBanco.rdrRegistro.Read()
@@ -37,10 +38,11 @@ Public Class FormTelefonesCadastro
                 EstadoTextBox.Text = nBanco.rdrRegistro("Estado").ToString
                 FoneTextBox.Text = nBanco.rdrRegistro("Fone").ToString
                 NomeTextBox.Text = nBanco.rdrRegistro("Nome").ToString
-                nBanco.Fechar()
 
             Catch ex As Exception
                 MsgBox(ex.ToString, MsgBoxStyle.OkOnly, "Erro ao carregar campos")
+            Finally
+                nBanco.Fechar()
             End Try
 
         End If
