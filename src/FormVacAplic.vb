@@ -94,31 +94,39 @@ Public Class FormVacAplic
 
         BancoDados.Abrir()
 
-        'Verificando ação
-        If Acao = "ADICIONAR" Then
-            'inclusão
-            BancoDados.ComandoSQL = "INSERT INTO vacinasaplicadas (Data, VacinaAplicada, id_assinante, Codigo_Animal) VALUES (@Data, @VacinaAplicada, @id_assinante, @Codigo_Animal)"
-        Else
-            'edição
-            BancoDados.ComandoSQL = "UPDATE vacinasaplicadas SET Data = @Data, VacinaAplicada = @VacinaAplicada WHERE Codigo_VacinaAplicada = @Codigo_VacinaAplicada"
-        End If
+        Try
 
-        ' Monta a query
-        BancoDados.CriaComandoSQL()
+            'Verificando ação
+            If Acao = "ADICIONAR" Then
+                'inclusão
+                BancoDados.ComandoSQL = "INSERT INTO vacinasaplicadas (Data, VacinaAplicada, id_assinante, Codigo_Animal) VALUES (@Data, @VacinaAplicada, @id_assinante, @Codigo_Animal)"
+            Else
+                'edição
+                BancoDados.ComandoSQL = "UPDATE vacinasaplicadas SET Data = @Data, VacinaAplicada = @VacinaAplicada WHERE Codigo_VacinaAplicada = @Codigo_VacinaAplicada"
+            End If
 
-        'adicionando parâmetros
-        BancoDados.AdicionaParametros("@Data", rotRotinas.DataInvertida(CDate(TextBoxData.Text), False))
-        BancoDados.AdicionaParametros("@VacinaAplicada", TextBoxVacinaAplicada.Text)
-        BancoDados.AdicionaParametros("@id_assinante", Id_do_Assinante.ToString())
-        BancoDados.AdicionaParametros("@Codigo_Animal", strCodigoAnimal)
-        BancoDados.AdicionaParametros("@Codigo_VacinaAplicada", strCodigoVacAplic)
+            ' Monta a query
+            BancoDados.CriaComandoSQL()
 
-        'executando comando SQL
-        If BancoDados.ExecutaSQL = True Then
-            resultado = True
-        Else
-            MsgBox("Falha ao executar comando.")
-        End If
+            'adicionando parâmetros
+            BancoDados.AdicionaParametros("@Data", rotRotinas.DataInvertida(CDate(TextBoxData.Text), False))
+            BancoDados.AdicionaParametros("@VacinaAplicada", TextBoxVacinaAplicada.Text)
+            BancoDados.AdicionaParametros("@id_assinante", Id_do_Assinante.ToString())
+            BancoDados.AdicionaParametros("@Codigo_Animal", strCodigoAnimal)
+            BancoDados.AdicionaParametros("@Codigo_VacinaAplicada", strCodigoVacAplic)
+
+            'executando comando SQL
+            If BancoDados.ExecutaSQL = True Then
+                resultado = True
+            Else
+                MsgBox("Falha ao executar comando.")
+            End If
+
+        Catch ex As Exception
+
+            MsgBox(ex.ToString)
+
+        End Try
 
         'desalocar o comando e fechar conexão
         BancoDados.Fechar()
