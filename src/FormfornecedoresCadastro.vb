@@ -24,10 +24,10 @@ Public Class FormfornecedoresCadastro
         If strValorCodRegistro <> "" Then
 
             ' Consulta SQL que irá buscar os registros e mostrar para o usuário editar
+            Dim Dados As New ClasseBancoDados()
             Try
 
                 Dim SQL As String = "SELECT * FROM fornecedores WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_Fornecedor = " & strValorCodRegistro
-                Dim Dados As New ClasseBancoDados()
                 Dados.Abrir()
                 Dados.AtivaRdrRegistro(SQL)
                 Dados.rdrRegistro.Read()
@@ -41,11 +41,11 @@ Public Class FormfornecedoresCadastro
                 Me.ObservacoesTextBox.Text = Dados.rdrRegistro("Observacoes").ToString
                 Me.TelefoneTextBox.Text = Dados.rdrRegistro("Telefone").ToString
 
-                Dados.Fechar()
-
             Catch ex As Exception
                 'Se deu erro, avisa o usuário e sai da rotina sem fazer mais nada
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+            Finally
+                Dados.Fechar()
             End Try
 
         End If
