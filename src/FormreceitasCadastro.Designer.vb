@@ -143,7 +143,7 @@ Partial Class FormreceitasCadastro
         '
         Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceitaRápidaToolStripMenuItem, Me.ListarToolStripMenuItem, Me.VisualizarToolStripMenuItem, Me.EditorDeTextoToolStripMenuItem, Me.ImprimirToolStripMenuItem, Me.SairToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
+        Me.ToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(61, 20)
         Me.ToolStripMenuItem1.Text = "Arquivo"
         '
