@@ -14,11 +14,11 @@ Public Class FormtosadoresCadastro
 
     Private Sub PreencherCampos()
         If (strValorCodRegistro) <> "" Then
+            Dim DBLocal As New ClasseBancoDados
             Try
                 'Busca os dados em BD
                 Dim strSQLBusca As String = "SELECT * FROM tosadores WHERE id_assinante = " & Id_do_Assinante &
                                             " AND Codigo_Tosador = " & strValorCodRegistro
-                Dim DBLocal As New ClasseBancoDados
                 DBLocal.Abrir()
                 DBLocal.AtivaRdrRegistro(strSQLBusca)
                 DBLocal.rdrRegistro.Read()
@@ -28,6 +28,9 @@ Public Class FormtosadoresCadastro
 
             Catch ex As Exception
                 MsgBox(ex.ToString, MsgBoxStyle.OkOnly, "Erro ao carregar campos")
+            Finally
+                If DBLocal.rdrRegistro IsNot Nothing Then DBLocal.rdrRegistro.Close()
+                DBLocal.Fechar()
             End Try
         End If
 
