@@ -32,10 +32,11 @@ Public Class FormusuariosCadastro
 
             Dim strSQL As String = "SELECT * FROM usuarios WHERE id_assinante = " & Id_do_Assinante & " AND Cod_Usuario = " & strValorCodRegistro
 
+            Dim cBanco As New ClasseBancoDados
+
             Try
 
                 'fill your controls with the data of the selected record
-                Dim cBanco As New ClasseBancoDados
 
                 'Abre o banco de dados
                 cBanco.Abrir()
@@ -44,17 +45,19 @@ Public Class FormusuariosCadastro
                 cBanco.AtivaRdrRegistro(strSQL)
 
                 'Preeenche campos do form
-                cBanco.rdrRegistro.Read()
-                UsuarioComboBox.Text = cBanco.rdrRegistro("Usuario").ToString
-                ProfissaoComboBox.Text = cBanco.rdrRegistro("Profissao").ToString
-                NivelAcessoComboBox.Text = cBanco.rdrRegistro("NivelAcesso").ToString
-                SenhaTextBox.Text = cBanco.rdrRegistro("Senha").ToString
+                If cBanco.rdrRegistro.Read() Then
+                    UsuarioComboBox.Text = cBanco.rdrRegistro("Usuario").ToString
+                    ProfissaoComboBox.Text = cBanco.rdrRegistro("Profissao").ToString
+                    NivelAcessoComboBox.Text = cBanco.rdrRegistro("NivelAcesso").ToString
+                    SenhaTextBox.Text = cBanco.rdrRegistro("Senha").ToString
+                End If
 
                 'Fecha o banco de dados
                 cBanco.Fechar()
 
             Catch exception As System.Exception
                 MsgBox(exception.ToString, 0, "Erro ao carregar campos")
+                cBanco.Fechar()
             End Try
 
         End If
