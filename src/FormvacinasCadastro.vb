@@ -29,14 +29,14 @@ Public Class FormvacinasCadastro
         ' verifica se tem registro selecionado
         If strValorCodRegistro <> "" Then
 
+            'criar objeto de conexão com DB
+            Dim BancoDados As New ClasseBancoDados()
+
             Try
 
                 Dim Sql As String
 
                 Sql = "SELECT * FROM vacinas WHERE id_assinante = " & Id_do_Assinante & " AND Codigo_Vacina = '" & MySqlHelper.EscapeString(strValorCodRegistro) & "'"
-
-                'criar objeto de conexão com DB
-                Dim BancoDados As New ClasseBancoDados()
 
                 ' abre conexão
                 BancoDados.Abrir()
@@ -50,12 +50,14 @@ Public Class FormvacinasCadastro
                 'carregando dados para o form
                 VacinaTextBox.Text = BancoDados.rdrRegistro.Item("Vacina").ToString
 
-                'fechar conexão
-                BancoDados.Fechar()
-
             Catch ex As Exception
 
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
+
+            Finally
+
+                'fechar conexão
+                BancoDados.Fechar()
 
             End Try
 
