@@ -46,7 +46,7 @@ Public Class Login_Cloud_Form
         "WHERE email = '" & MySqlHelper.EscapeString(emailTextBox.Text) & "' " & _
         "AND senha = '" & MySqlHelper.EscapeString(senhaTextBox.Text) & "'"
 
-        If Rotinas.String_Ok(emailTextBox.Text) = False Or Rotinas.String_Ok(senhaTextBox.Text) = False Then Exit Sub
+        If Rotinas.String_Ok(emailTextBox.Text) = False Or Rotinas.String_Ok(senhaTextBox.Text) = False Then Bd1.Fechar() : Exit Sub
 
         Bd1.AtivaRdrRegistro(ComandoSQL)
         Try
@@ -54,9 +54,10 @@ Public Class Login_Cloud_Form
             xNumReg = CInt(Bd1.rdrRegistro(0).ToString()) 'permite avanço na pesquisa em caso de preencher mais de um campo
             NomeClinica = Bd1.rdrRegistro(1).ToString
             DataVencAssinatura = CDate(Bd1.rdrRegistro(2).ToString)
-            Bd1.Fechar()
         Catch ex As Exception
 
+        Finally
+            Bd1.Fechar()
         End Try
 
         If xNumReg = 0 Then
@@ -120,10 +121,13 @@ Public Class Login_Cloud_Form
                     'Fim da conf usuário inicial
                 End If
             End If
+            Bd1.Fechar()
             xMatriz = Rotinas.CriaMatrizCampos("usuarios", "Select usuario, senha, nivelacesso, Cod_Usuario from usuarios where id_assinante = " & Id_do_Assinante.ToString)
 
+            UsuarioComboBox.Items.Clear()
             Try
-                Dim m As Integer = CInt(xMatriz.Length / 3)
+                ' CriaMatrizCampos leaves one empty row after the last user.
+                Dim m As Integer = xMatriz.GetLength(0) - 2
                 Dim i As Integer
                 For i = 0 To m
                     UsuarioComboBox.Items.Add(xMatriz(i, 0))
@@ -136,7 +140,7 @@ Public Class Login_Cloud_Form
             btnOkSenhaUsuario.Enabled = True
             SenhaUsuarioTextBox.Enabled = True
             UsuarioComboBox.Enabled = True
-            UsuarioComboBox.SelectedIndex = 0
+            If UsuarioComboBox.Items.Count > 0 Then UsuarioComboBox.SelectedIndex = 0
             TabControl1.SelectedIndex = 1 'saí da tela de login
             LabelAviso.Text = NomeClinica
             'Verificar a data de vencimento
