@@ -291,6 +291,10 @@ Public Class FormBtCadAnCli
             Try
                 textoData = DataGridView1.Item(4, intContador).Value
                 DataGridView1.Item(4, intContador).Value = funcoes.DesinverteData(textoData)
+            Catch ex As Exception
+
+            End Try
+            Try
                 textoIdade = DataGridView1.Item(6, intContador).Value
                 DataGridView1.Item(6, intContador).Value = funcoes.DesinverteData(textoIdade)
             Catch ex As Exception
