@@ -84,6 +84,11 @@ Public Class AnimaisCadastroTests
                      f.TabControlanimais.SelectedTab = f.TabPageTabela
                      f.btnProximo.PerformClick()
                      Assert.Equal("Tobi", f.NomeAnimalTextBox.Text)
+                     ' A balance below one real is still asked about before the debt is cleared.
+                     f.SaldoDevedorTextBox.Text = "0,50"
+                     Resposta = DialogResult.No
+                     f.DevedorCheckBox.Checked = False
+                     Assert.True(f.DevedorCheckBox.Checked)
                      f.Close()
                  End Sub)
         Assert.Equal("32", Consultar("SELECT Peso FROM animais WHERE Codigo_Animal = " & Codigos(0)))
@@ -203,6 +208,11 @@ Public Class AnimaisCadastroTests
         Assert.StartsWith("{\rtf1", Documento)
         Assert.Contains("animal Rex, esp\'e9cie CANINA, ra\'e7a Labrador", Documento)
         Assert.Contains("de Maria Teste", Documento)
+    End Sub
+
+    <Fact>
+    Public Sub EveryLineBreakOfAFieldBecomesAnRtfParagraph()
+        Assert.Equal("a\par b\par c\par ", New ClasseRotinasDiversas().TransformaRtf("a" & vbCrLf & "b" & vbCrLf & "c" & vbCrLf))
     End Sub
 
     <Fact>

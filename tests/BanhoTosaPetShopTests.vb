@@ -73,6 +73,7 @@ Public Class BanhoTosaPetShopTests
         Resposta = DialogResult.OK
         Assert.Contains("a cada 14 dias", Mensagens(0))
         Assert.Equal("20260316,20260330", Consultar("SELECT GROUP_CONCAT(Data ORDER BY Data) FROM bthorarios WHERE id_assinante = 2 AND Codigo_Animal = " & Rex & " AND Codigo_Tosador = " & Bia & " AND Hora = '10:00'"))
+        Assert.Equal("|N", Consultar("SELECT DISTINCT CONCAT(Pago, '|', Status) FROM bthorarios WHERE id_assinante = 2 AND Codigo_Animal = " & Rex))
     End Sub
 
     <Fact>
