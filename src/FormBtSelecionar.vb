@@ -51,13 +51,13 @@ Public Class FormBtSelecionar
             xData = "s" + xData
         ElseIf RadioButton3.Checked Then 'Mes
             xData = "m" + xData
-        ElseIf RadioButton4.Checked Then 'Семестр
+        ElseIf RadioButton4.Checked Then 'Semestre
             xData = "6" + xData
         Else
             xData = "d" + xData 'dia
         End If
 
-        '------------------------------------------------Тип даты или нет, и дата выбранная
+        '------------------------------------------------Tipo de data ou não, e a data escolhida
         If DatasCheckBox.Checked Then
             strValorRetorno = xData
         End If
@@ -74,9 +74,9 @@ Public Class FormBtSelecionar
             strValorRetorno = IIf(DatasCheckBox.Checked, xData & "t" & TosadorCod(TosadorComboBox.SelectedIndex), "t" & TosadorCod(TosadorComboBox.SelectedIndex))
         End If
 
-        'Если не выбрали ни дату ни Тосадор...
+        'Se não escolheram nem data nem tosador...
         If Len(strValorRetorno) = 0 Then
-            'Поумолчанию DIA
+            'Por padrão DIA
             strValorRetorno = "d" & Mid(xData, 2)
         End If
         Close()
