@@ -325,8 +325,8 @@ Public Class FormreceitasCadastro
         'chama o programa de programação de Receita Rápida
 
         'envia para a tela de receita Rápida com o parâmetro código do animal
-        Dim aaa As New FormRecRapida(xCodigoAnimal)
-        aaa.Show()
+        Dim ReceitaRapida As New FormRecRapida(xCodigoAnimal)
+        ReceitaRapida.Show()
         Sair()
     End Sub
 
@@ -519,10 +519,10 @@ Public Class FormreceitasCadastro
 
     Private Sub Listar()
         'chama o programa de listagem de receitas
-        Dim aaa As New FormReceitaListagem(xCodigoAnimal)
+        Dim Listagem As New FormReceitaListagem(xCodigoAnimal)
         Sair()
 
-        aaa.Show()
+        Listagem.Show()
     End Sub
 
     Private Sub ListarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListarToolStripMenuItem.Click
