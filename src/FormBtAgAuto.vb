@@ -98,7 +98,7 @@ Public Class FormBtAgAuto
         For Cont = 0 To Banhos - 1
             ' The date advances before it is stored, so the first bath falls one interval after
             ' the reference date, not on it.
-            DataReferencia = DataReferencia.AddDays(SemanasFrequencia * 7)
+            DataReferencia = DataReferencia.AddDays(DiasFrequencia)
             Datas.Add(Rotinas.DataInvertida(DataReferencia, False))
         Next
         Situacao = "N"
