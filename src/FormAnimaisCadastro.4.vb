@@ -224,7 +224,7 @@ Partial Public Class FormAnimaisCadastro
     End Sub
 
     'Impede a mudança de cliente enquanto abas estiverem abertas
-    Private Sub btnEscolheAnimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.CellDoubleClick
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.CellDoubleClick
         ' When the chosen cell already shows the open animal's name, the record is not reloaded or
         ' saved again.
         If DataGridView1.CurrentCell.Value.ToString = NomeAnimalTextBox.Text Then

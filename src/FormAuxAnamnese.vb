@@ -14,10 +14,7 @@ Public Class FormAuxAnamnese
         ApetiteTextBox.Visible = IIf(ApetiteCheckBox.Checked, True, False)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause ties this to GinecAndroCheckBox, whatever the method name says.
-    ''' </summary>
-    Private Sub FezesCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles GinecAndroCheckBox.CheckedChanged
+    Private Sub GinecAndroCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles GinecAndroCheckBox.CheckedChanged
         GinecAndroTextBox.Visible = IIf(GinecAndroCheckBox.Checked, True, False)
     End Sub
 

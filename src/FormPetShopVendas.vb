@@ -605,7 +605,7 @@ Processa_Erro:
         PoemValores()
     End Sub
 
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFechar.Click
+    Private Sub btnFechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFechar.Click
         Me.Close()
     End Sub
     Private Sub TextBoxRECEBIDO_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRECEBIDO.TextChanged

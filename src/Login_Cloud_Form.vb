@@ -221,7 +221,7 @@ Public Class Login_Cloud_Form
     End Sub
 
 
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SenhaUsuarioTextBox.KeyPress
+    Private Sub SenhaUsuarioTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SenhaUsuarioTextBox.KeyPress
         If e.KeyChar = Chr(13) Then
             SenhaUsuarioTextBox.Focus()
             SenhaUsuario()
