@@ -5,53 +5,53 @@ Imports MySql.Data.MySqlClient
 Partial Public Class ClasseRotinasDiversas
 
     Public Function PodeEntrar(ByVal Formulario As String, ByVal Aviso As Boolean) As Boolean
-        Dim Fechar As Boolean = False
+        Dim Permitido As Boolean = False
         ' Demo mode allows every form before the access level is checked.
         If EDemo() = True Then
             If Aviso = True Then
                 MsgBox("Acesso liberado.", , "Aplicativo demonstrativo")
             End If
 
-            Fechar = True
-            Return Fechar
+            Permitido = True
+            Return Permitido
         End If
         ' True means the form may open. Level 0 opens nothing, 1 to 3 open a growing list, 4 and 5
         ' open all but the named forms, and 6 opens everything. Any other level falls through and
         ' denies access.
         Select Case (strUsuarioNivelAcesso)
             Case 0
-                Fechar = False
+                Permitido = False
             Case 1
                 If Formulario.ToUpper = "BANHOTOSA" Then
-                    Fechar = True
+                    Permitido = True
                 End If
             Case 2
                 If Formulario.ToUpper = "BANHOTOSA" Or Formulario.ToUpper = "VENDAS" Then
-                    Fechar = True
+                    Permitido = True
                 End If
             Case 3
                 If Formulario.ToUpper = "BANHOTOSA" Or Formulario.ToUpper = "VENDAS" _
                 Or Formulario.ToUpper = "ESTOQUE" Then
-                    Fechar = True
+                    Permitido = True
                 End If
             Case 4
                 If Formulario.ToUpper = "CONTABILIDADE" Or Formulario.ToUpper = "CONFIGURACOES" Then
-                    Fechar = False
+                    Permitido = False
                 Else
-                    Fechar = True
+                    Permitido = True
                 End If
             Case 5
-                Fechar = IIf(Formulario.ToUpper = "CONFIGURACOES", False, True)
+                Permitido = IIf(Formulario.ToUpper = "CONFIGURACOES", False, True)
             Case 6
-                Fechar = True
+                Permitido = True
         End Select
 
         ' The warning appears only on denial, and only when the caller asked for it.
-        If Not Fechar And Aviso = True Then
+        If Not Permitido And Aviso = True Then
             MsgBox("Entre em contato com o administrador.", MsgBoxStyle.Exclamation, "Acesso não permitido.")
         End If
 
-        Return Fechar
+        Return Permitido
     End Function
 
     Public Function LocalizarSubstituir(ByVal Texto As String, ByVal Localizar As String, ByVal Substituta As String) As String
@@ -512,10 +512,10 @@ Partial Public Class ClasseRotinasDiversas
                 data = strData.Trim
                 ' Reads yyyyMMdd by position. A string that is too short throws, and the trimmed
                 ' input is returned instead.
-                Dim date2 As String = strData.Substring(6, 2)
-                Dim date1 As String = strData.Substring(4, 2)
-                Dim dateY As String = strData.Substring(0, 4)
-                data = date2 & "/" & date1 & "/" & dateY
+                Dim Dia As String = strData.Substring(6, 2)
+                Dim Mes As String = strData.Substring(4, 2)
+                Dim Ano As String = strData.Substring(0, 4)
+                data = Dia & "/" & Mes & "/" & Ano
             Catch ex As Exception
 
             End Try

@@ -65,26 +65,26 @@ Partial Public Class FormAnimaisCadastro
         metodo.CarregaCombo(ComboBoxImpressos, "SELECT nome, id_impresso FROM impressos WHERE id_assinante = " & Id_do_Assinante & " ORDER BY nome")
 
         'Vacina do banco de dados para as ComboBox
-        Dim xxx() As String 'Cria um vetor para enviar á ComboBox
+        Dim vetorVacinas() As String 'Cria um vetor para enviar á ComboBox
         Dim xSQL As String
-        xxx = metodo.CriaVetorCampo("vacinas", "vacina", True)
+        vetorVacinas = metodo.CriaVetorCampo("vacinas", "vacina", True)
         ' Each AddRange has its own Try, so a failure on one combo does not stop the others. If
-        ' xxx is Nothing, all four stay empty.
+        ' vetorVacinas is Nothing, all four stay empty.
         Try
-            ProximaVacina1ComboBox.Items.AddRange(xxx)
+            ProximaVacina1ComboBox.Items.AddRange(vetorVacinas)
         Catch ex As System.Exception
         End Try
 
         Try
-            ProximaVacina2ComboBox.Items.AddRange(xxx)
+            ProximaVacina2ComboBox.Items.AddRange(vetorVacinas)
         Catch ex As System.Exception
         End Try
         Try
-            UltimaVacina1ComboBox.Items.AddRange(xxx)
+            UltimaVacina1ComboBox.Items.AddRange(vetorVacinas)
         Catch ex As System.Exception
         End Try
         Try
-            UltimaVacina2ComboBox.Items.AddRange(xxx)
+            UltimaVacina2ComboBox.Items.AddRange(vetorVacinas)
         Catch ex As System.Exception
         End Try
 

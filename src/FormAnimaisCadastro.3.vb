@@ -222,7 +222,7 @@ Partial Public Class FormAnimaisCadastro
 
         'manipulando campos das tabelas
         Dim strCampos() As String
-        Dim IdadeCampos As Integer
+        Dim IndiceCampo As Integer
 
         Dim CamposAnimal() As String = {"Codigo_Proprietario", "NOMECOMPLETO", "NOMEANIMAL", "SEXO", "NASCDIA", "NASCMES", "NASCANO", "ESPECIE", _
                                        "RACA", "PESO", "PELAGEM", "IDENTIFICACAO", "DataAlteracao", "RelatorioClinico", "DataRetorno", "RETORNOPARA", _
@@ -242,24 +242,24 @@ Partial Public Class FormAnimaisCadastro
 
         Dim Conteudo As String = "" : Dim ConteudoTraduzido As String = ""
 
-        For IdadeCampos = 0 To strCampos.Count - 1
+        For IndiceCampo = 0 To strCampos.Count - 1
 
             ' A marker is "X" plus the upper-cased field name, e.g. XNASCDIA, and the binary
             ' compare is case-sensitive, so templates must write markers in capitals. Only fields
             ' whose marker appears are queried, one query each.
-            If InStr(Texto, "X" & UCase(strCampos(IdadeCampos)), CompareMethod.Binary) > 0 Then
+            If InStr(Texto, "X" & UCase(strCampos(IndiceCampo)), CompareMethod.Binary) > 0 Then
 
                 ' Any Pasta other than CLIENTES, in any letter case, is read by Codigo_Animal from
                 ' the table of that name.
                 If Not Pasta.ToUpper = "CLIENTES" Then
-                    Conteudo = Rotinas.RetornaConteudoCampo("SELECT " & strCampos(IdadeCampos) & " FROM " & Pasta & _
+                    Conteudo = Rotinas.RetornaConteudoCampo("SELECT " & strCampos(IndiceCampo) & " FROM " & Pasta & _
                                        " WHERE Codigo_Animal = " & strCodigoAnimal)
                 Else
-                    Conteudo = Rotinas.RetornaConteudoCampo("SELECT " & strCampos(IdadeCampos) & " FROM " & Pasta & _
+                    Conteudo = Rotinas.RetornaConteudoCampo("SELECT " & strCampos(IndiceCampo) & " FROM " & Pasta & _
                                        " WHERE Codigo_Proprietario = " & strCodigoCliente)
                 End If
 
-                Select Case strCampos(IdadeCampos).ToUpper
+                Select Case strCampos(IndiceCampo).ToUpper
                     '1 Caracter
                     Case "RELATORIOCLINICO", "RelatFinanceiro" : ConteudoTraduzido = Rotinas.TransformaRtf(Conteudo)
 
@@ -281,7 +281,7 @@ Partial Public Class FormAnimaisCadastro
                     Case Else : ConteudoTraduzido = Rotinas.TransformaRtf(Conteudo)
                 End Select
 
-                Texto = Rotinas.LocalizarSubstituir(Texto, "X" & UCase(strCampos(IdadeCampos)), ConteudoTraduzido)
+                Texto = Rotinas.LocalizarSubstituir(Texto, "X" & UCase(strCampos(IndiceCampo)), ConteudoTraduzido)
 
                 'Obs..:  tem a vantagem que a troca só funciona se casar exatamente com a palavra seguro que conteúdo 
                 '     de 1 campo pode ser substituido por parte dele sem comprometer o texto.

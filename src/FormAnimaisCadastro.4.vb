@@ -178,19 +178,19 @@ Partial Public Class FormAnimaisCadastro
     'Acerta tabela do dos animais em relação às datas
     Private Sub AcertaTabelaAnimal()
         Dim rotinas As New ClasseRotinasDiversas
-        Dim UltimaVacina1, DataDasVacinas2 As String
+        Dim DataUltimaVacina1, DataUltimaVacina2 As String
         ' A date whose conversion throws is left as it is. Columns 4 and 6 are converted
         ' independently.
         For linha = 0 To DataGridView1.RowCount - 1
             Try
-                UltimaVacina1 = DataGridView1.Item(4, linha).Value
-                DataGridView1.Item(4, linha).Value = rotinas.DesinverteData(UltimaVacina1)
+                DataUltimaVacina1 = DataGridView1.Item(4, linha).Value
+                DataGridView1.Item(4, linha).Value = rotinas.DesinverteData(DataUltimaVacina1)
             Catch ex As Exception
 
             End Try
             Try
-                DataDasVacinas2 = DataGridView1.Item(6, linha).Value
-                DataGridView1.Item(6, linha).Value = rotinas.DesinverteData(DataDasVacinas2)
+                DataUltimaVacina2 = DataGridView1.Item(6, linha).Value
+                DataGridView1.Item(6, linha).Value = rotinas.DesinverteData(DataUltimaVacina2)
             Catch ex As Exception
 
             End Try

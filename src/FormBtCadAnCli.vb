@@ -57,7 +57,7 @@ Public Class FormBtCadAnCli
         TabControlanimais.SelectedIndex = 0
 
         'CARREGAR FOTOS NO BOX
-        Dim fotosarray() As String
+        Dim vetorEspecies() As String
         For Each foto As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\Arquivos\BMP")
             Dim intTotc As Integer = foto.Length
 
@@ -78,9 +78,9 @@ Public Class FormBtCadAnCli
 
         ' FORMULARIO DE PROPRIETARIO
 
-        fotosarray = funcoes.CriaVetorCampo("racas", "Especie", True) 'Cria um vetor com os nomes e cloca no combo das especies
+        vetorEspecies = funcoes.CriaVetorCampo("racas", "Especie", True) 'Cria um vetor com os nomes e cloca no combo das especies
         Try
-            EspecieComboBox.Items.AddRange(fotosarray) 'Adicionar esse vetor no seu ListBox
+            EspecieComboBox.Items.AddRange(vetorEspecies) 'Adicionar esse vetor no seu ListBox
 
         Catch ex As Exception
 
@@ -285,7 +285,7 @@ Public Class FormBtCadAnCli
     Private Sub AcertaTabelaAnimal()
         Dim funcoes As New ClasseRotinasDiversas
         Dim textoData As String
-        Dim textoIdade As String
+        Dim textoData2 As String
 
         For intContador As Integer = 0 To DataGridView1.RowCount - 1
             Try
@@ -295,8 +295,8 @@ Public Class FormBtCadAnCli
 
             End Try
             Try
-                textoIdade = DataGridView1.Item(6, intContador).Value
-                DataGridView1.Item(6, intContador).Value = funcoes.DesinverteData(textoIdade)
+                textoData2 = DataGridView1.Item(6, intContador).Value
+                DataGridView1.Item(6, intContador).Value = funcoes.DesinverteData(textoData2)
             Catch ex As Exception
 
             End Try

@@ -323,13 +323,13 @@ Public Class FormRecRapida
     Private Sub ReceitaRapida(ByVal Criterio As String, ByVal N_Itens As Integer)
 
         Dim ClasseRotinasDiversas As New ClasseRotinasDiversas
-        Dim xResult31 As String
-        Dim xResult32 As String = ""
+        Dim PesquisaMedicamentos As String
+        Dim TextoReceita As String = ""
         Dim Peso As String = PesoTextBox.Text
         Dim Id_do_Assinante As Integer = ModuleVariaveisGlobais.Id_do_Assinante
         Dim xComandoSQL As String
         Dim xComandoSQL1 As String
-        Dim xNomeM As String
+        Dim CodigoMedicamento As String
         Dim ClasseBancoDados As ClasseBancoDados
         Dim ClasseBancoDados1 As ClasseBancoDados
         Dim SqlOk As Boolean
@@ -361,9 +361,9 @@ Public Class FormRecRapida
 
         If Len(Criterio) = 0 Then
 
-            xResult31 = InputBox("medicamentos:", "Auxiliar de receitas", "medic1, medic2, medic3")
+            PesquisaMedicamentos = InputBox("medicamentos:", "Auxiliar de receitas", "medic1, medic2, medic3")
 
-            Criterio = MultCriterio(xResult31, "NOME", "PRINCATIVO", "Or")
+            Criterio = MultCriterio(PesquisaMedicamentos, "NOME", "PRINCATIVO", "Or")
 
         End If
 
@@ -382,16 +382,16 @@ Public Class FormRecRapida
 
         Do While ClasseBancoDados1.rdrRegistro.Read
 
-            xNomeM = CStr(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento"))
+            CodigoMedicamento = CStr(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento"))
 
-            xResult32 = IIf(xResult32.Length > 0, _
-                            xResult32 & vbCrLf & EscreveReceita(CInt(xNomeM), Val(Replace(Peso, ",", ".")), N_Itens), _
+            TextoReceita = IIf(TextoReceita.Length > 0, _
+                            TextoReceita & vbCrLf & EscreveReceita(CInt(CodigoMedicamento), Val(Replace(Peso, ",", ".")), N_Itens), _
                             EscreveReceita(CInt(ClasseBancoDados1.rdrRegistro("Codigo_Medicamento")), Val(Replace(Peso, ",", ".")), N_Itens))
 
 
             xComandoSQL1 = "INSERT INTO relat_receitas (Codigo_Medicamento,id_assinante,Codigo_Animal,Data) "
             xComandoSQL1 = xComandoSQL1 & " VALUES ("
-            xComandoSQL1 = xComandoSQL1 & xNomeM & ", "
+            xComandoSQL1 = xComandoSQL1 & CodigoMedicamento & ", "
             xComandoSQL1 = xComandoSQL1 & ModuleVariaveisGlobais.Id_do_Assinante.ToString & ", "
             xComandoSQL1 = xComandoSQL1 & xCodigoAnimal & ","
             xComandoSQL1 = xComandoSQL1 & "'" & ClasseRotinasDiversas.DataInvertida(CDate(Today.ToShortDateString), False) & "')"
@@ -436,12 +436,12 @@ Public Class FormRecRapida
 
         If xCodR.Length = 0 Then
             'Não tem codigo então é gravação
-            ClasseBancoDados2.ComandoSQL = "INSERT INTO receitas (id_assinante, Nome,Receita) VALUES (" & ModuleVariaveisGlobais.Id_do_Assinante.ToString & ", 'Geral', '" & EscapaSql(xResult32) & "')"
+            ClasseBancoDados2.ComandoSQL = "INSERT INTO receitas (id_assinante, Nome,Receita) VALUES (" & ModuleVariaveisGlobais.Id_do_Assinante.ToString & ", 'Geral', '" & EscapaSql(TextoReceita) & "')"
 
 
         Else
 
-            ClasseBancoDados2.ComandoSQL = "UPDATE receitas SET Receita = '" & EscapaSql(xResult32) & "' WHERE Codigo_Receita = " & xCodR
+            ClasseBancoDados2.ComandoSQL = "UPDATE receitas SET Receita = '" & EscapaSql(TextoReceita) & "' WHERE Codigo_Receita = " & xCodR
 
         End If
 

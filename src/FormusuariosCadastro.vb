@@ -160,7 +160,7 @@ Public Class FormusuariosCadastro
         Dim configs As ClasseRotinasDiversas.DadosConfig = cRots.CarregaConfig
 
         'Cria vetor com usários
-        Dim vet3() As String = cRots.CriaVetorCampo("tosadores", "tosador", True)
+        Dim vetorTosadores() As String = cRots.CriaVetorCampo("tosadores", "tosador", True)
 
         'Carrega valor do combobox
         UsuarioComboBox.Items.Clear()
@@ -172,7 +172,7 @@ Public Class FormusuariosCadastro
 
         'Carrega o combo com os usuários
         Try
-            UsuarioComboBox.Items.AddRange(vet3)
+            UsuarioComboBox.Items.AddRange(vetorTosadores)
         Catch ex As Exception
         End Try
 
