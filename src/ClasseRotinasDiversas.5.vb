@@ -222,7 +222,6 @@ Partial Public Class ClasseRotinasDiversas
         ComAcento = {"á", "Á", "à", "À", "ã", "Ã", "â", "Â", "é", "É", "ê", "Ê", "í", "Í", "ó", "Ó", "ô", "Ô", "õ", "Õ", "ú", "Ú", "ç", "Ç"}
         ComAcentoHtml = {"&aacute;", "&Aacute;", "&agrave;", "&Agrave;", "&atilde;", "&Atilde;", "&acirc;", "&Acirc;", "&eacute;", "&Eacute;", "&ecirc;", "&Ecirc;", "&iacute;", "&Iacute;", "&oacute;", "&Oacute;", "&ocirc;", "&Ocirc;", "&otilde;", "&Otilde;", "&uacute;", "&Uacute;", "&ccedil;", "&Ccedil;"}
 
-        Dim SemAcento, ComAcentoh As String
         For Indice = 0 To ComAcento.Length - 1
             Texto = Replace(Texto, ComAcento(Indice), ComAcentoHtml(Indice))
         Next
@@ -240,7 +239,7 @@ Partial Public Class ClasseRotinasDiversas
     End Function
 
     Public Function CabecalhoEvveNex() As Boolean
-        Dim cab, cab1 As String
+        Dim cab As String
         Dim sr As System.IO.StreamReader
 
         cab = ""
@@ -262,7 +261,7 @@ Partial Public Class ClasseRotinasDiversas
     End Function
 
     Public Function CabecalhoOk(ByRef Relatorio As Boolean) As Boolean
-        Dim cab, cab1 As String
+        Dim cab As String
         Dim sr As System.IO.StreamReader
 
         CabecalhoOk = False
@@ -335,7 +334,7 @@ Partial Public Class ClasseRotinasDiversas
                 linha(0) = Cabecalho
             End If
             Nlinha = Inicio
-            'procura as substrings em cab1
+            'procura as substrings em cab
             For Codigo = 0 To QtdLinhas
                 Try
                     ' Empty pieces, such as the gap between two adjacent accented letters, are not

@@ -23,7 +23,6 @@ Partial Public Class FormAnimaisCadastro
     Private Sub FormCadanimais_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim metodo As New ClasseRotinasDiversas       ' Limpa os campos do formulário
         Dim dc As New ClasseRotinasDiversas.DadosConfig
-        metodo = New ClasseRotinasDiversas
         metodo.LimparCampos(Me)               ' Apagas os dados eventualmenta já digitados
         Mensagem("Utilize duplo clique do mouse para preenchimento automático de campos - Tecle em GRAVAR para salvar alterações.")
         SalvoAlteracoes = "N"

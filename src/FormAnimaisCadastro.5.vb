@@ -70,7 +70,6 @@ Pergunta:
                 Exit Do
             End If
         Loop
-        xData = xData
         Return xData
     End Function
 

@@ -4,7 +4,6 @@ Public Class FormRelatVendas
     Public acao As String = ""
 
     Private Sub Pesquisar()
-        Dim Classe As ClasseRotinasDiversas = New ClasseRotinasDiversas
         Dim sqlstring As String
 
         Dim BD As ClasseBancoDados = New ClasseBancoDados()

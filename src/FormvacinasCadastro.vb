@@ -71,8 +71,6 @@ Public Class FormvacinasCadastro
         Dim resultado As Boolean = False
         Dim sql As String
 
-        'objeto com sanitização
-        Dim rotRotinas As New ClasseRotinasDiversas
         Dim BancoDados As New ClasseBancoDados
 
         'abrir banco
