@@ -189,7 +189,7 @@ Partial Public Class ClasseRotinasDiversas
             i = i + 1
         Loop While i <= 24
 
-        'TRANSFORMANDO Chr(13)Chr(10) E Chr(10) PARA \PAR
+        'TRANSFORMANDO Chr(13)Chr(10) PARA \PAR
         i = 1
         Do While i <= Texto.Length
             carac = Mid(Texto, i, 1)

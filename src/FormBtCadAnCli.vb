@@ -16,7 +16,7 @@ Public Class FormBtCadAnCli
 
         ' Insira qualquer inicialização após a chamada InitializeComponent().
 
-        strCodigoAnimal = id_Animal ' está apontando para o proprietário selecionado OU de um que ainda será cadastrado
+        strCodigoAnimal = id_Animal ' está apontando para o animal selecionado OU de um que ainda será cadastrado
         strCodigoCliente = id_Prop ' não tenho essa informação se é uma edição de cadastrado OU novo proprietário
         acao = xAcao
 

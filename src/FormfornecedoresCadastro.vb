@@ -42,7 +42,7 @@ Public Class FormfornecedoresCadastro
                 Me.TelefoneTextBox.Text = Dados.rdrRegistro("Telefone").ToString
 
             Catch ex As Exception
-                'Se deu erro, avisa o usuário e sai da rotina sem fazer mais nada
+                'Se deu erro, avisa o usuário
                 MsgBox(ex.ToString, , "Erro ao carregar campos")
             Finally
                 Dados.Fechar()

@@ -8,7 +8,7 @@ Module ModuleVariaveisGlobais
     Public vdados(24) As String
     Public CodigoRegComprador As String = ""
     ''' <summary>
-    ''' Every salesperson query in the dialog filters on this subscriber id. Starts at 0.
+    ''' The logged-in subscriber's id, on which the queries filter. Starts at 0.
     ''' </summary>
     Public Id_do_Assinante As Integer = 0
 End Module
