@@ -287,7 +287,8 @@ Partial Public Class ClasseRotinasDiversas
         Dim i, J, Inicio, Codigo As Integer
         Dim Cabecalho As String
         ' Accented letters become RTF escapes here so they can be matched against the raw text of
-        ' the RTF file.
+        ' the RTF file. The extra parentheses pass a copy, so TransformaRtf's ByRef argument leaves
+        ' vdados as it was.
         Cabecalho = TransformaRtf((vdados(8)))
         Dim Acentos() As String = {"\'e0", "\'c0", "\'e1", "\'c1", "\'e3", "\'c3", "\'e2", "\'c2", "\'e9", "\'c9", "\'ed", "\'cd", "\'f3", "\'d3", "\'f4", "\'d4", "\'fa", "\'da", "\'e7", "\'c7", "\'f5", "\'d5", "\'ca", "\'ea"}
         Dim Linha(50) As String
