@@ -328,14 +328,12 @@ Public Class ClasseBancoDados
     Public Function Maior_Id(ByVal tabela As String, ByVal id As String) As String
         Dim num As Integer
 
-        ' The same query as Proximo_Maior_Id without the increment. An empty table returns "0".
+        ' The same query as Proximo_Maior_Id without the increment. An empty table throws, as
+        ' converting the empty text of NULL to Integer fails.
         AtivaRdrRegistro("SELECT MAX(" & id & ") FROM " & tabela)
-        Try
-            rdrRegistro.Read()
-            If Not IsDBNull(rdrRegistro(0)) Then num = rdrRegistro(0).ToString
-        Finally
-            rdrRegistro.Dispose()
-        End Try
+        rdrRegistro.Read()
+        num = rdrRegistro(0).ToString
+        rdrRegistro.Dispose()
         Return num.ToString
 
     End Function
