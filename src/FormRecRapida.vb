@@ -524,13 +524,13 @@ Public Class FormRecRapida
 
         ClasseBancoDados.Fechar()
 
-        ' Dose = DOSEVALOR * Peso / UNIDADE_CONTEM, times 1000 when the dose is in MG and the unit
-        ' in G. With DOSEVALOR 2, Peso 10 and UNIDADE_CONTEM 4 this is 2 * 10 / 4 = 5, formatted
-        ' as "5,0".
+        ' Dose = DOSEVALOR * Peso / UNIDADE_CONTEM, divided by 1000 when the dose is in MG and the
+        ' unit in G (1 G = 1000 MG). With DOSEVALOR 2, Peso 10 and UNIDADE_CONTEM 4 this is
+        ' 2 * 10 / 4 = 5, formatted as "5,0".
         If xDOSEVALOR > 0 Then
 
             If xDOSEEM Like "MG*" And xUNIDADE_EM = "G" Then xRegraPositivo = 1000
-            xRes = CDbl(xDOSEVALOR * Peso / xUNIDADE_CONTEM * xRegraPositivo)
+            xRes = CDbl(xDOSEVALOR * Peso / xUNIDADE_CONTEM / xRegraPositivo)
             xDosageFinal = Format(xRes, "##,##0.0#")
 
         End If

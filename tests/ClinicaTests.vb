@@ -189,6 +189,15 @@ Public Class ClinicaTests
     End Sub
 
     <Fact>
+    Public Sub QuickPrescriptionDividesADoseInMgByATabletInGrams()
+        NovoBanco()
+        Id_do_Assinante = 2
+        Consultar("UPDATE medicamentos SET UNIDADE_CONTEM = '0,25', UNIDADE_EM = 'G' WHERE NOME = 'Amoxicilina 250 mg'")
+        ' 20 mg/kg x 7,5 kg / 0,25 g (250 mg) = 0,6 of a tablet.
+        Assert.Contains("Dê 0,6 comprimidos", ReceitaRapidaDeAmoxicilina("0", "7,5"))
+    End Sub
+
+    <Fact>
     Public Sub PrescriptionRenamedIsSavedBeforeItsListingAndTheIssuedOneIsInTheReport()
         Dim Rex = NovoBancoComRex()
         ReceitaRapidaDeAmoxicilina(Rex.ToString, "")
