@@ -57,16 +57,17 @@ Partial Public Class ClasseRotinasDiversas
     Public Function LocalizarSubstituir(ByVal Texto As String, ByVal Localizar As String, ByVal Substituta As String) As String
         Dim TemLocalizar As Integer
 
-        ' Equal search and replacement strings return at once, because each pass searches again
-        ' from position 1.
+        ' Equal search and replacement strings return the text unchanged at once.
         If Localizar = Substituta Then
             Return Texto
         End If
 
         Try
             TemLocalizar = InStr(1, Texto, Localizar)
-            ' Each pass replaces the first match and searches again until no match is left. For
-            ' example "a;b;c" with ";" and "," gives "a,b,c".
+            ' Each pass replaces one match and searches again after the replacement until no match
+            ' is left, so a replacement holding the searched text is not searched again. For
+            ' example "a;b;c" with ";" and "," gives "a,b,c", and "d'Ávila" with "'" and "''"
+            ' gives "d''Ávila".
             Do While TemLocalizar > 0
                 'Procura caracteres horrivel (chr)
                 Select Case TemLocalizar
@@ -82,7 +83,7 @@ Partial Public Class ClasseRotinasDiversas
                 End Select
 
                 'Incrementa novamente a procura para não ficar em lopping
-                TemLocalizar = InStr(1, Texto, Localizar)
+                TemLocalizar = InStr(TemLocalizar + Len(Substituta), Texto, Localizar)
             Loop
 
         Catch ex As Exception

@@ -216,6 +216,13 @@ Public Class AnimaisCadastroTests
     End Sub
 
     <Fact>
+    Public Sub AReplacementHoldingTheSearchedTextIsMadeOnce()
+        Dim Troca = Threading.Tasks.Task.Run(Function() New ClasseRotinasDiversas().LocalizarSubstituir("d'Ávila", "'", "''"))
+        Assert.True(Troca.Wait(10000), "LocalizarSubstituir não terminou")
+        Assert.Equal("d''Ávila", Troca.Result)
+    End Sub
+
+    <Fact>
     Public Sub HemogramaCaoIsFilledWithTheAnimalsName()
         Preparar()
         Dim Codigos() As String = Rex()
