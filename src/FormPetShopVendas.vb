@@ -345,9 +345,9 @@ Processa_Erro:
         TextBoxTOTAL.Text = ""
         TextBoxRECEBIDO.Text = ""
         TextBoxTROCO.Text = ""
-        ' Member arrays keep their contents; new lines overwrite them from slot 0, since the index
-        ' follows ListBox1.Items.Count.
         ListBox1.Items.Clear()
+        ' Empties the member arrays too, so no code or partial of the old lines reaches the new ones.
+        CarregaVetores()
     End Sub
 
     Private Sub ToolStripButtonINFORMACOES_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonINFORMACOES.Click
@@ -514,16 +514,17 @@ Processa_Erro:
             strSQL = "SELECT * FROM petshop " & " WHERE id_assinante = " & Id_do_Assinante & "  ORDER BY PRODUTO"
             Cont = BancoDados.TotalDeRegistros("petshop")
             ' Columns: 0 name, 1 sale price, 2 item code, 3 barcode, 4 stock, 5 purchase price.
-            ' Bounds 0..Cont give Cont + 1 slots in every per-line array.
+            ' The per-line arrays get bounds 0..100 whatever the number of products, the room that
+            ' ToolStripButtonEXCLUIR's arrays give a list.
             ReDim Produtos(Cont, 6)
-            ReDim Unidades(Cont)
-            ReDim Item(Cont)
-            ReDim Preco(Cont)
-            ReDim Parcial(Cont)
-            ReDim SubTotal(Cont)
-            ReDim Estoque(Cont)
-            ReDim Codigo(Cont)
-            ReDim xCodigo_Item(Cont)
+            ReDim Unidades(100)
+            ReDim Item(100)
+            ReDim Preco(100)
+            ReDim Parcial(100)
+            ReDim SubTotal(100)
+            ReDim Estoque(100)
+            ReDim Codigo(100)
+            ReDim xCodigo_Item(100)
 
             BancoDados.AtivaRdrRegistro((strSQL))
             For i = 0 To Cont - 1

@@ -140,6 +140,37 @@ Public Class BanhoTosaPetShopTests
     End Sub
 
     <Fact>
+    Public Sub ListLongerThanTheCatalogueIsClearedAndANewOneSellsOnlyItsOwnProducts()
+        Dim Prop, Rex, Bia As Long
+        Clinica(Prop, Rex, Bia)
+        Resposta = DialogResult.Yes
+        Executar(Sub()
+                     Dim f As New FormPetShopVendas("Maria Teste", Prop.ToString, "São Paulo", "")
+                     f.Show()
+                     ' Six Coleira lines, more than the four products, then Limpar.
+                     For i = 1 To 6
+                         f.ComboBoxITEM.SelectedIndex = 0
+                         f.ToolStripButtonADICIONAR.PerformClick()
+                     Next
+                     f.ToolStripButtonLIMPAR.PerformClick()
+                     ' One Ração and a free-text item that is no product.
+                     f.ComboBoxITEM.SelectedIndex = 2
+                     f.ToolStripButtonADICIONAR.PerformClick()
+                     f.ComboBoxITEM.SelectedIndex = -1
+                     f.ComboBoxITEM.Text = "Banho avulso"
+                     f.TextBoxUNITARIO.Text = "30,00"
+                     f.ToolStripButtonADICIONAR.PerformClick()
+                     f.BtnVender.PerformClick()
+                     f.Close()
+                 End Sub)
+        Resposta = DialogResult.OK
+        Assert.Equal("15", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Coleira Antipulgas")))
+        Assert.Equal("19", Consultar("SELECT Estoque FROM petshop WHERE Codigo_Item = " & Produto("Ração Premium Cães 15kg")))
+        Assert.Equal("120,00 30,00", Consultar("SELECT GROUP_CONCAT(Entrada ORDER BY Codigo_Referente SEPARATOR ' ') FROM livrocaixa WHERE id_assinante = 2 AND Codigo_Proprietario = " & Prop))
+        Assert.Equal(Produto("Ração Premium Cães 15kg") & ":1", Consultar("SELECT GROUP_CONCAT(Codigo_Item, ':', Unidades) FROM relat_vendas WHERE id_assinante = 2"))
+    End Sub
+
+    <Fact>
     Public Sub SalesReportListsTheMonthsSalesByClientAndTotals()
         Dim Prop, Rex, Bia As Long
         Clinica(Prop, Rex, Bia)
