@@ -27,13 +27,17 @@ Public Class FormListaCompGeral
     Private Sub Selecionar()
 
         Dim Rotinas As New ClasseRotinasDiversas
+        ' An empty or invalid date is refused before CDate reads the boxes below.
+        If Not IsDate(DataToolStripTextBox.Text) Or Not IsDate(Data1ToolStripTextBox.Text) Then
+            MsgBox("Digite as duas datas do período.")
+            Exit Sub
+        End If
         ' Diary entries have no owner or animal, so this branch fills Nome and Animal with blank
         ' strings to keep the same four columns as the other UNION branches.
         Dim sSQL As String = "SELECT c.Data AS Data, '   ' AS Nome, '   ' AS Animal, c.Compromissos AS Referente "
         sSQL &= "FROM agendadecompromissos  AS c "
-        ' CDate reads the text box in the current culture and throws if it isn't a date. BETWEEN
-        ' includes both ends, and all five branches repeat the same range, so a change to the
-        ' range must be made in each.
+        ' CDate reads the text box in the current culture. BETWEEN includes both ends, and all
+        ' five branches repeat the same range, so a change to the range must be made in each.
         sSQL &= "WHERE  c.id_assinante = " & Id_do_Assinante.ToString & " AND (c.Data BETWEEN '" & Rotinas.SanitizaCampo(Rotinas.DataInvertida(CDate(DataToolStripTextBox.Text), False)) & "'  AND '" & Rotinas.SanitizaCampo(Rotinas.DataInvertida(CDate(Data1ToolStripTextBox.Text), False)) & "') "
         sSQL &= "UNION SELECT h.Data AS Data, cl.NomeCompleto AS Nome, a.NomeAnimal AS Animal, h.Procedimento AS Referente "
         sSQL &= "FROM clin_horarios AS h "

@@ -136,8 +136,12 @@ Public Class ClinicaTests
                      For Each r As DataGridViewRow In f.DataGridView1.Rows
                          If Not r.IsNewRow Then Linhas.Add(r.Cells(0).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value)
                      Next
+                     ' A cleared date box is refused with a message when the list is filled again.
+                     f.DataToolStripTextBox.Text = ""
+                     f.FillToolStripButton.PerformClick()
                      f.Close()
                  End Sub)
+        Assert.Contains("Digite as duas datas do período.", Mensagens)
         Dim Data = DateTime.Today.AddDays(2).ToString("dd/MM/yyyy")
         Assert.Equal(3, Linhas.Count)
         Assert.Contains(Data & " Rex Revisão", Linhas)
