@@ -105,7 +105,9 @@ Public Class FormEstudosCadastro
         Dim StringTextoEstudo As String
         Dim strFinalRichText As String
 
-        StringTextoEstudo = EstudoRichTextBox.Rtf
+        ' A typed "~" (not RTF's own "\~") is first written as the RTF escape \'7e, so that only the
+        ' "~" that stand for "\" become "\" again when the study is loaded.
+        StringTextoEstudo = System.Text.RegularExpressions.Regex.Replace(EstudoRichTextBox.Rtf, "(?<!\\)~", "\'7e")
         strFinalRichText = Replace(StringTextoEstudo, "\", "~")
         strFinalRichText = Replace(strFinalRichText, "'", "¨")
 

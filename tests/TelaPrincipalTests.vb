@@ -68,6 +68,23 @@ Public Class TelaPrincipalTests
         Assert.Equal(2L, CLng(Consultar("SELECT COUNT(*) FROM " & Tabela & " WHERE id_assinante = 2 AND " & Coluna & " IN ('Beta', 'Gama')")))
     End Sub
 
+    <Fact>
+    Public Sub StudyWithATildeOpensAgainAsTyped()
+        Dim Lido As String = ""
+        Executar(Sub()
+                     Dim f As New FormEstudosCadastro("", "ADICIONAR")
+                     f.Show()
+                     f.TituloTextBox.Text = "Til"
+                     f.EstudoRichTextBox.Text = "Dose ~5 ml"
+                     f.btnOK.PerformClick()
+                     Dim Editar As New FormEstudosCadastro(Consultar("SELECT MAX(Codigo_Estudo) FROM estudos WHERE Titulo = 'Til'").ToString, "EDITAR")
+                     Editar.Show()
+                     Lido = Editar.EstudoRichTextBox.Text
+                     Editar.Close()
+                 End Sub)
+        Assert.Equal("Dose ~5 ml", Lido.TrimEnd())
+    End Sub
+
     ''' <summary>Opens the owner picker, finds "Zeca" and presses Botao; returns strCodigoDoProprietario.</summary>
     Private Function Localizar(Botao As String) As String
         Dim Picker As New FormClientesLocalizar
