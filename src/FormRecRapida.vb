@@ -410,6 +410,7 @@ Public Class FormRecRapida
         Loop
 
         ClasseBancoDados1.Fechar()
+        ClasseBancoDados.Fechar()
 
         '**Proxima
 
