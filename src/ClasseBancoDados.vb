@@ -328,11 +328,11 @@ Public Class ClasseBancoDados
     Public Function Maior_Id(ByVal tabela As String, ByVal id As String) As String
         Dim num As Integer
 
-        ' The same query as Proximo_Maior_Id without the increment. An empty table throws, as
-        ' converting the empty text of NULL to Integer fails.
+        ' The same query as Proximo_Maior_Id without the increment. On an empty table MAX gives
+        ' NULL, and "0" is returned.
         AtivaRdrRegistro("SELECT MAX(" & id & ") FROM " & tabela)
         rdrRegistro.Read()
-        num = rdrRegistro(0).ToString
+        If Not IsDBNull(rdrRegistro(0)) Then num = rdrRegistro(0).ToString
         rdrRegistro.Dispose()
         Return num.ToString
 
