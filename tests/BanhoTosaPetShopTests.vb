@@ -88,9 +88,14 @@ Public Class BanhoTosaPetShopTests
                      f.ClienteBanhoTosaCheckBox.Checked = True
                      f.NomeAnimalTextBox.Text = "TOBY"
                      f.EspecieComboBox.Text = "CANINA"
+                     ' A second Gravar saves the same animal again, and Sair closes the form.
                      Botao(f, "btnGravar").PerformClick()
-                     f.Close()
+                     Botao(f, "btnGravar").PerformClick()
+                     Botao(f, "btnSair").PerformClick()
+                     Lido = f.IsDisposed.ToString
                  End Sub)
+        Assert.Equal("True", Lido)
+        Assert.Equal(1L, CLng(Consultar("SELECT COUNT(*) FROM animais WHERE id_assinante = 2 AND NomeAnimal = 'TOBY'")))
         Dim Animal As String = Consultar("SELECT Codigo_Animal FROM animais WHERE id_assinante = 2 AND NomeAnimal = 'TOBY' AND NomeCompleto = 'JOÃO BANHO' AND Identificacao = Codigo_Animal").ToString
         Dim Prop As String = Consultar("SELECT Codigo_Proprietario FROM clientes WHERE id_assinante = 2 AND NomeCompleto = 'JOÃO BANHO' AND ClienteBanhoTosa = 'S'").ToString
         Assert.Equal(Prop, Consultar("SELECT Codigo_Proprietario FROM animais WHERE Codigo_Animal = " & Animal).ToString)
